@@ -1,0 +1,9 @@
+internal class ProcessStep
+{
+    internal int Id;
+    internal string Label;
+
+    public ProcessStep()
+    {
+    }
+}

@@ -1,0 +1,39 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cConstraintEqual : cConstraint {
+        private unsafe global::NativeConstraintEqual* nativeObject;
+        internal unsafe cConstraintEqual(global::NativeConstraintEqual* pNative) : 
+                base(((global::NativeConstraint*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeConstraintEqual* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeConstraintEqual*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

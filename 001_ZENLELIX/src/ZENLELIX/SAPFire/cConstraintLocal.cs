@@ -1,0 +1,68 @@
+using System.Drawing;
+using System.Runtime.InteropServices;
+using Point=ZENLELIX.SAPFire.Point;
+
+namespace ZENLELIX.SAPFire
+{
+  /// <summary>
+  /// Local constraint definition
+  /// </summary>
+  public class cConstraintLocal : cConstraint
+  {
+    private unsafe NativeLocalConstraint* m_pObject;
+
+    /// <summary>
+    /// Constructor.
+    /// </summary>
+    /// <param name="pWrappedObject">Pointer to wrapped object.</param>
+    public unsafe cConstraintLocal(NativeLocalConstraint* pWrappedObject)
+      : base((NativeConstraint*) pWrappedObject)
+    {}
+    
+    #region Finalization
+    private void Clean()
+    {}
+
+    /// <summary>
+    /// Overriden to perform cleanup
+    /// </summary>
+    /// <param name="disposing">true=Dispose() was called explicitedly;false=Garbage Collection called Dispose()</param>
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
+    {
+      if (disposing)
+      {
+        try
+        {
+          Clean();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+        base.Dispose(false);
+    }
+
+    #endregion
+
+    #region overriden abstract methods
+
+    protected unsafe NativeLocalConstraint* getCastObject()
+    {
+      return m_pObject;
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_pObject;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_pObject = (NativeLocalConstraint*)pWrappedObject;
+    }
+
+    #endregion
+  }
+}

@@ -1,0 +1,63 @@
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+  /// <summary>
+  /// Angle coordinate system definition.
+  /// </summary>
+  public class cCoordSysAngle : cCoordSys
+  {
+    private unsafe NativeAngleCoordSys* m_pObject; 
+    
+    /// <summary>
+    /// Constructor.
+    /// </summary>
+    /// <param name="pWrappedObject">Pointer to wrapped object.</param>
+    public unsafe cCoordSysAngle(NativeAngleCoordSys* pWrappedObject) : base((NativeCoordSys*)pWrappedObject) { }
+        
+    #region Finalization
+    private void Clean() { }
+
+    /// <summary>
+    /// Overriden to perform cleanup
+    /// </summary>
+    /// <param name="disposing">true=Dispose() was called explicitly;false=Garbage Collection called Dispose()</param>
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
+    {
+      if (disposing)
+      {
+        try
+        {
+          Clean();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+        base.Dispose(false);
+    }
+
+    #endregion
+
+    #region overriden abstract methods
+
+    protected unsafe NativeAngleCoordSys* getCastObject()
+    {
+      return m_pObject;
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_pObject;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_pObject = (NativeAngleCoordSys*)pWrappedObject;
+    }
+    
+    #endregion
+  }
+}

@@ -1,0 +1,57 @@
+namespace ZENLELIX.SAPFire
+{
+  public abstract class cCurveMaterial : cObject
+  {
+     public enum eACDeforTerm { IO, LS, CP };
+
+     // ###################################################################################################
+     // # CYCLIC STATE DETERIORATION
+     // ###################################################################################################
+
+     public enum eStateDeforTerm { Eneg, Dneg, Cneg, Bneg, Bpos, Cpos, Dpos, Epos };
+
+     // ***********************************************************************
+     // * PRIVATE
+     // ***********************************************************************
+
+
+     // ***********************************************************************
+     // * PUBLIC
+     // ***********************************************************************
+
+     internal unsafe cCurveMaterial(CurveMaterialNative* pWrappedObject) : base((NativeObject*)pWrappedObject)
+     {
+     }
+
+     // ***********************************************************************
+     // * PROTECTED
+     // ***********************************************************************
+
+     protected unsafe CurveMaterialNative* getCastObject()
+     {
+        return (CurveMaterialNative*)getWrappedObject();
+     }
+
+     // ***********************************************************************
+     // * DISPOSAL
+     // ***********************************************************************
+
+     protected override void Dispose(bool disposing)
+     {
+        if (disposing)
+        {
+           try
+           {
+           }
+           finally
+           {
+              base.Dispose(true);
+           }
+        }
+        else
+        {
+           base.Dispose(false);
+        }
+     }
+  }
+}

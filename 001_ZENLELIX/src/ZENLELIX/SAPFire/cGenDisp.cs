@@ -1,0 +1,79 @@
+using System;
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+    /// <summary>
+    /// General Displacement convergence load.
+    /// </summary>
+    public class cGenDisp : cObject
+    {
+        private unsafe NativeGenDisp* m_pWrappedObject;
+        internal unsafe cGenDisp(NativeGenDisp* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        #region Private Methods
+        private void NotOverloaded() { }
+        #endregion
+
+        public enum eTypeDof : int
+        {
+            U1 = 1,
+            U2 = 2,
+            U3 = 3,
+            R1 = 4,
+            R2 = 5,
+            R3 = 6
+        }
+
+        /// <summary>
+        /// Get the wrapped object cast as an GoSAP_cGenDisp.
+        /// </summary>
+        /// <returns>The wrapped GoSAP_cGenDisp object.</returns>
+        protected unsafe NativeGenDisp* getCastObject()
+        {
+            return m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to get the wrapped object.
+        /// </summary>
+        /// <returns>The wrapped object.</returns>
+        protected override unsafe void* getWrappedObject()
+        {
+            return (void*)m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to set the wrapped object.
+        /// </summary>
+        /// <param name="pWrappedObject">The object to be wrapped.</param>
+        protected override unsafe void setWrappedObject(void* pWrappedObject)
+        {
+            m_pWrappedObject = (NativeGenDisp*)pWrappedObject;
+        }
+
+        #region IDisposable Implementation
+        /// <summary>
+        /// Override to handle cleaning up of unmanaged resources.
+        /// </summary>
+        /// <param name="bDisposing">True if called from Dispose(), false if
+        /// called from the destructor.</param>
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool bDisposing)
+        {
+            if (bDisposing)
+            {
+                try
+                {
+                    NotOverloaded();
+                }
+                finally
+                {
+                    //Call the base class
+                    base.Dispose(true);
+                }
+            }
+            else
+            {
+                base.Dispose(false);
+            }
+        }
+        #endregion        
+    }
+}

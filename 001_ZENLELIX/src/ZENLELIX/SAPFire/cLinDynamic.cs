@@ -1,0 +1,39 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cLinDynamic : cAnalysisCase {
+        private unsafe global::NativeLinDynamic* nativeObject;
+        internal unsafe cLinDynamic(global::NativeLinDynamic* pNative) : 
+                base(((global::NativeAnalysisCase*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeLinDynamic* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeLinDynamic*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,51 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cLinModal : cAnalysisCase {
+        private unsafe global::NativeLinModal* nativeObject;
+        internal unsafe cLinModal(global::NativeLinModal* pNative) : 
+                base(((global::NativeAnalysisCase*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        public enum eTypeMode {
+            Eigen = 1001,
+            
+            Ritz = 1002,
+        }
+        
+        public enum eTypeAutoShiftEigen {
+            None = 0,
+            
+            PosNeg = 3,
+        }
+        
+        protected unsafe global::NativeLinModal* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeLinModal*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,39 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cLinMultiStatic : cAnalysisCase {
+        private unsafe global::NativeLinMultiStatic* nativeObject;
+        internal unsafe cLinMultiStatic(global::NativeLinMultiStatic* pNative) : 
+                base(((global::NativeAnalysisCase*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeLinMultiStatic* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeLinMultiStatic*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,39 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cLinPsdModal : cLinPsd {
+        private unsafe global::NativeLinPsdModal* nativeObject;
+        internal unsafe cLinPsdModal(global::NativeLinPsdModal* pNative) : 
+                base(((global::NativeLinPsd*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeLinPsdModal* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeLinPsdModal*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

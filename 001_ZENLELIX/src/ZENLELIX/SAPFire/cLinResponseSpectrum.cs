@@ -1,0 +1,61 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cLinResponseSpectrum : cAnalysisCase {
+        private unsafe global::NativeLinResponseSpectrum* nativeObject;
+        internal unsafe cLinResponseSpectrum(global::NativeLinResponseSpectrum* pNative) : 
+                base(((global::NativeAnalysisCase*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        public enum eTypeCombDir {
+            Srss = 5801,
+            
+            Abs = 5802,
+            
+            SrssFact = 5803,
+        }
+        
+        public enum eTypeCombMode {
+            Cqc = 5701,
+            
+            Srss = 5702,
+            
+            Abs = 5703,
+            
+            Gmc = 5704,
+            
+            Nrc10 = 5705,
+            
+            NrcDS = 5706,
+        }
+        
+        protected unsafe global::NativeLinResponseSpectrum* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeLinResponseSpectrum*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,17 @@
+namespace ZENLELIX.SAPFire
+{
+    public class cMessage
+    {
+        public string sMsg;
+
+        public int iProgressCurrent;
+
+        public int kMsg;
+
+        public int kCancel;
+
+        public cMessage()
+        {
+        }
+    }
+}

@@ -1,0 +1,46 @@
+namespace ZENLELIX.SAPFire;
+
+public class cRecPropMatAgeAS36009 : cRecPropMatAge
+{
+	public enum eTypeEnv
+	{
+		EnvArid = 1,
+		EnvInterior,
+		EnvTemperate,
+		EnvTropical
+	}
+
+	private unsafe NativeRecPropMatAgeAS36009* wrappedObject;
+
+	internal unsafe cRecPropMatAgeAS36009(NativeRecPropMatAgeAS36009* pObject)
+		: base((NativeRecord88*)pObject)
+	{
+	}
+
+	protected unsafe NativeRecPropMatAgeAS36009* getCastObject()
+	{
+		return wrappedObject;
+	}
+
+	protected override unsafe void* getWrappedObject()
+	{
+		return (void*)wrappedObject;
+	}
+
+	protected override unsafe void setWrappedObject(void* pWrappedObject)
+	{
+		wrappedObject = (NativeRecPropMatAgeAS36009*)pWrappedObject;
+	}
+
+	protected override void Dispose(bool disposing)
+	{
+		if (disposing)
+		{
+			base.Dispose(true);
+		}
+		else
+		{
+			base.Dispose(false);
+		}
+	}
+}

@@ -1,0 +1,38 @@
+namespace ZENLELIX.SAPFire;
+
+public class cRecPropMatAgeGL2000 : cRecPropMatAge
+{
+	private unsafe NativeRecPropMatAgeGL2000* wrappedObject;
+
+	internal unsafe cRecPropMatAgeGL2000(NativeRecPropMatAgeGL2000* pObject)
+		: base((NativeRecord88*)pObject)
+	{
+	}
+
+	protected unsafe NativeRecPropMatAgeGL2000* getCastObject()
+	{
+		return wrappedObject;
+	}
+
+	protected override unsafe void* getWrappedObject()
+	{
+		return (void*)wrappedObject;
+	}
+
+	protected override unsafe void setWrappedObject(void* pWrappedObject)
+	{
+		wrappedObject = (NativeRecPropMatAgeGL2000*)pWrappedObject;
+	}
+
+	protected override void Dispose(bool disposing)
+	{
+		if (disposing)
+		{
+			base.Dispose(true);
+		}
+		else
+		{
+			base.Dispose(false);
+		}
+	}
+}

@@ -1,0 +1,39 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cRecPropMatNonlinDruckPrag : cRecPropMatNonlin {
+        private unsafe global::NativeRecPropMatNonlinDruckPrag* nativeObject;
+        internal unsafe cRecPropMatNonlinDruckPrag(global::NativeRecPropMatNonlinDruckPrag* pNative) : 
+                base(((global::NativeRecord40*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeRecPropMatNonlinDruckPrag* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeRecPropMatNonlinDruckPrag*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,52 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cRecPropPipeVar : cObject {
+        private unsafe global::NativeRecPropPipeVar* nativeObject;
+        internal unsafe cRecPropPipeVar(global::NativeRecPropPipeVar* pNative) : 
+                base(((global::NativeObject*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        public enum eTypeInterpolation {
+            Linear = 1,
+            
+            Parabolic = 2,
+            
+            Cubic = 3,
+        }
+        
+        public enum eTypeLength {
+            NonprismVar = 1,
+            NonprismAbs = 2,
+        }
+        
+        protected unsafe global::NativeRecPropPipeVar* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeRecPropPipeVar*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,114 @@
+using System;
+using System.Collections.Generic;
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+    public abstract class cSchedulerParallel : cScheduler
+    {
+        private int numJob;
+
+        public int NumJob
+        {
+            get
+            {
+                return numJob;
+            }
+            set
+            {
+                numJob = value;
+            }
+        }
+
+        protected override string Type => "PARALLEL";
+
+        [return: MarshalAs(UnmanagedType.U1)]
+        protected abstract bool GetOrder(cAnalysisModel pAnalysisModel, ref List<int> orderSequential, ref List<List<int>> orderParallel);
+
+        internal cSchedulerParallel(cSchedulerParallel copier)
+        {
+            bool initialized = false;
+            try
+            {
+                InitializeFrom(copier);
+                initialized = true;
+            }
+            finally
+            {
+                if (!initialized)
+                {
+                    base.Dispose(true);
+                }
+            }
+        }
+
+        internal cSchedulerParallel()
+        {
+            bool initialized = false;
+            try
+            {
+                numJob = global::Module1.u();
+                GC.KeepAlive(this);
+                initialized = true;
+            }
+            finally
+            {
+                if (!initialized)
+                {
+                    base.Dispose(true);
+                }
+            }
+        }
+
+        internal override void InitializeFrom(cScheduler copier)
+        {
+            base.InitializeFrom(copier);
+            if (copier is cSchedulerParallel cSchedulerParallel2)
+            {
+                numJob = cSchedulerParallel2.numJob;
+            }
+        }
+
+        protected void InitializeRun(cAnalysisModel pAnalysisModel)
+        {
+            pAnalysisModel.ExitCode = 0;
+            pAnalysisModel.Job.b();
+            GC.KeepAlive(this);
+        }
+
+        protected void FinalizeRun(cAnalysisModel pAnalysisModel)
+        {
+            pAnalysisModel.Job.a();
+            pAnalysisModel.WriteSelf();
+            GC.KeepAlive(this);
+        }
+
+        internal static void SetJobIndex(cAnalysisModel pAnalysisModel1, int iJobID)
+        {
+            pAnalysisModel1.Job.a(ref iJobID);
+            pAnalysisModel1.RemoveLogItemAll();
+        }
+
+        internal static void MergeJobLogs(cAnalysisModel pAnalysisModel1, cAnalysisModel pAnalysisModel2, int iJobID)
+        {
+            pAnalysisModel2.Job.b(ref iJobID, pAnalysisModel1);
+            cScheduler.MergeMessageLog(pAnalysisModel1, pAnalysisModel2);
+        }
+
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
+        {
+            if (disposing)
+            {
+                try
+                {
+                    return;
+                }
+                finally
+                {
+                    base.Dispose(true);
+                }
+            }
+            base.Dispose(false);
+        }
+    }
+}

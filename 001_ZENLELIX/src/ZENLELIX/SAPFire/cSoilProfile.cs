@@ -1,0 +1,80 @@
+using ZENLELIX.SAPFire;
+using ZENLELIX.SAPFire.Common;
+using ZENLELIX.ServiceWire;
+using Microsoft.VisualBasic;
+
+namespace ZENLELIX.SAPFire
+{
+  public class cSoilProfile : cTaggedObject
+  {
+    public enum eTypeProfile
+    {
+      None = 0,
+      Halfspace = 1,
+      RigidBase = 2
+    }
+
+    private unsafe global::SoilProfileNative* m_SP_;
+
+    #region Protected Methods
+
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+
+    #endregion
+
+    #region Internal Constructors
+
+#nullable disable
+
+    internal unsafe cSoilProfile(global::SoilProfileNative* l)
+    : base((global::ValueRecord88*) l)
+    {
+    }
+
+#nullable restore
+
+    #endregion
+
+    private void InitializeComponent()
+    {
+
+    }
+
+    #region Protected Properties
+    protected unsafe global::SoilProfileNative* getCastObject()
+    {
+      unsafe
+      {
+        return  (this.m_SP_);
+      }
+    }        
+    
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_SP_;
+    }
+
+        protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_SP_ = (global::SoilProfileNative*)pWrappedObject;
+    }
+
+    #endregion
+  }
+}

@@ -1,0 +1,47 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cSurfaceInteraction : cObject {
+        private unsafe global::NativeSurfaceInteraction* nativeObject;
+        internal unsafe cSurfaceInteraction(global::NativeSurfaceInteraction* pNative) : 
+                base(((global::NativeObject*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        public enum eTypeFacets {
+            AtPoints = 1,
+            
+            AtLines = 2,
+            
+            AtPointsAndLines = 3,
+        }
+        
+        protected unsafe global::NativeSurfaceInteraction* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeSurfaceInteraction*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,42 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cVehicleLoadAxle : cObject {
+        private cVehicleWidthProfile firstWidthProfile;
+        private cVehicleWidthProfile secondWidthProfile;
+        private cVehicleLoadUnit loadUnit;
+        private unsafe global::NativeVehicleLoadAxle* nativeObject;
+        internal unsafe cVehicleLoadAxle(global::NativeVehicleLoadAxle* pNative) : 
+                base(((global::NativeObject*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        protected unsafe global::NativeVehicleLoadAxle* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeVehicleLoadAxle*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

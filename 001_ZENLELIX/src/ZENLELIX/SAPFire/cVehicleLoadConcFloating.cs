@@ -1,0 +1,48 @@
+namespace ZENLELIX.SAPFire {
+    
+    
+    public class cVehicleLoadConcFloating : cObject {
+        private cVehicleWidthProfile widthProfile;
+        private unsafe global::NativeVehicleLoadConcFloating* nativeObject;
+        internal unsafe cVehicleLoadConcFloating(global::NativeVehicleLoadConcFloating* pNative) : 
+                base(((global::NativeObject*)(pNative))) {
+        }
+        
+        private void releaseManaged() {
+        }
+        
+        public enum eTypeConcFloating {
+            All = 1,
+            
+            SuperMoment = 2,
+            
+            AllButSuperMoment = 3,
+        }
+        
+        protected unsafe global::NativeVehicleLoadConcFloating* getCastObject() {
+            return this.nativeObject;
+        }
+        
+        protected override unsafe void* getWrappedObject() {
+            return ((void*)(this.nativeObject));
+        }
+        
+        protected override unsafe void setWrappedObject(void* pWrappedObject) {
+            this.nativeObject = ((global::NativeVehicleLoadConcFloating*)(pWrappedObject));
+        }
+        
+        protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {
+            if ((disposing == true)) {
+                try {
+                    this.releaseManaged();
+                }
+                finally {
+                    base.Dispose(true);
+                }
+            }
+            else {
+                base.Dispose(false);
+            }
+        }
+    }
+}

@@ -1,0 +1,35 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+    public interface ICallbackService
+    {
+        void AdviseBegin(int iTagRun);
+
+        void AdviseFinalize(int iTagRun, int kComplete);
+
+        void AdviseUpdateMax(int iTagRun, int iProgressMax);
+
+        [return: MarshalAs(UnmanagedType.U1)]
+        bool AdviseUpdateAndCheckCancel(int iTagRun, int iProgressCurrent, string sMsg, int kMsg, int kCancel);
+
+        void AdvisePostMessage(int iTagRun, string sMsg, int kMsg);
+
+        void AdviseEnd(int iTagRun, int kComplete, string sMsg, int kMsg);
+
+        [return: MarshalAs(UnmanagedType.U1)]
+        bool AdviseCheckCancel(int iTagRun, int kCancel);
+
+        void HandleError(int iTagRun, string sMsg, int kMsg);
+    }
+
+    [StructLayout(LayoutKind.Sequential, Size = 8)]
+    [NativeCppClass]
+    [CLSCompliant(false)]
+    public struct cHandle
+    {
+        long _handle;
+    }
+}

@@ -1,0 +1,114 @@
+using System;
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+    /// <summary>
+    /// Base Class for Joint/Area Mass Flow
+    /// </summary>
+    public abstract class cMassFlow : cObject
+    {
+        internal unsafe cMassFlow(NativeMassFlow* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        #region Private Methods
+        private void NotOverloaded() { }
+        #endregion
+
+        /// <summary>
+        /// Get the wrapped object cast as an GoSAP_cMassFlow.
+        /// </summary>
+        /// <returns>The wrapped GoSAP_cMassFlow object.</returns>
+        protected unsafe NativeMassFlow* getCastObject()
+        {
+            return (NativeMassFlow*)getWrappedObject();
+        }
+
+        #region IDisposable Implementation
+        /// <summary>
+        /// Override to handle cleaning up of unmanaged resources.
+        /// </summary>
+        /// <param name="bDisposing">True if called from Dispose(), false if
+        /// called from the destructor.</param>
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool bDisposing)
+        {
+            if (bDisposing)
+            {
+                try
+                {
+                }
+                finally
+                {
+                    //Call the base class
+                    base.Dispose(true);
+                }
+            }
+            else
+            {
+                base.Dispose(false);
+            }
+        }
+        #endregion
+    }
+
+    /// <summary>
+    /// Mass Flow for a Joint.
+    /// </summary>
+    public class cMassFlowJoint : cMassFlow
+    {
+        private unsafe NativeMassFlowJoint* m_pWrappedObject;
+        internal unsafe cMassFlowJoint(NativeMassFlowJoint* pWrappedObject) : base((NativeMassFlow*)pWrappedObject) { }
+        #region Private Methods
+
+        private void NotOverloaded() { }
+        #endregion
+
+        /// <summary>
+        /// Get the wrapped object cast as an GoSAP_cMassFlowJoint.
+        /// </summary>
+        /// <returns>The wrapped GoSAP_cMassFlowJoint object.</returns>
+        protected unsafe new NativeMassFlowJoint* getCastObject()
+        {
+            return m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to get the wrapped object.
+        /// </summary>
+        /// <returns>The wrapped object.</returns>
+        protected override unsafe void* getWrappedObject()
+        {
+            return (void*)m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to set the wrapped object.
+        /// </summary>
+        /// <param name="pWrappedObject">The object to be wrapped.</param>
+        protected override unsafe void setWrappedObject(void* pWrappedObject)
+        {
+            m_pWrappedObject = (NativeMassFlowJoint*)pWrappedObject;
+        }
+        #region IDisposable Implementation
+        /// <summary>
+        /// Override to handle cleaning up of unmanaged resources.
+        /// </summary>
+        /// <param name="bDisposing">True if called from Dispose(), false if
+        /// called from the destructor.</param>
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool bDisposing)
+        {
+            if (bDisposing)
+            {
+                try
+                {
+                }
+                finally
+                {
+                    //Call the base class
+                    base.Dispose(true);
+                }
+            }
+            else
+            {
+                base.Dispose(false);
+            }
+        }
+        #endregion
+    }
+}

@@ -1,0 +1,112 @@
+using System;
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+    /// <summary>
+    /// Base Class for Notional Size Control
+    /// </summary>
+    public abstract class cNotionalSize : cObject
+    {
+        internal unsafe cNotionalSize(NativeNotionalSize* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        #region Private Methods
+        private void NotOverloaded() { }
+        #endregion
+        /// <summary>
+        /// Get the wrapped object cast as an GoSAP_cNotionalSize.
+        /// </summary>
+        /// <returns>The wrapped GoSAP_cNotionalSize object.</returns>
+        protected unsafe NativeNotionalSize* getCastObject()
+        {
+            return (NativeNotionalSize*)getWrappedObject();
+        }
+
+        #region IDisposable Implementation
+        /// <summary>
+        /// Override to handle cleaning up of unmanaged resources.
+        /// </summary>
+        /// <param name="bDisposing">True if called from Dispose(), false if
+        /// called from the destructor.</param>
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool bDisposing)
+        {
+            if (bDisposing)
+            {
+                try
+                {
+                }
+                finally
+                {
+                    //Call the base class
+                    base.Dispose(true);
+                }
+            }
+            else
+            {
+                base.Dispose(false);
+            }
+        }
+        #endregion
+    }
+
+    /// <summary>
+    /// Automatic Notional Size Method
+    /// </summary>
+    public class cNotionalSizeAuto : cNotionalSize
+    {
+        private unsafe NativeNotionalSizeAuto* m_pWrappedObject;
+        internal unsafe cNotionalSizeAuto(NativeNotionalSizeAuto* pWrappedObject) : base((NativeNotionalSize*)pWrappedObject) { }
+        #region Private Methods
+        private void NotOverloaded() { }
+        #endregion
+
+        /// <summary>
+        /// Get the wrapped object cast as an GoSAP_cNotionalSizeAuto.
+        /// </summary>
+        /// <returns>The wrapped GoSAP_cNotionalSizeAuto object.</returns>
+        protected unsafe new NativeNotionalSizeAuto* getCastObject()
+        {
+            return m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to get the wrapped object.
+        /// </summary>
+        /// <returns>The wrapped object.</returns>
+        protected override unsafe void* getWrappedObject()
+        {
+            return (void*)m_pWrappedObject;
+        }
+        /// <summary>
+        /// Override to set the wrapped object.
+        /// </summary>
+        /// <param name="pWrappedObject">The object to be wrapped.</param>
+        protected override unsafe void setWrappedObject(void* pWrappedObject)
+        {
+            m_pWrappedObject = (NativeNotionalSizeAuto*)pWrappedObject;
+        }
+        #region IDisposable Implementation
+        /// <summary>
+        /// Override to handle cleaning up of unmanaged resources.
+        /// </summary>
+        /// <param name="bDisposing">True if called from Dispose(), false if
+        /// called from the destructor.</param>
+        protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool bDisposing)
+        {
+            if (bDisposing)
+            {
+                try
+                {
+                }
+                finally
+                {
+                    //Call the base class
+                    base.Dispose(true);
+                }
+            }
+            else
+            {
+                base.Dispose(false);
+            }
+        }
+        #endregion
+    }
+}

@@ -1,0 +1,7 @@
+[System.Runtime.InteropServices.StructLayout(
+    System.Runtime.InteropServices.LayoutKind.Sequential, Size = 16)]
+[System.Runtime.CompilerServices.NativeCppClass]
+internal struct __std_type_info_data
+{
+    private long _data;
+};

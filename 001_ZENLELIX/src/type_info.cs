@@ -1,0 +1,8 @@
+[System.Runtime.InteropServices.StructLayout(
+    System.Runtime.InteropServices.LayoutKind.Sequential,
+    Size = 24)]
+[System.Runtime.CompilerServices.NativeCppClass]
+internal struct type_info
+{
+    private long _data;
+};
