@@ -33,6 +33,53 @@ internal unsafe partial class PointerIntList : IList<int>, IDisposable
       return this.GetNonGenericEnumerator();
    }
 
+   public virtual int this[int index]
+   {
+      get { checkIndex(index); return m_pData[index]; }
+      set { checkIndex(index); m_pData[index] = value; }
+   }
+
+   public IEnumerator<int> GetEnumerator()
+   {
+      for (int i = 0; i < Count; i++)
+         yield return this[i];
+   }
+
+   private IEnumerator GetNonGenericEnumerator()
+   {
+      return this.GetEnumerator();
+   }
+
+   public int IndexOf(int item)
+   {
+      for (int i = 0; i < Count; i++)
+         if (m_pData[i] == item) return i;
+      return -1;
+   }
+
+   public bool Contains(int item)
+   {
+      return IndexOf(item) >= 0;
+   }
+
+   public void CopyTo(int[] array, int arrayIndex)
+   {
+      for (int i = 0; i < Count; i++)
+         array[arrayIndex + i] = m_pData[i];
+   }
+
+   public void Add(int item) { throw new NotSupportedException(); }
+   public void Clear() { throw new NotSupportedException(); }
+   public void Insert(int index, int item) { throw new NotSupportedException(); }
+   public bool Remove(int item) { throw new NotSupportedException(); }
+   public void RemoveAt(int index) { throw new NotSupportedException(); }
+
+   private void checkIndex(int index)
+   {
+      if (index < 0 || index > m_nUpperBound)
+         throw new ArgumentOutOfRangeException("index");
+   }
+
    protected virtual void ReleaseUnmanaged(bool disposing)
    {
       m_pData = null;

@@ -19,6 +19,11 @@ internal class ProgressReporter : IDisposable
     private bool cancelRequested;
     private unsafe cHandle* nativeHandle;
 
+    internal ProgressReporter()
+    {
+        timerIdle = true;
+    }
+
     private void DisposeManaged()
     {
         StopTimer();
@@ -43,7 +48,7 @@ internal class ProgressReporter : IDisposable
     {
         if (pCallbackResponse == null)
         {
-            throw new cException(cException.oy.c, "pCallbackResponse");
+            throw new cException(cException.eExceptionType.NULL_ARGUMENT, "pCallbackResponse");
         }
         callbackResponse = pCallbackResponse;
         responseHandle = iHandle;
@@ -59,7 +64,7 @@ internal class ProgressReporter : IDisposable
     {
         if (pCallbackService == null)
         {
-            throw new cException(cException.oy.c, "pCallbackService");
+            throw new cException(cException.eExceptionType.NULL_ARGUMENT, "pCallbackService");
         }
         ReleaseCallbacks();
         callbackService = pCallbackService;
@@ -69,7 +74,7 @@ internal class ProgressReporter : IDisposable
     {
         if (pCallback == null)
         {
-            throw new cException(cException.oy.c, "pCallback");
+            throw new cException(cException.eExceptionType.NULL_ARGUMENT, "pCallback");
         }
         ReleaseCallbacks();
         cCallbackService cCallbackService = new cCallbackService(handle, pCallback);
@@ -124,7 +129,7 @@ internal class ProgressReporter : IDisposable
             catch (Exception ex)
             {
                 Debug.Print("[*** cCallback::AdviseBegin()] [" + handle + "] Error: " + ex.Message);
-                throw new cException(cException.oy.f, "AdviseBegin");
+                throw new cException(cException.eExceptionType.CALLBACK, "AdviseBegin");
             }
         }
         GC.KeepAlive(this);
@@ -145,7 +150,7 @@ internal class ProgressReporter : IDisposable
             catch (Exception ex)
             {
                 Debug.Print("[*** cCallback::AdviseFinalize()] [" + iHandleParent + "] Error: " + ex.Message);
-                throw new cException(cException.oy.f, "AdviseFinalize");
+                throw new cException(cException.eExceptionType.CALLBACK, "AdviseFinalize");
             }
         }
         GC.KeepAlive(this);
@@ -275,9 +280,9 @@ internal class ProgressReporter : IDisposable
         {
             try
             {
-                using (PointerIntList resultCodes = new PointerIntList(pResultCode, iSegmentCountX))
-                using (PointerDoubleList restartList = new PointerDoubleList(pRestart, iIntegrationPoint))
-                using (PointerDoubleList resultList = new PointerDoubleList(pResult, iSegmentCountX * iIntegrationPoint * iSegmentCountZ))
+                using (PointerIntList resultCodes = new PointerIntList(pResultCode, iSegmentCountX - 1))
+                using (PointerDoubleList restartList = new PointerDoubleList(pRestart, iIntegrationPoint - 1))
+                using (PointerDoubleList resultList = new PointerDoubleList(pResult, iSegmentCountX * iIntegrationPoint * iSegmentCountZ - 1))
                 {
                     int segmentSize = *seg_size;
                     int abortFlag = *Abort;

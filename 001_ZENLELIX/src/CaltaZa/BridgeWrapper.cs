@@ -3,7 +3,7 @@ using System.Runtime.InteropServices;
 
 namespace CaltaZa {
   [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 8)]
-  internal struct Buffer {
+  public struct Buffer {
     private long data;
   }
 
@@ -492,6 +492,11 @@ namespace CaltaZa {
     private long data;
   }
 
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 32)]
+  public struct List {
+    private long data;
+  }
+
   [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 104)]
   public struct LoadApplication {
     private long data;
@@ -644,6 +649,316 @@ namespace CaltaZa {
 
   [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 104)]
   public struct NodePattern {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct NonlinDynamic {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 152)]
+  public struct NonlinHistory {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 200)]
+  public struct NonlinStatic {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 32)]
+  public struct NotionalSize {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 40)]
+  public struct NotionalSizeAuto {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 40)]
+  public struct NotionalSizeMaterial {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 48)]
+  public struct NotionalSizeUser {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 32)]
+  public struct NotionalSizeVariation {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct NotionalSizeVariationEquation1 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 32)]
+  public struct Object {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 8)]
+  public struct ObjectFactory {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 48)]
+  public struct PDeltaForce {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 320)]
+  public struct Pipe {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 88)]
+  public struct PropFrame {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 88)]
+  public struct PropHinge {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 120)]
+  public struct PropHingePf3DPMM {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropHingePf3DPMMConcrete {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropHingePf3DPMMSteel {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 88)]
+  public struct PropLink {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropLinkDamperBilinear {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropLinkDamperLinearExp {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropLinkDamperRingSpring {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 136)]
+  public struct PropLinkDamperSumitomo {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 168)]
+  public struct PropLinkIsolatorFrictPend3 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 152)]
+  public struct PropLinkIsolatorRubberHiDamp {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 176)]
+  public struct PropMaterial {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 88)]
+  public struct PropPipe {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 128)]
+  public struct PropShell {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 88)]
+  public struct Property {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct RecConstraintGeneral {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 48)]
+  public struct RecHardening {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct RecPropFrameVar {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 144)]
+  public struct RecPropMatAgeAS36009 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeAci209r92 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeCebFip {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeCebFip10 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeEuro204 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeGL2000 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeJTGD6204 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct RecPropMatAgeNZS31016 {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 96)]
+  public struct RecPropMatAgeUser {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct RecPropMatElastic {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct RecPropMatFreqSSI {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct RecPropMatHeat {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 104)]
+  public struct RecPropMatNonlinCDP {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 72)]
+  public struct RecPropMatNonlinDarPeck {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 72)]
+  public struct RecPropMatNonlinDruckPrag {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct RecPropMatNonlinFiberFrict {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 72)]
+  public struct RecPropMatStressStrain {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct RecPropPipeVar {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 400)]
+  public struct Shell {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 112)]
+  public struct SoilProfile {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 40)]
+  public struct StrengthLoss {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 104)]
+  public struct StrengthLossDependentP {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct StrengthLossIndependent {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct SurfaceInteraction {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 48)]
+  public struct TemperatureMaterial {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct VehicleLoadAxle {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 80)]
+  public struct VehicleLoadConcFloating {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 48)]
+  public struct VehicleLoadUnit {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 56)]
+  public struct VehicleRespComp {
+    private long data;
+  }
+
+  [NativeCppClass, StructLayout(LayoutKind.Sequential, Size = 64)]
+  public struct VehicleWidthProfile {
     private long data;
   }
 }

@@ -14,7 +14,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadRotate(global::h9* l)
+internal unsafe cElemloadRotate(global::CaltaZa.ElemloadRotate* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -27,7 +27,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::h9* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadRotate* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -44,7 +44,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::h9*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadRotate*)(pWrappedObject));
     }
 }
 
@@ -65,7 +65,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::h9* wrappedObject;
+private unsafe global::CaltaZa.ElemloadRotate* wrappedObject;
 }
 
 public class cElemloadSpanConc : cElemload
@@ -90,7 +90,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadSpanConc(global::ia* l)
+internal unsafe cElemloadSpanConc(global::CaltaZa.ElemloadSpanConc* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -103,7 +103,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ia* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadSpanConc* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -120,7 +120,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ia*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadSpanConc*)(pWrappedObject));
     }
 }
 
@@ -141,7 +141,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ia* wrappedObject;
+private unsafe global::CaltaZa.ElemloadSpanConc* wrappedObject;
 }
 
 public class cElemloadSpanDist : cElemload
@@ -172,7 +172,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadSpanDist(global::ib* l)
+internal unsafe cElemloadSpanDist(global::CaltaZa.ElemloadSpanDist* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -185,7 +185,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ib* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadSpanDist* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -202,7 +202,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ib*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadSpanDist*)(pWrappedObject));
     }
 }
 
@@ -223,7 +223,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ib* wrappedObject;
+private unsafe global::CaltaZa.ElemloadSpanDist* wrappedObject;
 }
 
 public class cElemloadStrain : cElemload
@@ -332,7 +332,7 @@ public enum eTypeFace : int
 
 
 
-internal unsafe cElemloadSurfacePress(global::ic* l)
+internal unsafe cElemloadSurfacePress(global::CaltaZa.ElemloadSurfacePress* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -345,7 +345,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ic* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadSurfacePress* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -362,7 +362,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ic*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadSurfacePress*)(pWrappedObject));
     }
 }
 
@@ -383,7 +383,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ic* wrappedObject;
+private unsafe global::CaltaZa.ElemloadSurfacePress* wrappedObject;
 }
 
 public class cElemloadTargetForce : cElemload
@@ -402,7 +402,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadTargetForce(global::id* l)
+internal unsafe cElemloadTargetForce(global::CaltaZa.ElemloadTargetForce* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -415,7 +415,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::id* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadTargetForce* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -432,7 +432,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::id*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadTargetForce*)(pWrappedObject));
     }
 }
 
@@ -453,7 +453,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::id* wrappedObject;
+private unsafe global::CaltaZa.ElemloadTargetForce* wrappedObject;
 }
 
 public class cElemloadPressure : cElemload
@@ -468,7 +468,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadPressure(global::ie* l)
+internal unsafe cElemloadPressure(global::CaltaZa.ElemloadPressure* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -481,7 +481,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ie* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadPressure* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -498,7 +498,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ie*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadPressure*)(pWrappedObject));
     }
 }
 
@@ -519,7 +519,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ie* wrappedObject;
+private unsafe global::CaltaZa.ElemloadPressure* wrappedObject;
 }
 
 public class cElemloadTemp : cElemload
@@ -537,7 +537,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadTemp(global::ig* l)
+internal unsafe cElemloadTemp(global::CaltaZa.ElemloadTemp* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -550,7 +550,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ig* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadTemp* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -567,7 +567,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ig*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadTemp*)(pWrappedObject));
     }
 }
 
@@ -588,7 +588,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ig* wrappedObject;
+private unsafe global::CaltaZa.ElemloadTemp* wrappedObject;
 }
 
 public class cElemloadUniform : cElemload
@@ -610,7 +610,7 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadUniform(global::ih* l)
+internal unsafe cElemloadUniform(global::CaltaZa.ElemloadUniform* l)
  : base((global::NativeLongBlock32*)l)
 {
 }
@@ -623,7 +623,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ih* getCastObject()
+protected unsafe new global::CaltaZa.ElemloadUniform* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -640,7 +640,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ih*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.ElemloadUniform*)(pWrappedObject));
     }
 }
 
@@ -661,15 +661,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ih* wrappedObject;
+private unsafe global::CaltaZa.ElemloadUniform* wrappedObject;
 }
 
 public class cEmbeddedBeam : cObject
 {
 
 
-internal unsafe cEmbeddedBeam(global::ii* l)
- : base((global::NativeObject*)l)
+internal unsafe cEmbeddedBeam(global::CaltaZa.EmbeddedBeam* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -681,7 +681,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ii* getCastObject()
+protected unsafe new global::CaltaZa.EmbeddedBeam* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -698,7 +698,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ii*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.EmbeddedBeam*)(pWrappedObject));
     }
 }
 
@@ -719,7 +719,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ii* wrappedObject;
+private unsafe global::CaltaZa.EmbeddedBeam* wrappedObject;
 }
 
 public class cFactorForce : cObject
@@ -738,8 +738,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cFactorForce(global::ij* l)
- : base((global::NativeObject*)l)
+internal unsafe cFactorForce(global::CaltaZa.FactorForce* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -751,7 +751,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ij* getCastObject()
+protected unsafe new global::CaltaZa.FactorForce* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -768,7 +768,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ij*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.FactorForce*)(pWrappedObject));
     }
 }
 
@@ -789,15 +789,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ij* wrappedObject;
+private unsafe global::CaltaZa.FactorForce* wrappedObject;
 }
 
 public class cFiber : cObject
 {
 
 
-internal unsafe cFiber(global::ik* l)
- : base((global::NativeObject*)l)
+internal unsafe cFiber(global::CaltaZa.Fiber* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -809,7 +809,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ik* getCastObject()
+protected unsafe new global::CaltaZa.Fiber* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -826,7 +826,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ik*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.Fiber*)(pWrappedObject));
     }
 }
 
@@ -847,7 +847,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ik* wrappedObject;
+private unsafe global::CaltaZa.Fiber* wrappedObject;
 }
 
 public class cFiberStress : cObject
@@ -866,8 +866,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cFiberStress(global::il* l)
- : base((global::NativeObject*)l)
+internal unsafe cFiberStress(global::CaltaZa.FiberStress* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -879,7 +879,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::il* getCastObject()
+protected unsafe new global::CaltaZa.FiberStress* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -896,7 +896,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::il*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.FiberStress*)(pWrappedObject));
     }
 }
 
@@ -917,7 +917,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::il* wrappedObject;
+private unsafe global::CaltaZa.FiberStress* wrappedObject;
 }
 
 public class cHingeComponent : cObject
@@ -936,8 +936,8 @@ public enum eComponentForce : int
 
 
 
-internal unsafe cHingeComponent(global::io* l)
- : base((global::NativeObject*)l)
+internal unsafe cHingeComponent(global::CaltaZa.HingeComponent* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -949,7 +949,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::io* getCastObject()
+protected unsafe new global::CaltaZa.HingeComponent* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -966,7 +966,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::io*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.HingeComponent*)(pWrappedObject));
     }
 }
 
@@ -987,15 +987,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::io* wrappedObject;
+private unsafe global::CaltaZa.HingeComponent* wrappedObject;
 }
 
 public abstract class cIntegPoint : cObject
 {
 
 
-internal unsafe cIntegPoint(global::ip* l)
- : base((global::NativeObject*)l)
+internal unsafe cIntegPoint(global::CaltaZa.IntegPoint* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1007,10 +1007,10 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe virtual global::ip* getCastObject()
+protected unsafe virtual global::CaltaZa.IntegPoint* getCastObject()
 {
   unchecked {
-return ((global::ip*)(getWrappedObject()));
+return ((global::CaltaZa.IntegPoint*)(getWrappedObject()));
   }
 }
 
@@ -1037,8 +1037,8 @@ public class cIntegPoint1D : cIntegPoint
 {
 
 
-internal unsafe cIntegPoint1D(global::iq* l)
- : base((global::ip*)l)
+internal unsafe cIntegPoint1D(global::CaltaZa.IntegPoint1D* l)
+ : base((global::CaltaZa.IntegPoint*)l)
 {
 }
 
@@ -1050,7 +1050,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::iq* getCastObject()
+protected unsafe new global::CaltaZa.IntegPoint1D* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1067,7 +1067,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::iq*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.IntegPoint1D*)(pWrappedObject));
     }
 }
 
@@ -1088,15 +1088,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::iq* wrappedObject;
+private unsafe global::CaltaZa.IntegPoint1D* wrappedObject;
 }
 
 public class cLaneLoad : cObject
 {
 
 
-internal unsafe cLaneLoad(global::ir* l)
- : base((global::NativeObject*)l)
+internal unsafe cLaneLoad(global::CaltaZa.LaneLoad* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1108,7 +1108,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ir* getCastObject()
+protected unsafe new global::CaltaZa.LaneLoad* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1125,7 +1125,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ir*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LaneLoad*)(pWrappedObject));
     }
 }
 
@@ -1146,15 +1146,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ir* wrappedObject;
+private unsafe global::CaltaZa.LaneLoad* wrappedObject;
 }
 
 public class cLaneStation : cObject
 {
 
 
-internal unsafe cLaneStation(global::@is* l)
- : base((global::NativeObject*)l)
+internal unsafe cLaneStation(global::CaltaZa.LaneStation* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1166,7 +1166,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::@is* getCastObject()
+protected unsafe new global::CaltaZa.LaneStation* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1183,7 +1183,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::@is*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LaneStation*)(pWrappedObject));
     }
 }
 
@@ -1204,15 +1204,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::@is* wrappedObject;
+private unsafe global::CaltaZa.LaneStation* wrappedObject;
 }
 
 public class cLaneWidth : cObject
 {
 
 
-internal unsafe cLaneWidth(global::it* l)
- : base((global::NativeObject*)l)
+internal unsafe cLaneWidth(global::CaltaZa.LaneWidth* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1224,7 +1224,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::it* getCastObject()
+protected unsafe new global::CaltaZa.LaneWidth* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1241,7 +1241,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::it*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LaneWidth*)(pWrappedObject));
     }
 }
 
@@ -1262,15 +1262,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::it* wrappedObject;
+private unsafe global::CaltaZa.LaneWidth* wrappedObject;
 }
 
 public abstract class cLoadApplication : cObject
 {
 
 
-internal unsafe cLoadApplication(global::iu* l)
- : base((global::NativeObject*)l)
+internal unsafe cLoadApplication(global::CaltaZa.LoadApplication* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1282,10 +1282,10 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe virtual global::iu* getCastObject()
+protected unsafe virtual global::CaltaZa.LoadApplication* getCastObject()
 {
   unchecked {
-return ((global::iu*)(getWrappedObject()));
+return ((global::CaltaZa.LoadApplication*)(getWrappedObject()));
   }
 }
 
@@ -1328,8 +1328,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cLoadApplicationAccel(global::iv* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationAccel(global::CaltaZa.LoadApplicationAccel* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1341,7 +1341,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::iv* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationAccel* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1358,7 +1358,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::iv*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationAccel*)(pWrappedObject));
     }
 }
 
@@ -1379,15 +1379,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::iv* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationAccel* wrappedObject;
 }
 
 public class cLoadApplicationHeat : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationHeat(global::iw* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationHeat(global::CaltaZa.LoadApplicationHeat* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1399,7 +1399,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::iw* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationHeat* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1416,7 +1416,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::iw*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationHeat*)(pWrappedObject));
     }
 }
 
@@ -1437,15 +1437,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::iw* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationHeat* wrappedObject;
 }
 
 public class cLoadApplicationInfluence : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationInfluence(global::ix* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationInfluence(global::CaltaZa.LoadApplicationInfluence* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1457,7 +1457,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::ix* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationInfluence* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1474,7 +1474,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::ix*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationInfluence*)(pWrappedObject));
     }
 }
 
@@ -1495,7 +1495,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::ix* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationInfluence* wrappedObject;
 }
 
 public class cLoadApplicationLink : cLoadApplication
@@ -1514,8 +1514,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cLoadApplicationLink(global::iy* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationLink(global::CaltaZa.LoadApplicationLink* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1527,7 +1527,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::iy* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationLink* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1544,7 +1544,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::iy*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationLink*)(pWrappedObject));
     }
 }
 
@@ -1565,15 +1565,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::iy* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationLink* wrappedObject;
 }
 
 public class cLoadApplicationModal : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationModal(global::iz* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationModal(global::CaltaZa.LoadApplicationModal* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1585,7 +1585,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::iz* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationModal* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1602,7 +1602,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::iz*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationModal*)(pWrappedObject));
     }
 }
 
@@ -1623,15 +1623,15 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::iz* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationModal* wrappedObject;
 }
 
 public class cLoadApplicationStruct : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationStruct(global::i0* l)
- : base((global::iu*)l)
+internal unsafe cLoadApplicationStruct(global::CaltaZa.LoadApplicationStruct* l)
+ : base((global::CaltaZa.LoadApplication*)l)
 {
 }
 
@@ -1643,7 +1643,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i0* getCastObject()
+protected unsafe new global::CaltaZa.LoadApplicationStruct* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1660,7 +1660,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i0*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LoadApplicationStruct*)(pWrappedObject));
     }
 }
 
@@ -1681,7 +1681,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::i0* wrappedObject;
+private unsafe global::CaltaZa.LoadApplicationStruct* wrappedObject;
 }
 
 public abstract class cLocalAxes : cObject
@@ -1725,8 +1725,8 @@ public enum eDirPlaneLocal : int
 
 
 
-internal unsafe cLocalAxes(global::i1* l)
- : base((global::NativeObject*)l)
+internal unsafe cLocalAxes(global::CaltaZa.LocalAxes* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1738,10 +1738,10 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe virtual global::i1* getCastObject()
+protected unsafe virtual global::CaltaZa.LocalAxes* getCastObject()
 {
   unchecked {
-return ((global::i1*)(getWrappedObject()));
+return ((global::CaltaZa.LocalAxes*)(getWrappedObject()));
   }
 }
 
@@ -1784,8 +1784,8 @@ public enum eType : int
 
 
 
-internal unsafe cLocalAxes2D(global::i2* l)
- : base((global::i1*)l)
+internal unsafe cLocalAxes2D(global::CaltaZa.LocalAxes2D* l)
+ : base((global::CaltaZa.LocalAxes*)l)
 {
 }
 
@@ -1797,7 +1797,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i2* getCastObject()
+protected unsafe new global::CaltaZa.LocalAxes2D* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1814,7 +1814,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i2*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LocalAxes2D*)(pWrappedObject));
     }
 }
 
@@ -1835,7 +1835,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::i2* wrappedObject;
+private unsafe global::CaltaZa.LocalAxes2D* wrappedObject;
 }
 
 public class cLocalAxes3D : cLocalAxes
@@ -1857,8 +1857,8 @@ public enum eType : int
 
 
 
-internal unsafe cLocalAxes3D(global::i3* l)
- : base((global::i1*)l)
+internal unsafe cLocalAxes3D(global::CaltaZa.LocalAxes3D* l)
+ : base((global::CaltaZa.LocalAxes*)l)
 {
 }
 
@@ -1870,7 +1870,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i3* getCastObject()
+protected unsafe new global::CaltaZa.LocalAxes3D* getCastObject()
 {
   unchecked {
 return this.wrappedObject;
@@ -1887,7 +1887,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i3*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.LocalAxes3D*)(pWrappedObject));
     }
 }
 
@@ -1909,7 +1909,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
 }
 
 private cLocalAxes2D localAxes2D;
-private unsafe global::i3* wrappedObject;
+private unsafe global::CaltaZa.LocalAxes3D* wrappedObject;
 }
 
 public class cPDeltaForce : cObject
@@ -1926,8 +1926,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cPDeltaForce(global::i4* l)
- : base((global::NativeObject*)l)
+internal unsafe cPDeltaForce(global::CaltaZa.PDeltaForce* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -1939,7 +1939,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i4* getCastObject()
+protected unsafe new global::CaltaZa.PDeltaForce* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -1956,7 +1956,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i4*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.PDeltaForce*)(pWrappedObject));
     }
 }
 
@@ -1977,7 +1977,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::i4* wrappedObject;
+private unsafe global::CaltaZa.PDeltaForce* wrappedObject;
 }
 
 public class cRecConstraintGeneral : cObject
@@ -1996,8 +1996,8 @@ public enum eTypeDof : int
 
 
 
-internal unsafe cRecConstraintGeneral(global::i5* l)
- : base((global::NativeObject*)l)
+internal unsafe cRecConstraintGeneral(global::CaltaZa.RecConstraintGeneral* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -2009,7 +2009,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i5* getCastObject()
+protected unsafe new global::CaltaZa.RecConstraintGeneral* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -2026,7 +2026,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i5*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.RecConstraintGeneral*)(pWrappedObject));
     }
 }
 
@@ -2047,22 +2047,22 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::i5* wrappedObject;
+private unsafe global::CaltaZa.RecConstraintGeneral* wrappedObject;
 }
 
 public class cRecHardening : cObject
 {
 
 
-protected unsafe new global::i6* getCastObject()
+protected unsafe new global::CaltaZa.RecHardening* getCastObject()
 {
   unchecked {
 return this.wrappedObject;
   }
 }
 
-internal unsafe cRecHardening(global::i6* l)
- : base((global::NativeObject*)l)
+internal unsafe cRecHardening(global::CaltaZa.RecHardening* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -2084,7 +2084,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i6*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.RecHardening*)(pWrappedObject));
     }
 }
 
@@ -2106,7 +2106,7 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
 }
 
 private cCurveMaterial curveMaterial;
-private unsafe global::i6* wrappedObject;
+private unsafe global::CaltaZa.RecHardening* wrappedObject;
 
 
 public cCurveMaterial CurveMaterial
@@ -2141,8 +2141,8 @@ public enum eTypeLength : int
 
 
 
-internal unsafe cRecPropFrameVar(global::i7* l)
- : base((global::NativeObject*)l)
+internal unsafe cRecPropFrameVar(global::CaltaZa.RecPropFrameVar* l)
+ : base((global::CaltaZa.Object*)l)
 {
 }
 
@@ -2154,7 +2154,7 @@ private void ReleaseResources()
         }
 }
 
-protected unsafe new global::i7* getCastObject()
+protected unsafe new global::CaltaZa.RecPropFrameVar* getCastObject()
 {
     unchecked {
         return wrappedObject;
@@ -2171,7 +2171,7 @@ protected unsafe override void* getWrappedObject()
 protected unsafe override void setWrappedObject(void* pWrappedObject)
 {
     unchecked {
-        this.wrappedObject = ((global::i7*)(pWrappedObject));
+        this.wrappedObject = ((global::CaltaZa.RecPropFrameVar*)(pWrappedObject));
     }
 }
 
@@ -2192,6 +2192,6 @@ protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
    }
 }
 
-private unsafe global::i7* wrappedObject;
+private unsafe global::CaltaZa.RecPropFrameVar* wrappedObject;
 }
 }

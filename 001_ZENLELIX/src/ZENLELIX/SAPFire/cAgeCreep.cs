@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire
 {
   public class cAgeCreep : cObject
   {
-     unsafe private NativeAgeCreep* cast;
+     unsafe private CaltaZa.AgeCreep* cast;
 
      // ####################################################################################################
      // # PRIVATE
@@ -12,11 +12,11 @@ namespace ZENLELIX.SAPFire
      // # PUBLIC
      // ####################################################################################################
 
-     internal unsafe cAgeCreep(NativeAgeCreep* pWrappedObject) : base((NativeObject*)pWrappedObject)
+     internal unsafe cAgeCreep(CaltaZa.AgeCreep* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject)
      {
      }
 
-     protected unsafe NativeAgeCreep* getCastObject() { return cast; }
+     protected unsafe CaltaZa.AgeCreep* getCastObject() { return cast; }
 
      protected unsafe override void* getWrappedObject()
      {
@@ -25,7 +25,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeAgeCreep*)pWrappedObject;
+        this.cast = (CaltaZa.AgeCreep*)pWrappedObject;
      }
 
      // ####################################################################################################

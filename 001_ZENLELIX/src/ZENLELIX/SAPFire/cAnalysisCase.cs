@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire {
     
     
     public abstract class cAnalysisCase : cTaggedObject {
-        internal unsafe cAnalysisCase(global::NativeAnalysisCase* pNative) : 
+        internal unsafe cAnalysisCase(global::CaltaZa.AnalysisCase* pNative) : 
                 base(((global::ValueRecord88*)(pNative))) {
         }
         
@@ -21,8 +21,8 @@ namespace ZENLELIX.SAPFire {
             Complete = 10005,
         }
         
-        protected unsafe global::NativeAnalysisCase* getCastObject() {
-            return ((global::NativeAnalysisCase*)(this.getWrappedObject()));
+        protected unsafe global::CaltaZa.AnalysisCase* getCastObject() {
+            return ((global::CaltaZa.AnalysisCase*)(this.getWrappedObject()));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

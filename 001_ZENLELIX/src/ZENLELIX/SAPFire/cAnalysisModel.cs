@@ -1,5 +1,5 @@
 using System;
-using ZENLELIX.ServiceWire;
+using ServiceWire;
 
 namespace ZENLELIX.SAPFire
 {
@@ -245,7 +245,7 @@ namespace ZENLELIX.SAPFire
 
     #region Accessors
 
-    internal int ExitCode { get => kExitCode; set => _ = value; }
+    internal int ExitCode { get => kExitCode; set => kExitCode = value; }
     internal ProgressReporter Callback => pCallback;
 
     internal unsafe void CommitNativeState()
@@ -274,12 +274,12 @@ namespace ZENLELIX.SAPFire
 
     protected unsafe LargeBlock1176* getCastObject() => pCastObject;
 
-    protected unsafe cAnalysisModel CloneSelf(NativeBuffer* bufferMem, NativeFactory* factory)
+    protected unsafe cAnalysisModel CloneSelf(CaltaZa.Buffer* bufferMem, CaltaZa.ObjectFactory* factory)
     {
       cAnalysisModel pModel = cServer.CreateAnalysisModel();
       pModel.FileName = FileName;
 
-      Module1.a(pModel.pCastObject, (NativeStream*) bufferMem, factory);
+      Module1.a(pModel.pCastObject, (CaltaZa.BufferFileIn*) bufferMem, factory);
 
       GC.KeepAlive(this);
       return pModel;

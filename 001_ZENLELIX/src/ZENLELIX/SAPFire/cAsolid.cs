@@ -22,14 +22,14 @@ namespace ZENLELIX.SAPFire
 		private cTemperatureMaterial m_oTemperatureMaterial;
         private cLocalAxes2D m_LocalAxes2D;
 
-        private unsafe NativeSolidElement* m_pObject;
+        private unsafe CaltaZa.Asolid* m_pObject;
 
         /// <summary>
         /// Constructor.
         /// </summary>
         /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-        public unsafe cAsolid(NativeSolidElement* pWrappedObject)
-            : base((NativeElement*)pWrappedObject)
+        public unsafe cAsolid(CaltaZa.Asolid* pWrappedObject)
+            : base((CaltaZa.Element*)pWrappedObject)
         {}
         
         #region Finalization
@@ -74,7 +74,7 @@ namespace ZENLELIX.SAPFire
 
         #region overriden abstract methods
 
-		unsafe protected NativeSolidElement* getCastObject()
+		unsafe protected CaltaZa.Asolid* getCastObject()
         {
             return m_pObject;
         }
@@ -86,7 +86,7 @@ namespace ZENLELIX.SAPFire
 
 		protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pObject = (NativeSolidElement*)pWrappedObject;
+            m_pObject = (CaltaZa.Asolid*)pWrappedObject;
         }
         
         #endregion

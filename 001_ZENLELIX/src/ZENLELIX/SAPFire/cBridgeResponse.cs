@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cBridgeResponse : cObject {
-        private unsafe global::NativeBridgeResponse* nativeObject;
-        internal unsafe cBridgeResponse(global::NativeBridgeResponse* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.BridgeResponse* nativeObject;
+        internal unsafe cBridgeResponse(global::CaltaZa.BridgeResponse* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeBridgeResponse* getCastObject() {
+        protected unsafe global::CaltaZa.BridgeResponse* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeBridgeResponse*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.BridgeResponse*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

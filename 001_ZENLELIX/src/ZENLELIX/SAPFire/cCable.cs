@@ -7,14 +7,14 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cCable : cElement
   {
-    private unsafe NativeCable* m_pObject;
+    private unsafe CaltaZa.Cable* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    internal unsafe cCable(NativeCable* pWrappedObject)
-      : base((NativeElement*)pWrappedObject)
+    internal unsafe cCable(CaltaZa.Cable* pWrappedObject)
+      : base((CaltaZa.Element*)pWrappedObject)
     {}
     #region Finalization
     private void Clean()
@@ -45,7 +45,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeCable* getCastObject()
+    protected unsafe CaltaZa.Cable* getCastObject()
     {
       return m_pObject;
     }
@@ -57,7 +57,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeCable*)pWrappedObject;
+      m_pObject = (CaltaZa.Cable*)pWrappedObject;
     }
     
     #endregion

@@ -10,7 +10,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // ***************************************************************************
 
-     unsafe internal cCapacityDeform(NativeCapacityDeform* pWrappedObject) : base((NativeObject*)pWrappedObject)
+     unsafe internal cCapacityDeform(CaltaZa.CapacityDeform* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject)
      {
      }
 
@@ -18,9 +18,9 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCapacityDeform* getCastObject()
+     protected unsafe CaltaZa.CapacityDeform* getCastObject()
      {
-        return (NativeCapacityDeform*)getWrappedObject();
+        return (CaltaZa.CapacityDeform*)getWrappedObject();
      }
 
      // ***********************************************************************

@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire
 {
   public class cCapacityDeformDependentP : cCapacityDeform
   {
-     unsafe private NativeCapacityDeformDependentP* cast;
+     unsafe private CaltaZa.CapacityDeformDependentP* cast;
 
      // *********************************************************************************************************
      // * PRIVATE
@@ -12,7 +12,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // *********************************************************************************************************
 
-     internal unsafe cCapacityDeformDependentP(NativeCapacityDeformDependentP* pWrappedObject) : base((NativeCapacityDeform*)pWrappedObject)
+     internal unsafe cCapacityDeformDependentP(CaltaZa.CapacityDeformDependentP* pWrappedObject) : base((CaltaZa.CapacityDeform*)pWrappedObject)
      {
      }
 
@@ -20,7 +20,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCapacityDeformDependentP* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CapacityDeformDependentP* getCastObject() { return cast; }
 
      protected unsafe override void* getWrappedObject()
      {
@@ -29,7 +29,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCapacityDeformDependentP*)pWrappedObject;
+        this.cast = (CaltaZa.CapacityDeformDependentP*)pWrappedObject;
      }
 
      // ***********************************************************************

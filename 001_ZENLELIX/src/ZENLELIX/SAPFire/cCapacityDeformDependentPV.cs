@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire
 {
   public class cCapacityDeformDependentPV : cCapacityDeform
   {
-     unsafe private NativeCapacityDeformDependentPV* cast;
+     unsafe private CaltaZa.CapacityDeformDependentPV* cast;
 
      // ***************************************************************************
      // * PRIVATE
@@ -12,7 +12,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // ***************************************************************************
 
-     internal unsafe cCapacityDeformDependentPV(NativeCapacityDeformDependentPV* pWrappedObject) : base((NativeCapacityDeform*)pWrappedObject)
+     internal unsafe cCapacityDeformDependentPV(CaltaZa.CapacityDeformDependentPV* pWrappedObject) : base((CaltaZa.CapacityDeform*)pWrappedObject)
      {
      }
 
@@ -22,7 +22,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCapacityDeformDependentPV* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CapacityDeformDependentPV* getCastObject() { return cast; }
 
      protected unsafe override void* getWrappedObject()
      {
@@ -31,7 +31,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCapacityDeformDependentPV*)pWrappedObject;
+        this.cast = (CaltaZa.CapacityDeformDependentPV*)pWrappedObject;
      }
 
      // ***************************************************************************

@@ -3,7 +3,7 @@ namespace ZENLELIX.SAPFire
   public class cCapacityDeformIndependent : cCapacityDeform
   {
 
-     unsafe private NativeCapacityDeformIndependent* cast;
+     unsafe private CaltaZa.CapacityDeformIndependent* cast;
 
      // ***************************************************************************
      // * PRIVATE
@@ -13,7 +13,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // ***************************************************************************
 
-     internal unsafe cCapacityDeformIndependent(NativeCapacityDeformIndependent* pWrappedObject) : base((NativeCapacityDeform*)pWrappedObject)
+     internal unsafe cCapacityDeformIndependent(CaltaZa.CapacityDeformIndependent* pWrappedObject) : base((CaltaZa.CapacityDeform*)pWrappedObject)
      {
      }
 
@@ -21,7 +21,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCapacityDeformIndependent* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CapacityDeformIndependent* getCastObject() { return cast; }
 
      protected unsafe override void* getWrappedObject()
      {
@@ -30,7 +30,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCapacityDeformIndependent*)pWrappedObject;
+        this.cast = (CaltaZa.CapacityDeformIndependent*)pWrappedObject;
      }
 
      // ***************************************************************************

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cCombo : cTaggedObject {
-        private unsafe global::NativeCombo* nativeObject;
-        internal unsafe cCombo(global::NativeCombo* pNative) : 
+        private unsafe global::CaltaZa.Combo* nativeObject;
+        internal unsafe cCombo(global::CaltaZa.Combo* pNative) : 
                 base(((global::ValueRecord88*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeCombo* getCastObject() {
+        protected unsafe global::CaltaZa.Combo* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeCombo*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.Combo*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,6 +2,11 @@
 using System;
 using System.Runtime.InteropServices;
 using System.Diagnostics;
+using System.Collections.Concurrent;
+using System.Collections.Generic;
+using System.IO;
+using System.Threading;
+using System.Threading.Tasks;
 
 #pragma warning disable CA1720 // Identifier contains type name
 
@@ -9,10 +14,10 @@ namespace ZENLELIX.SAPFire
 {
  public abstract class cLayer : cObject
  {
-  internal unsafe cLayer( global::gp* pNative ) : base((global::NativeObject*)pNative ) { }
+  internal unsafe cLayer( global::CaltaZa.Layer* pNative ) : base((global::CaltaZa.Object*)pNative ) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gp* getCastObject() { return ((global::gp*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.Layer* getCastObject() { return ((global::CaltaZa.Layer*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -37,7 +42,8 @@ namespace ZENLELIX.SAPFire
 {
  public abstract class cTaggedObject : cObject
  {
-  internal unsafe cTaggedObject( global::ValueRecord88* pNative) : base((global::NativeObject*)pNative) { }
+  internal unsafe cTaggedObject( global::ValueRecord88* pNative) : base((global::CaltaZa.Object*)pNative) { }
+  public int Tag { get; internal set; }
 
   private void ReleaseManagedResources() {}
   protected unsafe global::ValueRecord88* getCastObject() { return ((global::ValueRecord88*)getWrappedObject()); }
@@ -65,10 +71,10 @@ namespace ZENLELIX.SAPFire
 {
  public abstract class cProperty : cTaggedObject
  {
-  internal unsafe cProperty( global::NativeProperty* pNative) : base((global::ValueRecord88*)pNative) { }
+  internal unsafe cProperty( global::CaltaZa.Property* pNative) : base((global::ValueRecord88*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::NativeProperty* getCastObject() { return ((global::NativeProperty*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.Property* getCastObject() { return ((global::CaltaZa.Property*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -93,14 +99,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cPropMaterial : cProperty
  {
-  private unsafe global::gr* mWrappedObject;
+  private unsafe global::CaltaZa.PropMaterial* mWrappedObject;
 
-  internal unsafe cPropMaterial( global::gr* pNative) : base((global::NativeProperty*)pNative) { }
+  internal unsafe cPropMaterial( global::CaltaZa.PropMaterial* pNative) : base((global::CaltaZa.Property*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gr* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.PropMaterial* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::gr*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.PropMaterial*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -154,11 +160,11 @@ namespace ZENLELIX.SAPFire
  {
   private cNotionalSize mNotionalSize;
 
-  internal unsafe cPropShell( global::gs* pNative) : base((global::NativeProperty*)pNative) { }
+  internal unsafe cPropShell( global::CaltaZa.PropShell* pNative) : base((global::CaltaZa.Property*)pNative) { }
   public cNotionalSize NotionalSize { get { return this.mNotionalSize; } }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gs* getCastObject() { return ((global::gs*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.PropShell* getCastObject() { return ((global::CaltaZa.PropShell*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -189,10 +195,10 @@ namespace ZENLELIX.SAPFire
 {
  public abstract class cLayerShell : cLayer
  {
-  internal unsafe cLayerShell( global::gt* pNative) : base((global::gp*)pNative) { }
+  internal unsafe cLayerShell( global::CaltaZa.LayerShell* pNative) : base((global::CaltaZa.Layer*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gt* getCastObject() { return ((global::gt*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.LayerShell* getCastObject() { return ((global::CaltaZa.LayerShell*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -228,7 +234,7 @@ namespace ZENLELIX.SAPFire
  {
   private unsafe global::NativeBlock200* mWrappedObject;
 
-  internal unsafe cLayerShellHinge( global::NativeBlock200* pNative) : base((global::gt*)pNative) { }
+  internal unsafe cLayerShellHinge( global::NativeBlock200* pNative) : base((global::CaltaZa.LayerShell*)pNative) { }
 
   private void ReleaseManagedResources() {}
   protected unsafe global::NativeBlock200* getCastObject() { return mWrappedObject; }
@@ -264,14 +270,19 @@ namespace ZENLELIX.SAPFire
 {
  public class cList : cWrapper
  {
-  private unsafe global::gw* mWrappedObject;
+  private unsafe global::CaltaZa.List* mWrappedObject;
+  private System.Collections.Generic.List<cObject> mItems = new System.Collections.Generic.List<cObject>();
+  private int mNext;
 
-  internal unsafe cList( global::gw* pNative) : base(pNative) { }
+  internal unsafe cList( global::CaltaZa.List* pNative) : base(pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gw* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.List* getCastObject() { return mWrappedObject; }
+  internal void Add( cObject pObject) { mItems.Add(pObject); }
+  public void Reset() { mNext = 0; }
+  public cObject GetNext() { return mNext < mItems.Count ? mItems[mNext++] : null; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::gw*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.List*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -296,10 +307,10 @@ namespace ZENLELIX.SAPFire
 {
  public abstract class cHinge : cObject
  {
-  internal unsafe cHinge( global::gm* pNative) : base((global::NativeObject*)pNative) { }
+  internal unsafe cHinge( global::CaltaZa.Hinge* pNative) : base((global::CaltaZa.Object*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gm* getCastObject() { return ((global::gm*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.Hinge* getCastObject() { return ((global::CaltaZa.Hinge*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -328,14 +339,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cHingeFiber : cHinge
  {
-  private unsafe global::@in* mWrappedObject;
+  private unsafe global::CaltaZa.HingeFiber* mWrappedObject;
 
-  internal unsafe cHingeFiber( global::@in* pNative) : base((global::gm*)pNative) { }
+  internal unsafe cHingeFiber( global::CaltaZa.HingeFiber* pNative) : base((global::CaltaZa.Hinge*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::@in* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.HingeFiber* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::@in*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.HingeFiber*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -365,14 +376,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cHingeFacet : cHinge
  {
-  private unsafe global::im* mWrappedObject;
+  private unsafe global::CaltaZa.HingeFacet* mWrappedObject;
 
-  internal unsafe cHingeFacet( global::im* pNative) : base((global::gm*)pNative) { }
+  internal unsafe cHingeFacet( global::CaltaZa.HingeFacet* pNative) : base((global::CaltaZa.Hinge*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::im* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.HingeFacet* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::im*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.HingeFacet*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -397,14 +408,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cHingePf3DPMM : cHinge
  {
-  private unsafe global::gn* mWrappedObject;
+  private unsafe global::CaltaZa.HingePf3DPMM* mWrappedObject;
 
-  internal unsafe cHingePf3DPMM( global::gn* pNative) : base((global::gm*)pNative) { }
+  internal unsafe cHingePf3DPMM( global::CaltaZa.HingePf3DPMM* pNative) : base((global::CaltaZa.Hinge*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::gn* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.HingePf3DPMM* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::gn*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.HingePf3DPMM*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -430,10 +441,10 @@ namespace ZENLELIX.SAPFire
  public abstract class cPropLink : cProperty
  {
 
-  internal unsafe cPropLink( global::hi* pNative) : base((global::NativeProperty*)pNative) { }
+  internal unsafe cPropLink( global::CaltaZa.PropLink* pNative) : base((global::CaltaZa.Property*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::hi* getCastObject() { return ((global::hi*)getWrappedObject()); }
+  protected unsafe global::CaltaZa.PropLink* getCastObject() { return ((global::CaltaZa.PropLink*)getWrappedObject()); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -479,14 +490,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cPropLinkDamperSumitomo : cPropLink
  {
-  private unsafe global::f* mWrappedObject;
+  private unsafe global::CaltaZa.PropLinkDamperSumitomo* mWrappedObject;
 
-  internal unsafe cPropLinkDamperSumitomo( global::f* pNative) : base((global::hi*)pNative) { }
+  internal unsafe cPropLinkDamperSumitomo( global::CaltaZa.PropLinkDamperSumitomo* pNative) : base((global::CaltaZa.PropLink*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::f* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.PropLinkDamperSumitomo* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::f*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.PropLinkDamperSumitomo*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -585,14 +596,14 @@ namespace ZENLELIX.SAPFire
 {
  public class cRecPropMatNonlinCDP : cRecPropMatNonlin
  {
-  private unsafe global::g* mWrappedObject;
+  private unsafe global::CaltaZa.RecPropMatNonlinCDP* mWrappedObject;
 
-  internal unsafe cRecPropMatNonlinCDP( global::g* pNative) : base((global::NativeRecord40*)pNative) { }
+  internal unsafe cRecPropMatNonlinCDP( global::CaltaZa.RecPropMatNonlinCDP* pNative) : base((global::NativeRecord40*)pNative) { }
 
   private void ReleaseManagedResources() {}
-  protected unsafe global::g* getCastObject() { return mWrappedObject; }
+  protected unsafe global::CaltaZa.RecPropMatNonlinCDP* getCastObject() { return mWrappedObject; }
   protected override unsafe void* getWrappedObject() { return mWrappedObject; }
-  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::g*)pWrappedObject); }
+  protected override unsafe void setWrappedObject(void* pWrappedObject) { mWrappedObject = ((global::CaltaZa.RecPropMatNonlinCDP*)pWrappedObject); }
   protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {
    if (disposing)
@@ -676,11 +687,11 @@ namespace ZENLELIX.SAPFire
    ICallbackService pService = null;
    try
    {
-    String sUniqueUri = "net.pipe://localhost/" + sClientId;
+    String sUniqueUri = sClientId;
     ServiceWire.ISerializer pSerializer;
     const int KCallbackServiceTimeout = 10000; 
     {
-     pSerializer = new ServiceWire.Serializers.NewtonsoftSerializer(); 
+     pSerializer = new ServiceWire.DefaultSerializer(); 
     }
     ServiceWire.NamedPipes.NpClient<ICallbackService> pProxy;
     {
@@ -763,8 +774,8 @@ namespace ZENLELIX.SAPFire
     pGuid = Guid.NewGuid();
     sUniqueName = pGuid.ToString();
     mCallbackId = sUniqueName;
-    sUniqueUri = "net.pipe://localhost/" + sUniqueName;
-    pSerializer = new ServiceWire.Serializers.NewtonsoftSerializer(); 
+    sUniqueUri = sUniqueName;
+    pSerializer = new ServiceWire.DefaultSerializer(); 
     pCallbackHost = new ServiceWire.NamedPipes.NpHost( sUniqueUri, null, null, pSerializer);
     mCallbackHost = pCallbackHost;
     pCallbackHost.AddService<ICallbackService>(pCallbackService);
@@ -802,6 +813,97 @@ namespace ZENLELIX.SAPFire
     throw new cException(e);
    }
    GC.KeepAlive(this);
+  }
+  internal static string tagRunNameCompose( int iTagRun)
+  {
+   const string sDigits = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ";
+   if (iTagRun < 1 || iTagRun > mCore_)
+    throw new cException(cException.eExceptionType.GENERIC, "Run tag " + iTagRun + " is outside 1 to " + mCore_ + ".");
+   return sDigits[iTagRun / 36].ToString() + sDigits[iTagRun % 36];
+  }
+  internal static List<int> caseListToRun( cAnalysisModel pAnalysisModel)
+  {
+   List<int> listCase = new List<int>();
+   int nCase = 0;
+   pAnalysisModel.Job.CaseGetNumber(ref nCase);
+   for (int jcase = 1; jcase <= nCase; jcase++)
+   {
+    if (pAnalysisModel.Job.CaseIsSetToRun(ref jcase))
+     listCase.Add(jcase);
+   }
+   return listCase;
+  }
+  protected unsafe void RunJobs( cAnalysisModel pAnalysisModel, List<List<int>> listJob, List<int> listSequential, int nCore)
+  {
+   ProgressReporter pCallback = pAnalysisModel.Callback;
+   string sFile = Path.GetFileName(pAnalysisModel.FileName);
+   string sFolder = Path.GetDirectoryName(Path.GetFullPath(pAnalysisModel.FileName));
+   string sExe = Path.Combine(Path.GetDirectoryName(typeof(cScheduler).Assembly.Location), "ZenlelixAnalysis");
+   int nTagRunCompleted = 0;
+   Stack<cCore> stackCore = new Stack<cCore>();
+   CancellationTokenSource cts = new CancellationTokenSource();
+   cRun pRun = new cRun();
+   pRun.queueJob = new BlockingCollection<cJobArgs>();
+   pRun.po = new ParallelOptions { MaxDegreeOfParallelism = Math.Max(1, nCore), CancellationToken = cts.Token };
+   try
+   {
+    string sClientId = pCallback.OwnedCallbackService == null ? string.Empty : StartCallbackService(pCallback.OwnedCallbackService);
+    pCallback.BeginAdvise();
+    pCallback.UpdateMax(listJob.Count);
+    for (int i = 0; i < listJob.Count; i++)
+    {
+     string sPath = Path.Combine(sFolder, tagRunNameCompose(i + 1));
+     pRun.queueJob.Add(new cJobArgs { pCore = new cCore { iTagRun = i + 1, clientId = sClientId }, nCore = nCore, nTagRun = listJob.Count, nTagRunCompleted = &nTagRunCompleted,
+      listCase = listJob[i], modelFileNameRoot = pAnalysisModel.FileName, file = sFile, path = sPath, exeFileName = sExe, pAnalysisModel = pAnalysisModel,
+      listSequential = listSequential, queueJob = pRun.queueJob, stackCore = stackCore, cts = cts, modelFileName = Path.Combine(sPath, sFile) });
+    }
+    if (listJob.Count == 0)
+     pRun.queueJob.CompleteAdding();
+    pRun.Run(null);
+
+    // Merge the jobs that completed, in run order.
+    List<cCore> listCore = new List<cCore>(stackCore);
+    listCore.Sort((a, b) => a.iTagRun.CompareTo(b.iTagRun));
+    foreach (cCore pCore in listCore)
+    {
+     cAnalysisModel pJobModel = cServer.CreateAnalysisModel();
+     try
+     {
+      pJobModel.FileName = Path.Combine(sFolder, tagRunNameCompose(pCore.iTagRun), sFile);
+      pJobModel.ReadSelf();
+      cSchedulerParallel.MergeJobLogs(pJobModel, pAnalysisModel, pCore.iTagRun);
+     }
+     finally
+     {
+      cServer.DeleteAnalysisModel(pJobModel);
+     }
+    }
+    pAnalysisModel.NumTagRun = listJob.Count;
+    pAnalysisModel.ExitCode = pRun.errorCode;
+    if (pRun.errorCode != 0)
+     reportError(pAnalysisModel, pRun.errorMsg);
+   }
+   catch (AccessViolationException e)
+   {
+    pAnalysisModel.ExitCode = -1;
+    reportError(pAnalysisModel, GetAccessViolationExceptionText(pAnalysisModel, e.Message));
+   }
+   finally
+   {
+    pCallback.EndAdvise(pAnalysisModel.ExitCode, pAnalysisModel.ExitCode == 0 ? "Analysis complete." : "Analysis not complete.", 0);
+    StopCallbackService();
+   }
+   GC.KeepAlive(this);
+  }
+  private static void reportError( cAnalysisModel pAnalysisModel, string sMessage)
+  {
+   cLogItem pLogItem = pAnalysisModel.AddLogItem();
+   pLogItem.Type = cLogItem.eType.Error;
+   pLogItem.LoadCase = "N/A";
+   pLogItem.Message = sMessage;
+   pLogItem.Operation = "RUNNING ANALYSIS";
+   pLogItem.TagDateTime = (int)DateTimeOffset.Now.ToUnixTimeSeconds();
+   pAnalysisModel.Callback.HandleError2(sMessage, 0);
   }
   protected virtual void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {

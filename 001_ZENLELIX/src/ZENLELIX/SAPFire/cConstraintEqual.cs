@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cConstraintEqual : cConstraint {
-        private unsafe global::NativeConstraintEqual* nativeObject;
-        internal unsafe cConstraintEqual(global::NativeConstraintEqual* pNative) : 
-                base(((global::NativeConstraint*)(pNative))) {
+        private unsafe global::CaltaZa.ConstraintEqual* nativeObject;
+        internal unsafe cConstraintEqual(global::CaltaZa.ConstraintEqual* pNative) : 
+                base(((global::CaltaZa.Constraint*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeConstraintEqual* getCastObject() {
+        protected unsafe global::CaltaZa.ConstraintEqual* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeConstraintEqual*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.ConstraintEqual*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

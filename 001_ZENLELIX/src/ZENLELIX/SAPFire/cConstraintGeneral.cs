@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cConstraintGeneral : cConstraint {
-        private unsafe global::NativeConstraintGeneral* nativeObject;
-        internal unsafe cConstraintGeneral(global::NativeConstraintGeneral* pNative) : 
-                base(((global::NativeConstraint*)(pNative))) {
+        private unsafe global::CaltaZa.ConstraintGeneral* nativeObject;
+        internal unsafe cConstraintGeneral(global::CaltaZa.ConstraintGeneral* pNative) : 
+                base(((global::CaltaZa.Constraint*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeConstraintGeneral* getCastObject() {
+        protected unsafe global::CaltaZa.ConstraintGeneral* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeConstraintGeneral*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.ConstraintGeneral*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -1,6 +1,5 @@
 using System.Drawing;
 using System.Runtime.InteropServices;
-using Point=ZENLELIX.SAPFire.Point;
 
 namespace ZENLELIX.SAPFire
 {
@@ -9,14 +8,14 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cConstraintLine : cConstraint
   {
-    private unsafe NativeLineConstraint* m_pObject;
+    private unsafe CaltaZa.ConstraintLine* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cConstraintLine(NativeLineConstraint* pWrappedObject)
-      : base((NativeConstraint*) pWrappedObject)
+    public unsafe cConstraintLine(CaltaZa.ConstraintLine* pWrappedObject)
+      : base((CaltaZa.Constraint*) pWrappedObject)
     {}
     
     #region Finalization
@@ -49,7 +48,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeLineConstraint* getCastObject()
+    protected unsafe CaltaZa.ConstraintLine* getCastObject()
     {
       return m_pObject;
     }
@@ -61,7 +60,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeLineConstraint*)pWrappedObject;
+      m_pObject = (CaltaZa.ConstraintLine*)pWrappedObject;
     }
 
     #endregion

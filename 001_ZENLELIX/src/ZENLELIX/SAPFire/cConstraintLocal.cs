@@ -1,6 +1,5 @@
 using System.Drawing;
 using System.Runtime.InteropServices;
-using Point=ZENLELIX.SAPFire.Point;
 
 namespace ZENLELIX.SAPFire
 {
@@ -9,14 +8,14 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cConstraintLocal : cConstraint
   {
-    private unsafe NativeLocalConstraint* m_pObject;
+    private unsafe CaltaZa.ConstraintLocal* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cConstraintLocal(NativeLocalConstraint* pWrappedObject)
-      : base((NativeConstraint*) pWrappedObject)
+    public unsafe cConstraintLocal(CaltaZa.ConstraintLocal* pWrappedObject)
+      : base((CaltaZa.Constraint*) pWrappedObject)
     {}
     
     #region Finalization
@@ -48,7 +47,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeLocalConstraint* getCastObject()
+    protected unsafe CaltaZa.ConstraintLocal* getCastObject()
     {
       return m_pObject;
     }
@@ -60,7 +59,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeLocalConstraint*)pWrappedObject;
+      m_pObject = (CaltaZa.ConstraintLocal*)pWrappedObject;
     }
 
     #endregion

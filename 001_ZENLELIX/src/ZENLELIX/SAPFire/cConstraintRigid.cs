@@ -1,6 +1,5 @@
 using System.Drawing;
 using System.Runtime.InteropServices;
-using Point=ZENLELIX.SAPFire.Point;
 
 namespace ZENLELIX.SAPFire
 {
@@ -24,14 +23,14 @@ namespace ZENLELIX.SAPFire
       Plane = 2
     }
 
-    private unsafe NativeRigidConstraint* m_pObject;
+    private unsafe CaltaZa.ConstraintRigid* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cConstraintRigid(NativeRigidConstraint* pWrappedObject)
-      : base((NativeConstraint*)pWrappedObject)
+    public unsafe cConstraintRigid(CaltaZa.ConstraintRigid* pWrappedObject)
+      : base((CaltaZa.Constraint*)pWrappedObject)
     {}
     
     #region Finalization
@@ -63,7 +62,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeRigidConstraint* getCastObject()
+    protected unsafe CaltaZa.ConstraintRigid* getCastObject()
     {
       return m_pObject;
     }
@@ -75,7 +74,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeRigidConstraint*)pWrappedObject;
+      m_pObject = (CaltaZa.ConstraintRigid*)pWrappedObject;
     }
 
     #endregion

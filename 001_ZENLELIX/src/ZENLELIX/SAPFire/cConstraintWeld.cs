@@ -1,6 +1,5 @@
 using System.Drawing;
 using System.Runtime.InteropServices;
-using Point=ZENLELIX.SAPFire.Point;
 
 namespace ZENLELIX.SAPFire
 {
@@ -9,14 +8,14 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cConstraintWeld : cConstraint
   {
-    private unsafe NativeWeldConstraint* m_pObject;
+    private unsafe CaltaZa.ConstraintWeld* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cConstraintWeld(NativeWeldConstraint* pWrappedObject)
-      : base((NativeConstraint*) pWrappedObject)
+    public unsafe cConstraintWeld(CaltaZa.ConstraintWeld* pWrappedObject)
+      : base((CaltaZa.Constraint*) pWrappedObject)
     {}
     
     #region Finalization
@@ -49,7 +48,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeWeldConstraint* getCastObject()
+    protected unsafe CaltaZa.ConstraintWeld* getCastObject()
     {
       return m_pObject;
     }
@@ -61,7 +60,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeWeldConstraint*)pWrappedObject;
+      m_pObject = (CaltaZa.ConstraintWeld*)pWrappedObject;
     }
 
     #endregion

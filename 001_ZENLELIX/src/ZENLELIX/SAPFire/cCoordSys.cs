@@ -6,7 +6,7 @@ namespace ZENLELIX.SAPFire {
     /// </summary>
     public abstract class cCoordSys : cTaggedObject
     {
-        internal unsafe cCoordSys(NativeCoordSys* p) : base((ValueRecord88*)p) { }
+        internal unsafe cCoordSys(CaltaZa.CoordSys* p) : base((ValueRecord88*)p) { }
 
         #region Finalization
         private void Clean() { }
@@ -32,8 +32,8 @@ namespace ZENLELIX.SAPFire {
 
         #region overriden abstract methods
 
-        protected unsafe NativeCoordSys* getCastObject() {
-            return (NativeCoordSys*)getWrappedObject();
+        protected unsafe CaltaZa.CoordSys* getCastObject() {
+            return (CaltaZa.CoordSys*)getWrappedObject();
         }
         #endregion
     }

@@ -7,13 +7,13 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cCoordSysAngle : cCoordSys
   {
-    private unsafe NativeAngleCoordSys* m_pObject; 
+    private unsafe CaltaZa.CoordSysAngle* m_pObject; 
     
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cCoordSysAngle(NativeAngleCoordSys* pWrappedObject) : base((NativeCoordSys*)pWrappedObject) { }
+    public unsafe cCoordSysAngle(CaltaZa.CoordSysAngle* pWrappedObject) : base((CaltaZa.CoordSys*)pWrappedObject) { }
         
     #region Finalization
     private void Clean() { }
@@ -43,7 +43,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeAngleCoordSys* getCastObject()
+    protected unsafe CaltaZa.CoordSysAngle* getCastObject()
     {
       return m_pObject;
     }
@@ -55,7 +55,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeAngleCoordSys*)pWrappedObject;
+      m_pObject = (CaltaZa.CoordSysAngle*)pWrappedObject;
     }
     
     #endregion

@@ -7,13 +7,13 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public class cCoordSysCos : cCoordSys
   {
-    private unsafe NativeCosCoordSys* m_pObject; 
+    private unsafe CaltaZa.CoordSysCos* m_pObject; 
     
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    public unsafe cCoordSysCos(NativeCosCoordSys* pWrappedObject) : base((NativeCoordSys*)pWrappedObject) { }
+    public unsafe cCoordSysCos(CaltaZa.CoordSysCos* pWrappedObject) : base((CaltaZa.CoordSys*)pWrappedObject) { }
 
     #region Finalization
     private void Clean() { }
@@ -43,7 +43,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeCosCoordSys* getCastObject()
+    protected unsafe CaltaZa.CoordSysCos* getCastObject()
     {
       return m_pObject;
     }
@@ -55,7 +55,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativeCosCoordSys*)pWrappedObject;
+      m_pObject = (CaltaZa.CoordSysCos*)pWrappedObject;
     }
     #endregion
   }

@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // ***********************************************************************
 
-     internal unsafe cCurveMaterial(CurveMaterialNative* pWrappedObject) : base((NativeObject*)pWrappedObject)
+     internal unsafe cCurveMaterial(CaltaZa.CurveMaterial* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject)
      {
      }
 
@@ -27,9 +27,9 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***********************************************************************
 
-     protected unsafe CurveMaterialNative* getCastObject()
+     protected unsafe CaltaZa.CurveMaterial* getCastObject()
      {
-        return (CurveMaterialNative*)getWrappedObject();
+        return (CaltaZa.CurveMaterial*)getWrappedObject();
      }
 
      // ***********************************************************************

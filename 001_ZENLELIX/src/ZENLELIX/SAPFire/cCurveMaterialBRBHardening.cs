@@ -6,7 +6,7 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***************************************************************************
 
-     unsafe private NativeCurveMaterialBRBHardening* cast;
+     unsafe private CaltaZa.CurveMaterialBRBHardening* cast;
 
      // ***************************************************************************
      // * PUBLIC
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire
         Yield
      }
 
-     unsafe internal cCurveMaterialBRBHardening(NativeCurveMaterialBRBHardening* pWrappedObject) : base((CurveMaterialNative*)pWrappedObject)
+     unsafe internal cCurveMaterialBRBHardening(CaltaZa.CurveMaterialBRBHardening* pWrappedObject) : base((CaltaZa.CurveMaterial*)pWrappedObject)
      {
      }
 
@@ -27,7 +27,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCurveMaterialBRBHardening* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CurveMaterialBRBHardening* getCastObject() { return cast; }
 
      // ***************************************************************************
      // * PROTECTED
@@ -40,7 +40,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCurveMaterialBRBHardening*)pWrappedObject;
+        this.cast = (CaltaZa.CurveMaterialBRBHardening*)pWrappedObject;
      }
 
      // ***********************************************************************

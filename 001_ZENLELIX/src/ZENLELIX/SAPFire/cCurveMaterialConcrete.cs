@@ -6,13 +6,13 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***********************************************************************
 
-     unsafe private NativeCurveMaterialConcrete* cast;
+     unsafe private CaltaZa.CurveMaterialConcrete* cast;
 
      // ***********************************************************************
      // * PUBLIC
      // ***********************************************************************
 
-     unsafe internal cCurveMaterialConcrete(NativeCurveMaterialConcrete* pWrappedObject) : base((CurveMaterialNative*)pWrappedObject)
+     unsafe internal cCurveMaterialConcrete(CaltaZa.CurveMaterialConcrete* pWrappedObject) : base((CaltaZa.CurveMaterial*)pWrappedObject)
      {
      }
 
@@ -20,7 +20,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***********************************************************************
 
-     protected unsafe NativeCurveMaterialConcrete* getCastObject()
+     protected unsafe CaltaZa.CurveMaterialConcrete* getCastObject()
      {
         return this.cast;
      }
@@ -32,7 +32,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCurveMaterialConcrete*)pWrappedObject;
+        this.cast = (CaltaZa.CurveMaterialConcrete*)pWrappedObject;
      }
 
      // ***********************************************************************

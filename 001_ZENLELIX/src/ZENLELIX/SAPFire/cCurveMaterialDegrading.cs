@@ -6,7 +6,7 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***********************************************************************
 
-     unsafe private NativeCurveMaterialDegrading* cast;
+     unsafe private CaltaZa.CurveMaterialDegrading* cast;
 
      // ***********************************************************************
      // * PUBLIC
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire
         Yield
      }
 
-     unsafe internal cCurveMaterialDegrading(NativeCurveMaterialDegrading* pWrappedObject) : base((CurveMaterialNative*)pWrappedObject)
+     unsafe internal cCurveMaterialDegrading(CaltaZa.CurveMaterialDegrading* pWrappedObject) : base((CaltaZa.CurveMaterial*)pWrappedObject)
      {
      }
 
@@ -26,7 +26,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***********************************************************************
 
-     protected unsafe NativeCurveMaterialDegrading* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CurveMaterialDegrading* getCastObject() { return cast; }
 
      protected unsafe override void* getWrappedObject()
      {
@@ -35,7 +35,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCurveMaterialDegrading*)pWrappedObject;
+        this.cast = (CaltaZa.CurveMaterialDegrading*)pWrappedObject;
      }
 
      // ***********************************************************************

@@ -10,7 +10,7 @@ namespace ZENLELIX.SAPFire
      // * PUBLIC
      // ***********************************************************************
 
-     unsafe internal cCyclicDegradation(NativeCyclicDegradation* pWrappedObject) : base((NativeObject*)pWrappedObject)
+     unsafe internal cCyclicDegradation(CaltaZa.CyclicDegradation* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject)
      {
      }
 
@@ -18,9 +18,9 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***********************************************************************
 
-     protected unsafe NativeCyclicDegradation* getCastObject()
+     protected unsafe CaltaZa.CyclicDegradation* getCastObject()
      {
-        return (NativeCyclicDegradation*)getWrappedObject();
+        return (CaltaZa.CyclicDegradation*)getWrappedObject();
      }
 
      // ***********************************************************************

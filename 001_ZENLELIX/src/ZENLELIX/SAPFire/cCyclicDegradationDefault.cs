@@ -6,13 +6,13 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***************************************************************************
 
-     unsafe private NativeCyclicDegradationDefault* cast;
+     unsafe private CaltaZa.CyclicDegradationDefault* cast;
 
      // ***************************************************************************
      // * PUBLIC
      // ***************************************************************************
 
-     unsafe internal cCyclicDegradationDefault(NativeCyclicDegradationDefault* pWrappedObject) : base((NativeCyclicDegradation*)pWrappedObject)
+     unsafe internal cCyclicDegradationDefault(CaltaZa.CyclicDegradationDefault* pWrappedObject) : base((CaltaZa.CyclicDegradation*)pWrappedObject)
      {
      }
 
@@ -20,7 +20,7 @@ namespace ZENLELIX.SAPFire
      // * PROTECTED
      // ***************************************************************************
 
-     protected unsafe NativeCyclicDegradationDefault* getCastObject() { return cast; }
+     protected unsafe CaltaZa.CyclicDegradationDefault* getCastObject() { return cast; }
 
      // ***********************************************************************
      // * PROTECTED
@@ -33,7 +33,7 @@ namespace ZENLELIX.SAPFire
 
      protected unsafe override void setWrappedObject(void* pWrappedObject)
      {
-        this.cast = (NativeCyclicDegradationDefault*)pWrappedObject;
+        this.cast = (CaltaZa.CyclicDegradationDefault*)pWrappedObject;
      }
 
      // ***********************************************************************

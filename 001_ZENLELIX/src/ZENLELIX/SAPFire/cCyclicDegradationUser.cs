@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cCyclicDegradationUser : cCyclicDegradation
     {
-        private unsafe NativeCyclicDegradationUser* m_pWrappedObject;
-        internal unsafe cCyclicDegradationUser(NativeCyclicDegradationUser* pWrappedObject) : base((NativeCyclicDegradation*)pWrappedObject) { }
+        private unsafe CaltaZa.CyclicDegradationUser* m_pWrappedObject;
+        internal unsafe cCyclicDegradationUser(CaltaZa.CyclicDegradationUser* pWrappedObject) : base((CaltaZa.CyclicDegradation*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as a Go_cCyclicDegradationUser.
         /// </summary>
         /// <returns>The wrapped Go_cCyclicDegradationUser object.</returns>
-        protected unsafe NativeCyclicDegradationUser* getCastObject()
+        protected unsafe CaltaZa.CyclicDegradationUser* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -36,7 +36,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeCyclicDegradationUser*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.CyclicDegradationUser*)pWrappedObject;
         }
         #endregion
         #region IDisposable Implementation

@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cElemMass : cObject
     {
-        private unsafe NativeElemMass* m_pWrappedObject;
-        internal unsafe cElemMass(NativeElemMass* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        private unsafe CaltaZa.ElemMass* m_pWrappedObject;
+        internal unsafe cElemMass(CaltaZa.ElemMass* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cElemMass.
         /// </summary>
         /// <returns>The wrapped GoSAP_cElemMass object.</returns>
-        protected unsafe NativeElemMass* getCastObject()
+        protected unsafe CaltaZa.ElemMass* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -36,7 +36,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeElemMass*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.ElemMass*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

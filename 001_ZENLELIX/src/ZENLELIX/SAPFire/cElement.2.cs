@@ -1,19 +1,18 @@
-using ZENLELIX.SAPFire.Common;
-using ZENLELIX.ServiceWire;
+using ServiceWire;
 using System.Runtime.InteropServices;
 
 namespace ZENLELIX.SAPFire
 {
   public class cCurveMaterialElastic : cCurveMaterial
   {
-    private unsafe global::CurveMaterialElasticNative* m_CurveMaterialElastic_;
+    private unsafe global::CaltaZa.CurveMaterialElastic* m_CurveMaterialElastic_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cCurveMaterialElastic(global::CurveMaterialElasticNative* l)
-    : base((global::CurveMaterialNative*) l)
+    internal unsafe cCurveMaterialElastic(global::CaltaZa.CurveMaterialElastic* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
     {
 
     }
@@ -27,7 +26,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Methods
 
-    protected unsafe global::CurveMaterialElasticNative* getCastObject()
+    protected unsafe global::CaltaZa.CurveMaterialElastic* getCastObject()
     {
       unsafe
       {
@@ -42,7 +41,7 @@ namespace ZENLELIX.SAPFire
     
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_CurveMaterialElastic_ = (global::CurveMaterialElasticNative*)pWrappedObject;
+      m_CurveMaterialElastic_ = (global::CaltaZa.CurveMaterialElastic*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -69,14 +68,14 @@ namespace ZENLELIX.SAPFire
 
   public class cCurveMaterialKinematic : cCurveMaterial
   {
-    private unsafe global::CurveMaterialKinematicNative* m_CurveMaterialKinematic_;
+    private unsafe global::CaltaZa.CurveMaterialKinematic* m_CurveMaterialKinematic_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cCurveMaterialKinematic(global::CurveMaterialKinematicNative* l)
-    : base((global::CurveMaterialNative*) l)
+    internal unsafe cCurveMaterialKinematic(global::CaltaZa.CurveMaterialKinematic* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
     {
       
     }
@@ -91,7 +90,7 @@ namespace ZENLELIX.SAPFire
 
     #region
 
-    protected unsafe global::CurveMaterialKinematicNative* getCastObject()
+    protected unsafe global::CaltaZa.CurveMaterialKinematic* getCastObject()
 
     {
       unsafe
@@ -107,7 +106,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_CurveMaterialKinematic_ = (global::CurveMaterialKinematicNative*) pWrappedObject;
+      m_CurveMaterialKinematic_ = (global::CaltaZa.CurveMaterialKinematic*) pWrappedObject;
     }
 
     protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
@@ -133,14 +132,14 @@ namespace ZENLELIX.SAPFire
 
   public class cCurveMaterialPivot : cCurveMaterial
   {
-    private unsafe global::CurveMaterialPivotNative* m_CurveMaterialPivot_;
+    private unsafe global::CaltaZa.CurveMaterialPivot* m_CurveMaterialPivot_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cCurveMaterialPivot(global::CurveMaterialPivotNative* l)
-    : base((global::CurveMaterialNative*) l)
+    internal unsafe cCurveMaterialPivot(global::CaltaZa.CurveMaterialPivot* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
     {
     }
 
@@ -154,7 +153,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Methods
 
-    protected unsafe global::CurveMaterialPivotNative* getCastObject()
+    protected unsafe global::CaltaZa.CurveMaterialPivot* getCastObject()
 
     {
       unsafe
@@ -170,7 +169,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_CurveMaterialPivot_ = (global::CurveMaterialPivotNative*)pWrappedObject;
+      m_CurveMaterialPivot_ = (global::CaltaZa.CurveMaterialPivot*)pWrappedObject;
     }
 
     protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
@@ -197,14 +196,14 @@ namespace ZENLELIX.SAPFire
 
   public class cCurveMaterialTakeda : cCurveMaterial
   {
-    private unsafe global::CurveMaterialTakedaNative* m_CurveMaterialTakeda_;
+    private unsafe global::CaltaZa.CurveMaterialTakeda* m_CurveMaterialTakeda_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cCurveMaterialTakeda(global::CurveMaterialTakedaNative* l)
-    : base((global::CurveMaterialNative*) l)
+    internal unsafe cCurveMaterialTakeda(global::CaltaZa.CurveMaterialTakeda* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
     {
       
     }
@@ -219,7 +218,7 @@ namespace ZENLELIX.SAPFire
 
     #region
 
-    protected unsafe global::CurveMaterialTakedaNative* getCastObject()
+    protected unsafe global::CaltaZa.CurveMaterialTakeda* getCastObject()
 
     {
       unsafe
@@ -235,7 +234,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_CurveMaterialTakeda_ = (global::CurveMaterialTakedaNative*)pWrappedObject;
+      m_CurveMaterialTakeda_ = (global::CaltaZa.CurveMaterialTakeda*)pWrappedObject;
     }
 
     protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
@@ -268,14 +267,14 @@ namespace ZENLELIX.SAPFire
       MMAngRel = 2
     }
 
-    private unsafe global::DependParamHardeningNative* m_DependParamHardening_;
+    private unsafe global::CaltaZa.DependParamHardening* m_DependParamHardening_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cDependParamHardening(global::DependParamHardeningNative* l)
-    : base((global::NativeObject*) l)
+    internal unsafe cDependParamHardening(global::CaltaZa.DependParamHardening* l)
+    : base((global::CaltaZa.Object*) l)
     {
       
     }
@@ -289,7 +288,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Properties
 
-    protected unsafe global::DependParamHardeningNative* getCastObject()
+    protected unsafe global::CaltaZa.DependParamHardening* getCastObject()
     {
       unsafe
       {
@@ -304,7 +303,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_DependParamHardening_ = (global::DependParamHardeningNative*)pWrappedObject;
+      m_DependParamHardening_ = (global::CaltaZa.DependParamHardening*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -341,13 +340,13 @@ namespace ZENLELIX.SAPFire
       LineResultantM3 = 46
     }
 
-    private unsafe global::ElemloadDeformNative* m_ElemloadDeform_;
+    private unsafe global::CaltaZa.ElemloadDeform* m_ElemloadDeform_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cElemloadDeform(global::ElemloadDeformNative* l)
+    internal unsafe cElemloadDeform(global::CaltaZa.ElemloadDeform* l)
     : base((global::NativeLongBlock32*) l)
     {
 
@@ -360,7 +359,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Properties
 
-    protected unsafe global::ElemloadDeformNative* getCastObject()
+    protected unsafe global::CaltaZa.ElemloadDeform* getCastObject()
     {
       unsafe
       {
@@ -375,7 +374,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_ElemloadDeform_ = (global::ElemloadDeformNative*)pWrappedObject;
+      m_ElemloadDeform_ = (global::CaltaZa.ElemloadDeform*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -424,13 +423,13 @@ namespace ZENLELIX.SAPFire
       AtAdd = 2
     }
 
-    private unsafe global::ElemloadDispNative* m_ElemloadDisp_;
+    private unsafe global::CaltaZa.ElemloadDisp* m_ElemloadDisp_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cElemloadDisp(global::ElemloadDispNative* l)
+    internal unsafe cElemloadDisp(global::CaltaZa.ElemloadDisp* l)
     : base((global::NativeLongBlock32*) l)
     {
 
@@ -444,7 +443,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Methods
 
-    protected unsafe global::ElemloadDispNative* getCastObject()
+    protected unsafe global::CaltaZa.ElemloadDisp* getCastObject()
     {
       unsafe
       {
@@ -459,7 +458,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_ElemloadDisp_ = (global::ElemloadDispNative*)pWrappedObject;
+      m_ElemloadDisp_ = (global::CaltaZa.ElemloadDisp*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -503,13 +502,13 @@ namespace ZENLELIX.SAPFire
       FixedMZ = 26
     }
 
-    private unsafe global::ElemloadForceNative* m_ElemloadForce_;
+    private unsafe global::CaltaZa.ElemloadForce* m_ElemloadForce_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cElemloadForce(global::ElemloadForceNative* l)
+    internal unsafe cElemloadForce(global::CaltaZa.ElemloadForce* l)
     : base((global::NativeLongBlock32*) l)
     {
     }
@@ -523,7 +522,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Properties
 
-    protected unsafe global::ElemloadForceNative* getCastObject()
+    protected unsafe global::CaltaZa.ElemloadForce* getCastObject()
     {
       unsafe
       {
@@ -538,7 +537,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_ElemloadForce_ = (global::ElemloadForceNative*)pWrappedObject;
+      m_ElemloadForce_ = (global::CaltaZa.ElemloadForce*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -572,13 +571,13 @@ namespace ZENLELIX.SAPFire
       FixedFZ = 23
     }
 
-    private unsafe global::ElemloadGravityNative* m_ElemloadGravity_;
+    private unsafe global::CaltaZa.ElemloadGravity* m_ElemloadGravity_;
 
     #region Internal Constructors
 
 #nullable disable
 
-    internal unsafe cElemloadGravity(global::ElemloadGravityNative* l)
+    internal unsafe cElemloadGravity(global::CaltaZa.ElemloadGravity* l)
     : base((global::NativeLongBlock32*) l)
     {
 
@@ -594,7 +593,7 @@ namespace ZENLELIX.SAPFire
     #region Protected Methods
 
 #nullable disable
-    protected unsafe global::ElemloadGravityNative* getCastObject()
+    protected unsafe global::CaltaZa.ElemloadGravity* getCastObject()
     {
       unsafe
       {
@@ -609,7 +608,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_ElemloadGravity_ = (global::ElemloadGravityNative*)pWrappedObject;
+      m_ElemloadGravity_ = (global::CaltaZa.ElemloadGravity*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
@@ -642,12 +641,12 @@ namespace ZENLELIX.SAPFire
       Scalar = 0
     }
 
-    private unsafe global::ElemloadPorePressNative* m_ElemloadPorePress_;
+    private unsafe global::CaltaZa.ElemloadPorePress* m_ElemloadPorePress_;
 
     #region Internal Constructors
 #nullable disable
 
-    internal unsafe cElemloadPorePress(global::ElemloadPorePressNative* l)
+    internal unsafe cElemloadPorePress(global::CaltaZa.ElemloadPorePress* l)
     : base((global::NativeLongBlock32*) l)
     {
 
@@ -662,7 +661,7 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Methods
 
-    protected unsafe global::ElemloadPorePressNative* getCastObject()
+    protected unsafe global::CaltaZa.ElemloadPorePress* getCastObject()
     {
       unsafe
       {
@@ -677,7 +676,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_ElemloadPorePress_ = (global::ElemloadPorePressNative*)pWrappedObject;
+      m_ElemloadPorePress_ = (global::CaltaZa.ElemloadPorePress*)pWrappedObject;
     }
 
     protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)

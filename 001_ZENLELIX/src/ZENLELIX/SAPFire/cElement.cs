@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cElement : cTaggedObject
 {
-	internal unsafe cElement(NativeElement* pObject)
+	internal unsafe cElement(CaltaZa.Element* pObject)
 		: base((ValueRecord88*)pObject)
 	{
 	}
@@ -11,9 +11,9 @@ public abstract class cElement : cTaggedObject
 	{
 	}
 
-	protected unsafe NativeElement* getCastObject()
+	protected unsafe CaltaZa.Element* getCastObject()
 	{
-		return (NativeElement*)getWrappedObject();
+		return (CaltaZa.Element*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

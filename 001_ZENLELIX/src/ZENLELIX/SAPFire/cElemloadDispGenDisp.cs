@@ -9,8 +9,8 @@ namespace ZENLELIX.SAPFire
     public class cElemloadDispGenDisp : cElemload
     {
         private cGenDisp m_GenDisp;
-        private unsafe NativeElemloadDispGenDisp* m_pWrappedObject;
-        internal unsafe cElemloadDispGenDisp(NativeElemloadDispGenDisp* pWrappedObject) : base((NativeLongBlock32*)pWrappedObject) { }
+        private unsafe CaltaZa.ElemloadDispGenDisp* m_pWrappedObject;
+        internal unsafe cElemloadDispGenDisp(CaltaZa.ElemloadDispGenDisp* pWrappedObject) : base((NativeLongBlock32*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -57,7 +57,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cElemloadDispGdgd.
         /// </summary>
         /// <returns>The wrapped GoSAP_cElemloadDispGdgd object.</returns>
-        protected unsafe NativeElemloadDispGenDisp* getCastObject()
+        protected unsafe CaltaZa.ElemloadDispGenDisp* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -75,7 +75,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeElemloadDispGenDisp*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.ElemloadDispGenDisp*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

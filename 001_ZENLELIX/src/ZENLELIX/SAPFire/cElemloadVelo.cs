@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cElemloadVelo : cElemload
     {
-        private unsafe NativeElemloadVelo* m_pWrappedObject;
-        internal unsafe cElemloadVelo(NativeElemloadVelo* pWrappedObject) : base((NativeLongBlock32*)pWrappedObject) { }
+        private unsafe CaltaZa.ElemloadVelo* m_pWrappedObject;
+        internal unsafe cElemloadVelo(CaltaZa.ElemloadVelo* pWrappedObject) : base((NativeLongBlock32*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -46,7 +46,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cElemloadVelo.
         /// </summary>
         /// <returns>The wrapped GoSAP_cElemloadVelo object.</returns>
-        protected unsafe NativeElemloadVelo* getCastObject()
+        protected unsafe CaltaZa.ElemloadVelo* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -64,7 +64,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeElemloadVelo*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.ElemloadVelo*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

@@ -1,9 +1,41 @@
-using ZENLELIX.SAPFire.Common;
-using ZENLELIX.ServiceWire;
+using ServiceWire;
 using System;
 
 namespace ZENLELIX.SAPFire
 {
+  public class cException : Exception
+  {
+    public enum eExceptionType
+    {
+      GENERIC,
+      NULL_ARGUMENT,
+      CALLBACK,
+      ENGINE
+    }
+
+    private eExceptionType mExceptionType;
+
+    public eExceptionType ExceptionType
+    {
+      get { return mExceptionType; }
+    }
+
+    internal cException(Exception inner) : base(inner.Message, inner)
+    {
+      mExceptionType = eExceptionType.GENERIC;
+    }
+
+    internal cException(eExceptionType type, string message) : base(message)
+    {
+      mExceptionType = type;
+    }
+
+    protected cException(int kType, string caption, string details) : base(caption + ": " + details)
+    {
+      mExceptionType = (eExceptionType) kType;
+    }
+  }
+
   public partial class cFatalException : cException
   {
     #region Internal Methods
@@ -15,6 +47,10 @@ namespace ZENLELIX.SAPFire
     }
 
     #endregion
+
+    protected cFatalException(int inError) : base(3, "ZenlelixGo Error", "Fatal error " + inError)
+    {
+    }
   }
 
   public partial class cCaseException : cException
@@ -171,6 +207,11 @@ namespace ZENLELIX.SAPFire
     }
 
     #endregion
+
+    protected cCaseException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    {
+      mType = type;
+    }
   }
 
   public partial class cRequestException : cException
@@ -382,6 +423,11 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Constructors
 
+    protected cRequestException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    {
+      mType = type;
+    }
+
     protected cRequestException(string details) : base(3, "ZenlelixGo Error", details)
     {
     }
@@ -491,5 +537,10 @@ namespace ZENLELIX.SAPFire
     }
 
     #endregion
+
+    protected cElementException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    {
+      mType = type;
+    }
   }
 }

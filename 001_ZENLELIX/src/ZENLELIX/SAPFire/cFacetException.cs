@@ -63,5 +63,10 @@ namespace ZENLELIX.SAPFire
 				return new cFacetException (eType.PmmSurfaceOther);
 		}
 		#endregion
+
+		protected cFacetException (eType type) : base (3, "ZenlelixGo Error", messages[(int) type])
+		{
+			this.type = type;
+		}
 	}
 }

@@ -7,8 +7,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cFactorLoadHorizontal : cObject
     {
-        private unsafe NativeFactorLoadHorizontal* m_pWrappedObject;
-        internal unsafe cFactorLoadHorizontal(NativeFactorLoadHorizontal* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        private unsafe CaltaZa.FactorLoadHorizontal* m_pWrappedObject;
+        internal unsafe cFactorLoadHorizontal(CaltaZa.FactorLoadHorizontal* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -17,7 +17,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_LoadFactorHorz.
         /// </summary>
         /// <returns>The wrapped GoSAP_LoadFactorHorz object.</returns>
-        protected unsafe NativeFactorLoadHorizontal* getCastObject()
+        protected unsafe CaltaZa.FactorLoadHorizontal* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -35,7 +35,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeFactorLoadHorizontal*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.FactorLoadHorizontal*)pWrappedObject;
         }
 
         /// <summary>

@@ -1,6 +1,5 @@
 using System.Drawing;
 using System.Runtime.InteropServices;
-using Point=ZENLELIX.SAPFire.Point;
 using Color=System.Drawing.Color;
 
 namespace ZENLELIX.SAPFire
@@ -51,14 +50,14 @@ namespace ZENLELIX.SAPFire
 
         private cLocalAxes2D m_oLocalAxes2D;
         
-        private unsafe NativeFrame* m_pObject;
+        private unsafe CaltaZa.Frame* m_pObject;
 
         /// <summary>
         /// Constructor.
         /// </summary>
         /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-        internal unsafe cFrame(NativeFrame* pWrappedObject)
-          : base((NativeElement*)pWrappedObject)
+        internal unsafe cFrame(CaltaZa.Frame* pWrappedObject)
+          : base((CaltaZa.Element*)pWrappedObject)
         { }
     
         #region Finalization
@@ -117,7 +116,7 @@ namespace ZENLELIX.SAPFire
 
         #region overriden abstract methods
 
-        protected unsafe NativeFrame* getCastObject()
+        protected unsafe CaltaZa.Frame* getCastObject()
         {
             return m_pObject;
         }
@@ -129,7 +128,7 @@ namespace ZENLELIX.SAPFire
 
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pObject = (NativeFrame*)pWrappedObject;
+            m_pObject = (CaltaZa.Frame*)pWrappedObject;
         }
         #endregion
     }

@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cGenDisp : cObject
     {
-        private unsafe NativeGenDisp* m_pWrappedObject;
-        internal unsafe cGenDisp(NativeGenDisp* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        private unsafe CaltaZa.GenDisp* m_pWrappedObject;
+        internal unsafe cGenDisp(CaltaZa.GenDisp* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -28,7 +28,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cGenDisp.
         /// </summary>
         /// <returns>The wrapped GoSAP_cGenDisp object.</returns>
-        protected unsafe NativeGenDisp* getCastObject()
+        protected unsafe CaltaZa.GenDisp* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -46,7 +46,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeGenDisp*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.GenDisp*)pWrappedObject;
         }
 
         #region IDisposable Implementation

@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cLaneFloating : cObject
     {
-        private unsafe NativeLaneFloating* m_pWrappedObject;
-        internal unsafe cLaneFloating(NativeLaneFloating* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        private unsafe CaltaZa.LaneFloating* m_pWrappedObject;
+        internal unsafe cLaneFloating(CaltaZa.LaneFloating* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -27,7 +27,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an goSAP_cLaneFloating.
         /// </summary>
         /// <returns>The wrapped goSAP_cLaneFloating object.</returns>
-        protected unsafe NativeLaneFloating* getCastObject()
+        protected unsafe CaltaZa.LaneFloating* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -45,7 +45,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeLaneFloating*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.LaneFloating*)pWrappedObject;
         }
 
         /// <summary>

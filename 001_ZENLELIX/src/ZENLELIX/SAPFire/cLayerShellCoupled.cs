@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cLayerShellCoupled : cLayerShell
     {
-        private unsafe NativeLayerShellCoupled* m_pWrappedObject;
-        internal unsafe cLayerShellCoupled(NativeLayerShellCoupled* pWrappedObject) : base((NativeLayerShell*)pWrappedObject) { }
+        private unsafe CaltaZa.LayerShellCoupled* m_pWrappedObject;
+        internal unsafe cLayerShellCoupled(CaltaZa.LayerShellCoupled* pWrappedObject) : base((CaltaZa.LayerShell*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cLayerClpl.
         /// </summary>
         /// <returns>The wrapped GoSAP_cLayerClpl object.</returns>
-        protected unsafe NativeLayerShellCoupled* getCastObject()
+        protected unsafe CaltaZa.LayerShellCoupled* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -36,7 +36,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeLayerShellCoupled*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.LayerShellCoupled*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cLayerShellDirectional : cLayerShell
     {
-        private unsafe NativeLayerShellDirectional* m_pWrappedObject;
-        internal unsafe cLayerShellDirectional(NativeLayerShellDirectional* pWrappedObject) : base((NativeLayerShell*)pWrappedObject) { }
+        private unsafe CaltaZa.LayerShellDirectional* m_pWrappedObject;
+        internal unsafe cLayerShellDirectional(CaltaZa.LayerShellDirectional* pWrappedObject) : base((CaltaZa.LayerShell*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cLayerDirc.
         /// </summary>
         /// <returns>The wrapped GoSAP_cLayerDirc object.</returns>
-        protected unsafe NativeLayerShellDirectional* getCastObject()
+        protected unsafe CaltaZa.LayerShellDirectional* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -37,7 +37,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeLayerShellDirectional*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.LayerShellDirectional*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

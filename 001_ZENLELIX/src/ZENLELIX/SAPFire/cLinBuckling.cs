@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinBuckling : cAnalysisCase {
-        private unsafe global::NativeLinBuckling* nativeObject;
-        internal unsafe cLinBuckling(global::NativeLinBuckling* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinBuckling* nativeObject;
+        internal unsafe cLinBuckling(global::CaltaZa.LinBuckling* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinBuckling* getCastObject() {
+        protected unsafe global::CaltaZa.LinBuckling* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinBuckling*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinBuckling*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public abstract class cLinCyclic : cAnalysisCase {
-        internal unsafe cLinCyclic(global::NativeLinCyclic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        internal unsafe cLinCyclic(global::CaltaZa.LinCyclic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinCyclic* getCastObject() {
-            return ((global::NativeLinCyclic*)(this.getWrappedObject()));
+        protected unsafe global::CaltaZa.LinCyclic* getCastObject() {
+            return ((global::CaltaZa.LinCyclic*)(this.getWrappedObject()));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinCyclicFreq : cLinCyclic {
-        private unsafe global::NativeLinCyclicFreq* nativeObject;
-        internal unsafe cLinCyclicFreq(global::NativeLinCyclicFreq* pNative) : 
-                base(((global::NativeLinCyclic*)(pNative))) {
+        private unsafe global::CaltaZa.LinCyclicFreq* nativeObject;
+        internal unsafe cLinCyclicFreq(global::CaltaZa.LinCyclicFreq* pNative) : 
+                base(((global::CaltaZa.LinCyclic*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinCyclicFreq* getCastObject() {
+        protected unsafe global::CaltaZa.LinCyclicFreq* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinCyclicFreq*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinCyclicFreq*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

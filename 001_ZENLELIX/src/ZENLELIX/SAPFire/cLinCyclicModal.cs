@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinCyclicModal : cLinCyclic {
-        private unsafe global::NativeLinCyclicModal* nativeObject;
-        internal unsafe cLinCyclicModal(global::NativeLinCyclicModal* pNative) : 
-                base(((global::NativeLinCyclic*)(pNative))) {
+        private unsafe global::CaltaZa.LinCyclicModal* nativeObject;
+        internal unsafe cLinCyclicModal(global::CaltaZa.LinCyclicModal* pNative) : 
+                base(((global::CaltaZa.LinCyclic*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinCyclicModal* getCastObject() {
+        protected unsafe global::CaltaZa.LinCyclicModal* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinCyclicModal*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinCyclicModal*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinDynamic : cAnalysisCase {
-        private unsafe global::NativeLinDynamic* nativeObject;
-        internal unsafe cLinDynamic(global::NativeLinDynamic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinDynamic* nativeObject;
+        internal unsafe cLinDynamic(global::CaltaZa.LinDynamic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinDynamic* getCastObject() {
+        protected unsafe global::CaltaZa.LinDynamic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinDynamic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinDynamic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

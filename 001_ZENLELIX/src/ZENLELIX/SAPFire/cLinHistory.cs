@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinHistory : cAnalysisCase {
-        private unsafe global::NativeLinHistory* nativeObject;
-        internal unsafe cLinHistory(global::NativeLinHistory* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinHistory* nativeObject;
+        internal unsafe cLinHistory(global::CaltaZa.LinHistory* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinHistory* getCastObject() {
+        protected unsafe global::CaltaZa.LinHistory* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinHistory*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinHistory*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,9 +2,9 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinModal : cAnalysisCase {
-        private unsafe global::NativeLinModal* nativeObject;
-        internal unsafe cLinModal(global::NativeLinModal* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinModal* nativeObject;
+        internal unsafe cLinModal(global::CaltaZa.LinModal* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
@@ -22,7 +22,7 @@ namespace ZENLELIX.SAPFire {
             PosNeg = 3,
         }
         
-        protected unsafe global::NativeLinModal* getCastObject() {
+        protected unsafe global::CaltaZa.LinModal* getCastObject() {
             return this.nativeObject;
         }
         
@@ -31,7 +31,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinModal*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinModal*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

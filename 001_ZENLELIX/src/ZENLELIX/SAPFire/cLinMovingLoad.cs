@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinMovingLoad : cAnalysisCase {
-        private unsafe global::NativeLinMovingLoad* nativeObject;
-        internal unsafe cLinMovingLoad(global::NativeLinMovingLoad* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinMovingLoad* nativeObject;
+        internal unsafe cLinMovingLoad(global::CaltaZa.LinMovingLoad* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinMovingLoad* getCastObject() {
+        protected unsafe global::CaltaZa.LinMovingLoad* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinMovingLoad*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinMovingLoad*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

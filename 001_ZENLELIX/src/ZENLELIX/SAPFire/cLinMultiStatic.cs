@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinMultiStatic : cAnalysisCase {
-        private unsafe global::NativeLinMultiStatic* nativeObject;
-        internal unsafe cLinMultiStatic(global::NativeLinMultiStatic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinMultiStatic* nativeObject;
+        internal unsafe cLinMultiStatic(global::CaltaZa.LinMultiStatic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinMultiStatic* getCastObject() {
+        protected unsafe global::CaltaZa.LinMultiStatic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinMultiStatic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinMultiStatic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public abstract class cLinPsd : cAnalysisCase {
-        internal unsafe cLinPsd(global::NativeLinPsd* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        internal unsafe cLinPsd(global::CaltaZa.LinPsd* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinPsd* getCastObject() {
-            return ((global::NativeLinPsd*)(this.getWrappedObject()));
+        protected unsafe global::CaltaZa.LinPsd* getCastObject() {
+            return ((global::CaltaZa.LinPsd*)(this.getWrappedObject()));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinPsdFreq : cLinPsd {
-        private unsafe global::NativeLinPsdFreq* nativeObject;
-        internal unsafe cLinPsdFreq(global::NativeLinPsdFreq* pNative) : 
-                base(((global::NativeLinPsd*)(pNative))) {
+        private unsafe global::CaltaZa.LinPsdFreq* nativeObject;
+        internal unsafe cLinPsdFreq(global::CaltaZa.LinPsdFreq* pNative) : 
+                base(((global::CaltaZa.LinPsd*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinPsdFreq* getCastObject() {
+        protected unsafe global::CaltaZa.LinPsdFreq* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinPsdFreq*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinPsdFreq*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

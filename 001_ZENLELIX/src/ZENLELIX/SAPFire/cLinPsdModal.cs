@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinPsdModal : cLinPsd {
-        private unsafe global::NativeLinPsdModal* nativeObject;
-        internal unsafe cLinPsdModal(global::NativeLinPsdModal* pNative) : 
-                base(((global::NativeLinPsd*)(pNative))) {
+        private unsafe global::CaltaZa.LinPsdModal* nativeObject;
+        internal unsafe cLinPsdModal(global::CaltaZa.LinPsdModal* pNative) : 
+                base(((global::CaltaZa.LinPsd*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinPsdModal* getCastObject() {
+        protected unsafe global::CaltaZa.LinPsdModal* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinPsdModal*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinPsdModal*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,9 +2,9 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinResponseSpectrum : cAnalysisCase {
-        private unsafe global::NativeLinResponseSpectrum* nativeObject;
-        internal unsafe cLinResponseSpectrum(global::NativeLinResponseSpectrum* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinResponseSpectrum* nativeObject;
+        internal unsafe cLinResponseSpectrum(global::CaltaZa.LinResponseSpectrum* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
@@ -32,7 +32,7 @@ namespace ZENLELIX.SAPFire {
             NrcDS = 5706,
         }
         
-        protected unsafe global::NativeLinResponseSpectrum* getCastObject() {
+        protected unsafe global::CaltaZa.LinResponseSpectrum* getCastObject() {
             return this.nativeObject;
         }
         
@@ -41,7 +41,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinResponseSpectrum*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinResponseSpectrum*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cLinStatic : cAnalysisCase {
-        private unsafe global::NativeLinStatic* nativeObject;
-        internal unsafe cLinStatic(global::NativeLinStatic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.LinStatic* nativeObject;
+        internal unsafe cLinStatic(global::CaltaZa.LinStatic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeLinStatic* getCastObject() {
+        protected unsafe global::CaltaZa.LinStatic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeLinStatic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.LinStatic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

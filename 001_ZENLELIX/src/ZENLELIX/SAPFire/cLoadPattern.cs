@@ -7,7 +7,7 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public abstract class cLoadPattern : cTaggedObject
   {
-    internal unsafe cLoadPattern(NativeLoadPattern* p) : base((ValueRecord88*)p) { }
+    internal unsafe cLoadPattern(CaltaZa.LoadPattern* p) : base((ValueRecord88*)p) { }
 
     #region Finalization
 
@@ -37,9 +37,9 @@ namespace ZENLELIX.SAPFire
     #endregion
     #region overriden abstract methods
 
-    protected unsafe NativeLoadPattern* getCastObject()
+    protected unsafe CaltaZa.LoadPattern* getCastObject()
     {
-      return (NativeLoadPattern*)getWrappedObject();
+      return (CaltaZa.LoadPattern*)getWrappedObject();
     }
 
     #endregion

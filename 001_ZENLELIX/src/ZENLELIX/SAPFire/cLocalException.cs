@@ -81,5 +81,10 @@ namespace ZENLELIX.SAPFire
 				return new cLocalException (eType.CoordinateNegative);
 		}
 		#endregion
+
+		protected cLocalException (eType type) : base (3, "ZenlelixGo Error", messages[(int) type])
+		{
+			this.type = type;
+		}
 	}
 }

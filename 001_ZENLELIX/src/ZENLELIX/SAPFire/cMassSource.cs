@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cMassSource : cTaggedObject
     {
-        private unsafe NativeMassSource* m_pWrappedObject;
-        internal unsafe cMassSource(NativeMassSource* pWrappedObject) : base((ValueRecord88*)pWrappedObject) { }
+        private unsafe CaltaZa.MassSource* m_pWrappedObject;
+        internal unsafe cMassSource(CaltaZa.MassSource* pWrappedObject) : base((ValueRecord88*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -26,7 +26,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cMassSource.
         /// </summary>
         /// <returns>The wrapped GoSAP_cMassSource object.</returns>
-        protected unsafe NativeMassSource* getCastObject()
+        protected unsafe CaltaZa.MassSource* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -44,7 +44,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeMassSource*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.MassSource*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cNSShellReleaseEdgeStiff : cNamedSet
 {
-	private unsafe NativeNSShellReleaseEdgeStiff* wrappedObject;
+	private unsafe CaltaZa.NSShellReleaseEdgeStiff* wrappedObject;
 
-	internal unsafe cNSShellReleaseEdgeStiff(NativeNSShellReleaseEdgeStiff* pObject)
-		: base((NativeNamedSet*)pObject)
+	internal unsafe cNSShellReleaseEdgeStiff(CaltaZa.NSShellReleaseEdgeStiff* pObject)
+		: base((CaltaZa.NamedSet*)pObject)
 	{
 	}
 
-	protected unsafe NativeNSShellReleaseEdgeStiff* getCastObject()
+	protected unsafe CaltaZa.NSShellReleaseEdgeStiff* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cNSShellReleaseEdgeStiff : cNamedSet
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeNSShellReleaseEdgeStiff*)pWrappedObject;
+		wrappedObject = (CaltaZa.NSShellReleaseEdgeStiff*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

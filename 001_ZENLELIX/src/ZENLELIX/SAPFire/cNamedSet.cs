@@ -2,7 +2,7 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cNamedSet : cTaggedObject
 {
-	internal unsafe cNamedSet(NativeNamedSet* pObject)
+	internal unsafe cNamedSet(CaltaZa.NamedSet* pObject)
 		: base((ValueRecord88*)pObject)
 	{
 	}
@@ -11,9 +11,9 @@ public abstract class cNamedSet : cTaggedObject
 	{
 	}
 
-	protected unsafe NativeNamedSet* getCastObject()
+	protected unsafe CaltaZa.NamedSet* getCastObject()
 	{
-		return (NativeNamedSet*)getWrappedObject();
+		return (CaltaZa.NamedSet*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

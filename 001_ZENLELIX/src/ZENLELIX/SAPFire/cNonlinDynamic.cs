@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cNonlinDynamic : cAnalysisCase {
-        private unsafe global::NativeNonlinDynamic* nativeObject;
-        internal unsafe cNonlinDynamic(global::NativeNonlinDynamic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.NonlinDynamic* nativeObject;
+        internal unsafe cNonlinDynamic(global::CaltaZa.NonlinDynamic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeNonlinDynamic* getCastObject() {
+        protected unsafe global::CaltaZa.NonlinDynamic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeNonlinDynamic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.NonlinDynamic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cNonlinHistory : cAnalysisCase {
-        private unsafe global::NativeNonlinHistory* nativeObject;
-        internal unsafe cNonlinHistory(global::NativeNonlinHistory* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.NonlinHistory* nativeObject;
+        internal unsafe cNonlinHistory(global::CaltaZa.NonlinHistory* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeNonlinHistory* getCastObject() {
+        protected unsafe global::CaltaZa.NonlinHistory* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeNonlinHistory*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.NonlinHistory*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cNonlinStatic : cAnalysisCase {
-        private unsafe global::NativeNonlinStatic* nativeObject;
-        internal unsafe cNonlinStatic(global::NativeNonlinStatic* pNative) : 
-                base(((global::NativeAnalysisCase*)(pNative))) {
+        private unsafe global::CaltaZa.NonlinStatic* nativeObject;
+        internal unsafe cNonlinStatic(global::CaltaZa.NonlinStatic* pNative) : 
+                base(((global::CaltaZa.AnalysisCase*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeNonlinStatic* getCastObject() {
+        protected unsafe global::CaltaZa.NonlinStatic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeNonlinStatic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.NonlinStatic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cNotionalSizeMaterial : cNotionalSize
 {
-	private unsafe NativeNotionalSizeMaterial* wrappedObject;
+	private unsafe CaltaZa.NotionalSizeMaterial* wrappedObject;
 
-	internal unsafe cNotionalSizeMaterial(NativeNotionalSizeMaterial* pObject)
-		: base((NativeNotionalSize*)pObject)
+	internal unsafe cNotionalSizeMaterial(CaltaZa.NotionalSizeMaterial* pObject)
+		: base((CaltaZa.NotionalSize*)pObject)
 	{
 	}
 
-	protected unsafe NativeNotionalSizeMaterial* getCastObject()
+	protected unsafe CaltaZa.NotionalSizeMaterial* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cNotionalSizeMaterial : cNotionalSize
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeNotionalSizeMaterial*)pWrappedObject;
+		wrappedObject = (CaltaZa.NotionalSizeMaterial*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cNotionalSizeUser : cNotionalSize
 {
-	private unsafe NativeNotionalSizeUser* wrappedObject;
+	private unsafe CaltaZa.NotionalSizeUser* wrappedObject;
 
-	internal unsafe cNotionalSizeUser(NativeNotionalSizeUser* pObject)
-		: base((NativeNotionalSize*)pObject)
+	internal unsafe cNotionalSizeUser(CaltaZa.NotionalSizeUser* pObject)
+		: base((CaltaZa.NotionalSize*)pObject)
 	{
 	}
 
-	protected unsafe NativeNotionalSizeUser* getCastObject()
+	protected unsafe CaltaZa.NotionalSizeUser* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cNotionalSizeUser : cNotionalSize
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeNotionalSizeUser*)pWrappedObject;
+		wrappedObject = (CaltaZa.NotionalSizeUser*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cNotionalSizeVariation : cObject
 {
-	internal unsafe cNotionalSizeVariation(NativeNotionalSizeVariation* pObject)
-		: base((NativeObject*)pObject)
+	internal unsafe cNotionalSizeVariation(CaltaZa.NotionalSizeVariation* pObject)
+		: base((CaltaZa.Object*)pObject)
 	{
 	}
 
-	protected unsafe NativeNotionalSizeVariation* getCastObject()
+	protected unsafe CaltaZa.NotionalSizeVariation* getCastObject()
 	{
-		return (NativeNotionalSizeVariation*)getWrappedObject();
+		return (CaltaZa.NotionalSizeVariation*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

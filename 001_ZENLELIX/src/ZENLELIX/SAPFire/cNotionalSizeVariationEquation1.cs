@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cNotionalSizeVariationEquation1 : cNotionalSizeVariation
 {
-	private unsafe NativeNotionalSizeVariationEquation1* wrappedObject;
+	private unsafe CaltaZa.NotionalSizeVariationEquation1* wrappedObject;
 
-	internal unsafe cNotionalSizeVariationEquation1(NativeNotionalSizeVariationEquation1* pObject)
-		: base((NativeNotionalSizeVariation*)pObject)
+	internal unsafe cNotionalSizeVariationEquation1(CaltaZa.NotionalSizeVariationEquation1* pObject)
+		: base((CaltaZa.NotionalSizeVariation*)pObject)
 	{
 	}
 
-	protected unsafe NativeNotionalSizeVariationEquation1* getCastObject()
+	protected unsafe CaltaZa.NotionalSizeVariationEquation1* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cNotionalSizeVariationEquation1 : cNotionalSizeVariation
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeNotionalSizeVariationEquation1*)pWrappedObject;
+		wrappedObject = (CaltaZa.NotionalSizeVariationEquation1*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -38,14 +38,14 @@ namespace ZENLELIX.SAPFire
     private cLocalAxes2D m_LocalAxes2DForCurvature;
 
 
-    private unsafe NativePipe* m_pObject;
+    private unsafe CaltaZa.Pipe* m_pObject;
 
     /// <summary>
     /// Constructor.
     /// </summary>
     /// <param name="pWrappedObject">Pointer to wrapped object.</param>
-    internal unsafe cPipe(NativePipe* pWrappedObject)
-      : base((NativeElement*)pWrappedObject)
+    internal unsafe cPipe(CaltaZa.Pipe* pWrappedObject)
+      : base((CaltaZa.Element*)pWrappedObject)
     {}
     
     #region Finalization
@@ -120,7 +120,7 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativePipe* getCastObject()
+    protected unsafe CaltaZa.Pipe* getCastObject()
     {
       return m_pObject;
     }
@@ -132,7 +132,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_pObject = (NativePipe*)pWrappedObject;
+      m_pObject = (CaltaZa.Pipe*)pWrappedObject;
     }
     #endregion
   }

@@ -7,7 +7,7 @@ namespace ZENLELIX.SAPFire
   /// </summary>
   public abstract class cPropFrame : cProperty
   {
-    internal unsafe cPropFrame(NativeFrameProperty* p) : base((NativeProperty*)p) { }
+    internal unsafe cPropFrame(CaltaZa.PropFrame* p) : base((CaltaZa.Property*)p) { }
 
     #region Finalization
     private void Clean() { }
@@ -37,9 +37,9 @@ namespace ZENLELIX.SAPFire
 
     #region overriden abstract methods
 
-    protected unsafe NativeFrameProperty* getCastObject()
+    protected unsafe CaltaZa.PropFrame* getCastObject()
     {
-      return (NativeFrameProperty*)getWrappedObject();
+      return (CaltaZa.PropFrame*)getWrappedObject();
     }
 
     #endregion

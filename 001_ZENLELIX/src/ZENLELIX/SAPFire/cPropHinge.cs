@@ -2,8 +2,8 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cPropHinge : cProperty
 {
-	internal unsafe cPropHinge(NativePropHinge* pObject)
-		: base((NativeProperty*)pObject)
+	internal unsafe cPropHinge(CaltaZa.PropHinge* pObject)
+		: base((CaltaZa.Property*)pObject)
 	{
 	}
 
@@ -11,9 +11,9 @@ public abstract class cPropHinge : cProperty
 	{
 	}
 
-	protected unsafe NativePropHinge* getCastObject()
+	protected unsafe CaltaZa.PropHinge* getCastObject()
 	{
-		return (NativePropHinge*)getWrappedObject();
+		return (CaltaZa.PropHinge*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

@@ -19,7 +19,7 @@ public abstract class cPropHingePf3DPMM : cPropHinge
 
 	private cCapacityDeform capacityDeform;
 
-	private unsafe NativePropHingePf3DPMM* wrappedObject;
+	private unsafe CaltaZa.PropHingePf3DPMM* wrappedObject;
 
 	public cStrengthLoss StrengthLoss
 	{
@@ -45,14 +45,14 @@ public abstract class cPropHingePf3DPMM : cPropHinge
 		}
 	}
 
-	internal unsafe cPropHingePf3DPMM(NativePropHingePf3DPMM* pObject)
-		: base((NativePropHinge*)pObject)
+	internal unsafe cPropHingePf3DPMM(CaltaZa.PropHingePf3DPMM* pObject)
+		: base((CaltaZa.PropHinge*)pObject)
 	{
 	}
 
-	protected unsafe NativePropHingePf3DPMM* getCastObject()
+	protected unsafe CaltaZa.PropHingePf3DPMM* getCastObject()
 	{
-		return (NativePropHingePf3DPMM*)getWrappedObject();
+		return (CaltaZa.PropHingePf3DPMM*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropHingePf3DPMMConcrete : cPropHingePf3DPMM
 {
-	private unsafe NativePropHingePf3DPMMConcrete* wrappedObject;
+	private unsafe CaltaZa.PropHingePf3DPMMConcrete* wrappedObject;
 
-	internal unsafe cPropHingePf3DPMMConcrete(NativePropHingePf3DPMMConcrete* pObject)
-		: base((NativePropHingePf3DPMM*)pObject)
+	internal unsafe cPropHingePf3DPMMConcrete(CaltaZa.PropHingePf3DPMMConcrete* pObject)
+		: base((CaltaZa.PropHingePf3DPMM*)pObject)
 	{
 	}
 
-	protected unsafe NativePropHingePf3DPMMConcrete* getCastObject()
+	protected unsafe CaltaZa.PropHingePf3DPMMConcrete* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropHingePf3DPMMConcrete : cPropHingePf3DPMM
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropHingePf3DPMMConcrete*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropHingePf3DPMMConcrete*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropHingePf3DPMMSteel : cPropHingePf3DPMM
 {
-	private unsafe NativePropHingePf3DPMMSteel* wrappedObject;
+	private unsafe CaltaZa.PropHingePf3DPMMSteel* wrappedObject;
 
-	internal unsafe cPropHingePf3DPMMSteel(NativePropHingePf3DPMMSteel* pObject)
-		: base((NativePropHingePf3DPMM*)pObject)
+	internal unsafe cPropHingePf3DPMMSteel(CaltaZa.PropHingePf3DPMMSteel* pObject)
+		: base((CaltaZa.PropHingePf3DPMM*)pObject)
 	{
 	}
 
-	protected unsafe NativePropHingePf3DPMMSteel* getCastObject()
+	protected unsafe CaltaZa.PropHingePf3DPMMSteel* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropHingePf3DPMMSteel : cPropHingePf3DPMM
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropHingePf3DPMMSteel*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropHingePf3DPMMSteel*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

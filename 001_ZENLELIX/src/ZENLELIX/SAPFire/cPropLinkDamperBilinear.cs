@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropLinkDamperBilinear : cPropLink
 {
-	private unsafe NativePropLinkDamperBilinear* wrappedObject;
+	private unsafe CaltaZa.PropLinkDamperBilinear* wrappedObject;
 
-	internal unsafe cPropLinkDamperBilinear(NativePropLinkDamperBilinear* pObject)
-		: base((NativePropLink*)pObject)
+	internal unsafe cPropLinkDamperBilinear(CaltaZa.PropLinkDamperBilinear* pObject)
+		: base((CaltaZa.PropLink*)pObject)
 	{
 	}
 
-	protected unsafe NativePropLinkDamperBilinear* getCastObject()
+	protected unsafe CaltaZa.PropLinkDamperBilinear* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropLinkDamperBilinear : cPropLink
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropLinkDamperBilinear*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropLinkDamperBilinear*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

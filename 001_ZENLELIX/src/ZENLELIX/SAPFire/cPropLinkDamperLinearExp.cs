@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropLinkDamperLinearExp : cPropLink
 {
-	private unsafe NativePropLinkDamperLinearExp* wrappedObject;
+	private unsafe CaltaZa.PropLinkDamperLinearExp* wrappedObject;
 
-	internal unsafe cPropLinkDamperLinearExp(NativePropLinkDamperLinearExp* pObject)
-		: base((NativePropLink*)pObject)
+	internal unsafe cPropLinkDamperLinearExp(CaltaZa.PropLinkDamperLinearExp* pObject)
+		: base((CaltaZa.PropLink*)pObject)
 	{
 	}
 
-	protected unsafe NativePropLinkDamperLinearExp* getCastObject()
+	protected unsafe CaltaZa.PropLinkDamperLinearExp* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropLinkDamperLinearExp : cPropLink
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropLinkDamperLinearExp*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropLinkDamperLinearExp*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropLinkDamperRingSpring : cPropLink
 {
-	private unsafe NativePropLinkDamperRingSpring* wrappedObject;
+	private unsafe CaltaZa.PropLinkDamperRingSpring* wrappedObject;
 
-	internal unsafe cPropLinkDamperRingSpring(NativePropLinkDamperRingSpring* pObject)
-		: base((NativePropLink*)pObject)
+	internal unsafe cPropLinkDamperRingSpring(CaltaZa.PropLinkDamperRingSpring* pObject)
+		: base((CaltaZa.PropLink*)pObject)
 	{
 	}
 
-	protected unsafe NativePropLinkDamperRingSpring* getCastObject()
+	protected unsafe CaltaZa.PropLinkDamperRingSpring* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropLinkDamperRingSpring : cPropLink
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropLinkDamperRingSpring*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropLinkDamperRingSpring*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

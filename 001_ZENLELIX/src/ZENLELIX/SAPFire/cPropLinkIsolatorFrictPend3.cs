@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cPropLinkIsolatorFrictPend3 : cPropLink
 {
-	private unsafe NativePropLinkIsolatorFrictPend3* wrappedObject;
+	private unsafe CaltaZa.PropLinkIsolatorFrictPend3* wrappedObject;
 
-	internal unsafe cPropLinkIsolatorFrictPend3(NativePropLinkIsolatorFrictPend3* pObject)
-		: base((NativePropLink*)pObject)
+	internal unsafe cPropLinkIsolatorFrictPend3(CaltaZa.PropLinkIsolatorFrictPend3* pObject)
+		: base((CaltaZa.PropLink*)pObject)
 	{
 	}
 
-	protected unsafe NativePropLinkIsolatorFrictPend3* getCastObject()
+	protected unsafe CaltaZa.PropLinkIsolatorFrictPend3* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cPropLinkIsolatorFrictPend3 : cPropLink
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropLinkIsolatorFrictPend3*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropLinkIsolatorFrictPend3*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

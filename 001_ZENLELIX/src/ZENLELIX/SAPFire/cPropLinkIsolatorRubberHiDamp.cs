@@ -8,14 +8,14 @@ public class cPropLinkIsolatorRubberHiDamp : cPropLink
 		IncrSecant
 	}
 
-	private unsafe NativePropLinkIsolatorRubberHiDamp* wrappedObject;
+	private unsafe CaltaZa.PropLinkIsolatorRubberHiDamp* wrappedObject;
 
-	internal unsafe cPropLinkIsolatorRubberHiDamp(NativePropLinkIsolatorRubberHiDamp* pObject)
-		: base((NativePropLink*)pObject)
+	internal unsafe cPropLinkIsolatorRubberHiDamp(CaltaZa.PropLinkIsolatorRubberHiDamp* pObject)
+		: base((CaltaZa.PropLink*)pObject)
 	{
 	}
 
-	protected unsafe NativePropLinkIsolatorRubberHiDamp* getCastObject()
+	protected unsafe CaltaZa.PropLinkIsolatorRubberHiDamp* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -27,7 +27,7 @@ public class cPropLinkIsolatorRubberHiDamp : cPropLink
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativePropLinkIsolatorRubberHiDamp*)pWrappedObject;
+		wrappedObject = (CaltaZa.PropLinkIsolatorRubberHiDamp*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

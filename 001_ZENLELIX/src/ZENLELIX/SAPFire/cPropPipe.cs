@@ -2,8 +2,8 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cPropPipe : cProperty
 {
-	internal unsafe cPropPipe(global::NativeHandle2* nativeObject)
-		: base((global::NativeProperty*)nativeObject)
+	internal unsafe cPropPipe(global::CaltaZa.PropPipe* nativeObject)
+		: base((global::CaltaZa.Property*)nativeObject)
 	{
 	}
 
@@ -11,9 +11,9 @@ public abstract class cPropPipe : cProperty
 	{
 	}
 
-	protected unsafe global::NativeHandle2* getCastObject()
+	protected unsafe global::CaltaZa.PropPipe* getCastObject()
 	{
-		return (global::NativeHandle2*)base.getWrappedObject();
+		return (global::CaltaZa.PropPipe*)base.getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

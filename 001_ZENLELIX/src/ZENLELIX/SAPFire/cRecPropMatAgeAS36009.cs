@@ -10,14 +10,14 @@ public class cRecPropMatAgeAS36009 : cRecPropMatAge
 		EnvTropical
 	}
 
-	private unsafe NativeRecPropMatAgeAS36009* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeAS36009* wrappedObject;
 
-	internal unsafe cRecPropMatAgeAS36009(NativeRecPropMatAgeAS36009* pObject)
+	internal unsafe cRecPropMatAgeAS36009(CaltaZa.RecPropMatAgeAS36009* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeAS36009* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeAS36009* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -29,7 +29,7 @@ public class cRecPropMatAgeAS36009 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeAS36009*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeAS36009*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -8,14 +8,14 @@ public class cRecPropMatAgeAci209r92 : cRecPropMatAge
 		Steam = 2
 	}
 
-	private unsafe NativeRecPropMatAgeAci209r92* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeAci209r92* wrappedObject;
 
-	internal unsafe cRecPropMatAgeAci209r92(NativeRecPropMatAgeAci209r92* pObject)
+	internal unsafe cRecPropMatAgeAci209r92(CaltaZa.RecPropMatAgeAci209r92* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeAci209r92* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeAci209r92* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -27,7 +27,7 @@ public class cRecPropMatAgeAci209r92 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeAci209r92*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeAci209r92*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,8 +2,8 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatAgeCebFip : cRecPropMatAge {
-        private unsafe global::NativeRecPropMatAgeCebFip* nativeObject;
-        internal unsafe cRecPropMatAgeCebFip(global::NativeRecPropMatAgeCebFip* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatAgeCebFip* nativeObject;
+        internal unsafe cRecPropMatAgeCebFip(global::CaltaZa.RecPropMatAgeCebFip* pNative) : 
                 base(((global::NativeRecord88*)(pNative))) {
         }
         
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire {
             Grade3 = 3,
         }
         
-        protected unsafe global::NativeRecPropMatAgeCebFip* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatAgeCebFip* getCastObject() {
             return this.nativeObject;
         }
         
@@ -27,7 +27,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatAgeCebFip*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatAgeCebFip*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -19,14 +19,14 @@ public class cRecPropMatAgeCebFip10 : cRecPropMatAge
 		x52_5R
 	}
 
-	private unsafe NativeRecPropMatAgeCebFip10* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeCebFip10* wrappedObject;
 
-	internal unsafe cRecPropMatAgeCebFip10(NativeRecPropMatAgeCebFip10* pObject)
+	internal unsafe cRecPropMatAgeCebFip10(CaltaZa.RecPropMatAgeCebFip10* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeCebFip10* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeCebFip10* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -38,7 +38,7 @@ public class cRecPropMatAgeCebFip10 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeCebFip10*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeCebFip10*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

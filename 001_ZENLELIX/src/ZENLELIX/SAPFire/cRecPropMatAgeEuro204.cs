@@ -16,14 +16,14 @@ public class cRecPropMatAgeEuro204 : cRecPropMatAge
 		CementClassS
 	}
 
-	private unsafe NativeRecPropMatAgeEuro204* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeEuro204* wrappedObject;
 
-	internal unsafe cRecPropMatAgeEuro204(NativeRecPropMatAgeEuro204* pObject)
+	internal unsafe cRecPropMatAgeEuro204(CaltaZa.RecPropMatAgeEuro204* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeEuro204* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeEuro204* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -35,7 +35,7 @@ public class cRecPropMatAgeEuro204 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeEuro204*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeEuro204*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

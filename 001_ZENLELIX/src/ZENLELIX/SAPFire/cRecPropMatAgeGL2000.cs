@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cRecPropMatAgeGL2000 : cRecPropMatAge
 {
-	private unsafe NativeRecPropMatAgeGL2000* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeGL2000* wrappedObject;
 
-	internal unsafe cRecPropMatAgeGL2000(NativeRecPropMatAgeGL2000* pObject)
+	internal unsafe cRecPropMatAgeGL2000(CaltaZa.RecPropMatAgeGL2000* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeGL2000* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeGL2000* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cRecPropMatAgeGL2000 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeGL2000*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeGL2000*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

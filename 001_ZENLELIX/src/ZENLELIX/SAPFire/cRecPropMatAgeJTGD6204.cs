@@ -2,14 +2,14 @@ namespace ZENLELIX.SAPFire;
 
 public class cRecPropMatAgeJTGD6204 : cRecPropMatAge
 {
-	private unsafe NativeRecPropMatAgeJTGD6204* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeJTGD6204* wrappedObject;
 
-	internal unsafe cRecPropMatAgeJTGD6204(NativeRecPropMatAgeJTGD6204* pObject)
+	internal unsafe cRecPropMatAgeJTGD6204(CaltaZa.RecPropMatAgeJTGD6204* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeJTGD6204* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeJTGD6204* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -21,7 +21,7 @@ public class cRecPropMatAgeJTGD6204 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeJTGD6204*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeJTGD6204*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -12,14 +12,14 @@ public class cRecPropMatAgeNZS31016 : cRecPropMatAge
 		x52_5R
 	}
 
-	private unsafe NativeRecPropMatAgeNZS31016* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeNZS31016* wrappedObject;
 
-	internal unsafe cRecPropMatAgeNZS31016(NativeRecPropMatAgeNZS31016* pObject)
+	internal unsafe cRecPropMatAgeNZS31016(CaltaZa.RecPropMatAgeNZS31016* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeNZS31016* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeNZS31016* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -31,7 +31,7 @@ public class cRecPropMatAgeNZS31016 : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeNZS31016*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeNZS31016*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -6,7 +6,7 @@ public class cRecPropMatAgeUser : cRecPropMatAge
 
 	private cNotionalSizeVariation notionalSizeVariationShrinkage;
 
-	private unsafe NativeRecPropMatAgeUser* wrappedObject;
+	private unsafe CaltaZa.RecPropMatAgeUser* wrappedObject;
 
 	public cNotionalSizeVariation NotionalSizeVariationShrinkage
 	{
@@ -24,12 +24,12 @@ public class cRecPropMatAgeUser : cRecPropMatAge
 		}
 	}
 
-	internal unsafe cRecPropMatAgeUser(NativeRecPropMatAgeUser* pObject)
+	internal unsafe cRecPropMatAgeUser(CaltaZa.RecPropMatAgeUser* pObject)
 		: base((NativeRecord88*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatAgeUser* getCastObject()
+	protected unsafe CaltaZa.RecPropMatAgeUser* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -41,7 +41,7 @@ public class cRecPropMatAgeUser : cRecPropMatAge
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatAgeUser*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatAgeUser*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatElastic : cRecPropMaterial {
-        private unsafe global::NativeRecPropMatElastic* nativeObject;
-        internal unsafe cRecPropMatElastic(global::NativeRecPropMatElastic* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatElastic* nativeObject;
+        internal unsafe cRecPropMatElastic(global::CaltaZa.RecPropMatElastic* pNative) : 
                 base(((global::NativeRecord32*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatElastic* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatElastic* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatElastic*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatElastic*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

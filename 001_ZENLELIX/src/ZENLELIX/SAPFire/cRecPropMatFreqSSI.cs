@@ -9,14 +9,14 @@ public class cRecPropMatFreqSSI : cRecPropMaterial
 		StrainDepUser
 	}
 
-	private unsafe NativeRecPropMatFreqSSI* wrappedObject;
+	private unsafe CaltaZa.RecPropMatFreqSSI* wrappedObject;
 
-	internal unsafe cRecPropMatFreqSSI(NativeRecPropMatFreqSSI* pObject)
+	internal unsafe cRecPropMatFreqSSI(CaltaZa.RecPropMatFreqSSI* pObject)
 		: base((NativeRecord32*)pObject)
 	{
 	}
 
-	protected unsafe NativeRecPropMatFreqSSI* getCastObject()
+	protected unsafe CaltaZa.RecPropMatFreqSSI* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -28,7 +28,7 @@ public class cRecPropMatFreqSSI : cRecPropMaterial
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeRecPropMatFreqSSI*)pWrappedObject;
+		wrappedObject = (CaltaZa.RecPropMatFreqSSI*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatHeat : cRecPropMaterial {
-        private unsafe global::NativeRecPropMatHeat* nativeObject;
-        internal unsafe cRecPropMatHeat(global::NativeRecPropMatHeat* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatHeat* nativeObject;
+        internal unsafe cRecPropMatHeat(global::CaltaZa.RecPropMatHeat* pNative) : 
                 base(((global::NativeRecord32*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatHeat* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatHeat* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatHeat*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatHeat*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

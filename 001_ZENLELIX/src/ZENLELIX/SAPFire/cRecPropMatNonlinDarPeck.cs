@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatNonlinDarPeck : cRecPropMatNonlin {
-        private unsafe global::NativeRecPropMatNonlinDarPeck* nativeObject;
-        internal unsafe cRecPropMatNonlinDarPeck(global::NativeRecPropMatNonlinDarPeck* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatNonlinDarPeck* nativeObject;
+        internal unsafe cRecPropMatNonlinDarPeck(global::CaltaZa.RecPropMatNonlinDarPeck* pNative) : 
                 base(((global::NativeRecord40*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatNonlinDarPeck* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatNonlinDarPeck* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatNonlinDarPeck*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatNonlinDarPeck*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

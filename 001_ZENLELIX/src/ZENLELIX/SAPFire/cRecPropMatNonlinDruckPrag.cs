@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatNonlinDruckPrag : cRecPropMatNonlin {
-        private unsafe global::NativeRecPropMatNonlinDruckPrag* nativeObject;
-        internal unsafe cRecPropMatNonlinDruckPrag(global::NativeRecPropMatNonlinDruckPrag* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatNonlinDruckPrag* nativeObject;
+        internal unsafe cRecPropMatNonlinDruckPrag(global::CaltaZa.RecPropMatNonlinDruckPrag* pNative) : 
                 base(((global::NativeRecord40*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatNonlinDruckPrag* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatNonlinDruckPrag* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatNonlinDruckPrag*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatNonlinDruckPrag*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

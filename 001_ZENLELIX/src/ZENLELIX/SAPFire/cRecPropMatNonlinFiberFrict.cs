@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropMatNonlinFiberFrict : cRecPropMatNonlin {
-        private unsafe global::NativeRecPropMatNonlinFiberFrict* nativeObject;
-        internal unsafe cRecPropMatNonlinFiberFrict(global::NativeRecPropMatNonlinFiberFrict* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatNonlinFiberFrict* nativeObject;
+        internal unsafe cRecPropMatNonlinFiberFrict(global::CaltaZa.RecPropMatNonlinFiberFrict* pNative) : 
                 base(((global::NativeRecord40*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatNonlinFiberFrict* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatNonlinFiberFrict* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatNonlinFiberFrict*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatNonlinFiberFrict*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

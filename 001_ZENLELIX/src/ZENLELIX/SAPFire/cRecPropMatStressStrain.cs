@@ -3,8 +3,8 @@ namespace ZENLELIX.SAPFire {
     
     public class cRecPropMatStressStrain : cRecPropMaterial {
         private cCurveMaterial curveMaterial;
-        private unsafe global::NativeRecPropMatStressStrain* nativeObject;
-        internal unsafe cRecPropMatStressStrain(global::NativeRecPropMatStressStrain* pNative) : 
+        private unsafe global::CaltaZa.RecPropMatStressStrain* nativeObject;
+        internal unsafe cRecPropMatStressStrain(global::CaltaZa.RecPropMatStressStrain* pNative) : 
                 base(((global::NativeRecord32*)(pNative))) {
         }
         
@@ -17,7 +17,7 @@ namespace ZENLELIX.SAPFire {
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeRecPropMatStressStrain* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropMatStressStrain* getCastObject() {
             return this.nativeObject;
         }
         
@@ -26,7 +26,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropMatStressStrain*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropMatStressStrain*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

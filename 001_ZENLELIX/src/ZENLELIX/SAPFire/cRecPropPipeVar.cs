@@ -2,9 +2,9 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cRecPropPipeVar : cObject {
-        private unsafe global::NativeRecPropPipeVar* nativeObject;
-        internal unsafe cRecPropPipeVar(global::NativeRecPropPipeVar* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.RecPropPipeVar* nativeObject;
+        internal unsafe cRecPropPipeVar(global::CaltaZa.RecPropPipeVar* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
@@ -23,7 +23,7 @@ namespace ZENLELIX.SAPFire {
             NonprismAbs = 2,
         }
         
-        protected unsafe global::NativeRecPropPipeVar* getCastObject() {
+        protected unsafe global::CaltaZa.RecPropPipeVar* getCastObject() {
             return this.nativeObject;
         }
         
@@ -32,7 +32,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeRecPropPipeVar*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.RecPropPipeVar*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -84,7 +84,7 @@ namespace ZENLELIX.SAPFire
         string sSource = null;
         string sMessage = null;
         cLogItem pLogItem = null;
-        cListener pListener1 = null;
+        ProgressReporter pListener1 = null;
         System.Exception exception = null;
         pListener1 = pAnalysisModel.Callback;
         try
@@ -168,7 +168,7 @@ namespace ZENLELIX.SAPFire
            {
               numTagRunTargetStart++;
               copyResultsToTarget(numTagRunTargetStart, folderTarget, 0, folder);
-              pAnalysisModel.Job.RunOrderMerge(ref numTagRunTargetStart, pAnalysisModelSource);
+              pAnalysisModel.Job.ExternalRunMerge(ref numTagRunTargetStart, pAnalysisModelSource);
            }
            else
            {
@@ -177,7 +177,7 @@ namespace ZENLELIX.SAPFire
                   numTagRunTargetStart++;
                   copyResultsToTarget(numTagRunTargetStart, folderTarget, nTagRunSource, folder);
               }
-              pAnalysisModel.Job.RunOrderMerge(ref numTagRun, pAnalysisModelSource);
+              pAnalysisModel.Job.ExternalRunMerge(ref numTagRun, pAnalysisModelSource);
            }
 
            pAnalysisModel.NumTagRun = numTagRunTargetStart;
@@ -185,7 +185,7 @@ namespace ZENLELIX.SAPFire
            //  Update model metadata.
 
            updateModelMetadata( pAnalysisModelSource, pAnalysisModel );
-           pAnalysisModel.Job.JobStatusSet();
+           pAnalysisModel.Job.ParallelRunFinalize();
            pAnalysisModel.WriteSelf();
         }
         catch (System.Exception exception1)
@@ -204,6 +204,12 @@ namespace ZENLELIX.SAPFire
            }
         }
         GC.KeepAlive(this);
+     }
+
+     // The merged results were solved with the source model's solver.
+     private void updateModelMetadata( cAnalysisModel pAnalysisModelSource, cAnalysisModel pAnalysisModel )
+     {
+        pAnalysisModel.TypeSolver = pAnalysisModelSource.TypeSolver;
      }
 
      // ***********************************************************************

@@ -69,29 +69,47 @@ namespace ZENLELIX.SAPFire
             }
         }
 
+        internal override void Run(cAnalysisModel pAnalysisModel)
+        {
+            InitializeRun(pAnalysisModel);
+            List<int> orderSequential = new List<int>();
+            List<List<int>> orderParallel = new List<List<int>>();
+            if (!GetOrder(pAnalysisModel, ref orderSequential, ref orderParallel))
+            {
+                // Without an order every case set to run is its own job.
+                orderSequential = caseListToRun(pAnalysisModel);
+                orderParallel = orderSequential.ConvertAll(jcase => new List<int> { jcase });
+            }
+            RunJobs(pAnalysisModel, orderParallel, orderSequential, numJob);
+            if (SaveAfterRun)
+                FinalizeRun(pAnalysisModel);
+            else
+                pAnalysisModel.Job.ParallelRunFinalize();
+        }
+
         protected void InitializeRun(cAnalysisModel pAnalysisModel)
         {
             pAnalysisModel.ExitCode = 0;
-            pAnalysisModel.Job.b();
+            pAnalysisModel.Job.ParallelRunInit();
             GC.KeepAlive(this);
         }
 
         protected void FinalizeRun(cAnalysisModel pAnalysisModel)
         {
-            pAnalysisModel.Job.a();
+            pAnalysisModel.Job.ParallelRunFinalize();
             pAnalysisModel.WriteSelf();
             GC.KeepAlive(this);
         }
 
         internal static void SetJobIndex(cAnalysisModel pAnalysisModel1, int iJobID)
         {
-            pAnalysisModel1.Job.a(ref iJobID);
+            pAnalysisModel1.Job.ParallelRunSetup(ref iJobID);
             pAnalysisModel1.RemoveLogItemAll();
         }
 
         internal static void MergeJobLogs(cAnalysisModel pAnalysisModel1, cAnalysisModel pAnalysisModel2, int iJobID)
         {
-            pAnalysisModel2.Job.b(ref iJobID, pAnalysisModel1);
+            pAnalysisModel2.Job.ParallelRunMerge(ref iJobID, pAnalysisModel1);
             cScheduler.MergeMessageLog(pAnalysisModel1, pAnalysisModel2);
         }
 

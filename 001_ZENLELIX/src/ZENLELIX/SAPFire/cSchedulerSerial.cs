@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 
 namespace ZENLELIX.SAPFire
 {
@@ -61,6 +62,20 @@ namespace ZENLELIX.SAPFire
         }
 
         return;
+     }
+
+     internal override void Run(cAnalysisModel pAnalysisModel)
+     {
+        pAnalysisModel.ExitCode = 0;
+        pAnalysisModel.Job.ParallelRunInit();
+        List<int> listCase = caseListToRun(pAnalysisModel);
+        List<List<int>> listJob = new List<List<int>>();
+        if (listCase.Count > 0)
+           listJob.Add(listCase);
+        RunJobs(pAnalysisModel, listJob, listCase, 1);
+        pAnalysisModel.Job.ParallelRunFinalize();
+        if (SaveAfterRun)
+           pAnalysisModel.WriteSelf();
      }
 
      // ***********************************************************************

@@ -34,7 +34,7 @@ public class cShell : cElement
 
 	private cLocalAxes2D localAxes2D;
 
-	private unsafe NativeShell* wrappedObject;
+	private unsafe CaltaZa.Shell* wrappedObject;
 
 	public cLocalAxes2D LocalAxes2D
 	{
@@ -52,8 +52,8 @@ public class cShell : cElement
 		}
 	}
 
-	internal unsafe cShell(NativeShell* pObject)
-		: base((NativeElement*)pObject)
+	internal unsafe cShell(CaltaZa.Shell* pObject)
+		: base((CaltaZa.Element*)pObject)
 	{
 	}
 
@@ -61,7 +61,7 @@ public class cShell : cElement
 	{
 	}
 
-	protected unsafe NativeShell* getCastObject()
+	protected unsafe CaltaZa.Shell* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -73,7 +73,7 @@ public class cShell : cElement
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeShell*)pWrappedObject;
+		wrappedObject = (CaltaZa.Shell*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

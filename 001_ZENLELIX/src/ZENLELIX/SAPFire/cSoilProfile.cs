@@ -1,6 +1,5 @@
 using ZENLELIX.SAPFire;
-using ZENLELIX.SAPFire.Common;
-using ZENLELIX.ServiceWire;
+using ServiceWire;
 using Microsoft.VisualBasic;
 
 namespace ZENLELIX.SAPFire
@@ -14,7 +13,7 @@ namespace ZENLELIX.SAPFire
       RigidBase = 2
     }
 
-    private unsafe global::SoilProfileNative* m_SP_;
+    private unsafe global::CaltaZa.SoilProfile* m_SP_;
 
     #region Protected Methods
 
@@ -42,7 +41,7 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cSoilProfile(global::SoilProfileNative* l)
+    internal unsafe cSoilProfile(global::CaltaZa.SoilProfile* l)
     : base((global::ValueRecord88*) l)
     {
     }
@@ -57,7 +56,7 @@ namespace ZENLELIX.SAPFire
     }
 
     #region Protected Properties
-    protected unsafe global::SoilProfileNative* getCastObject()
+    protected unsafe global::CaltaZa.SoilProfile* getCastObject()
     {
       unsafe
       {
@@ -72,7 +71,7 @@ namespace ZENLELIX.SAPFire
 
         protected override unsafe void setWrappedObject(void* pWrappedObject)
     {
-      m_SP_ = (global::SoilProfileNative*)pWrappedObject;
+      m_SP_ = (global::CaltaZa.SoilProfile*)pWrappedObject;
     }
 
     #endregion

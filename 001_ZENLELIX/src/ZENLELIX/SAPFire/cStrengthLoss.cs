@@ -2,8 +2,8 @@ namespace ZENLELIX.SAPFire;
 
 public abstract class cStrengthLoss : cObject
 {
-	internal unsafe cStrengthLoss(NativeStrengthLoss* pObject)
-		: base((NativeObject*)pObject)
+	internal unsafe cStrengthLoss(CaltaZa.StrengthLoss* pObject)
+		: base((CaltaZa.Object*)pObject)
 	{
 	}
 
@@ -11,9 +11,9 @@ public abstract class cStrengthLoss : cObject
 	{
 	}
 
-	protected unsafe NativeStrengthLoss* getCastObject()
+	protected unsafe CaltaZa.StrengthLoss* getCastObject()
 	{
-		return (NativeStrengthLoss*)getWrappedObject();
+		return (CaltaZa.StrengthLoss*)getWrappedObject();
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,10 +2,10 @@ namespace ZENLELIX.SAPFire;
 
 public class cStrengthLossDependentP : cStrengthLoss
 {
-	private unsafe NativeStrengthLossDependentP* wrappedObject;
+	private unsafe CaltaZa.StrengthLossDependentP* wrappedObject;
 
-	internal unsafe cStrengthLossDependentP(NativeStrengthLossDependentP* pObject)
-		: base((NativeStrengthLoss*)pObject)
+	internal unsafe cStrengthLossDependentP(CaltaZa.StrengthLossDependentP* pObject)
+		: base((CaltaZa.StrengthLoss*)pObject)
 	{
 	}
 
@@ -13,7 +13,7 @@ public class cStrengthLossDependentP : cStrengthLoss
 	{
 	}
 
-	protected unsafe NativeStrengthLossDependentP* getCastObject()
+	protected unsafe CaltaZa.StrengthLossDependentP* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -25,7 +25,7 @@ public class cStrengthLossDependentP : cStrengthLoss
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeStrengthLossDependentP*)pWrappedObject;
+		wrappedObject = (CaltaZa.StrengthLossDependentP*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

@@ -2,10 +2,10 @@ namespace ZENLELIX.SAPFire;
 
 public class cStrengthLossIndependent : cStrengthLoss
 {
-	private unsafe NativeStrengthLossIndependent* wrappedObject;
+	private unsafe CaltaZa.StrengthLossIndependent* wrappedObject;
 
-	internal unsafe cStrengthLossIndependent(NativeStrengthLossIndependent* pObject)
-		: base((NativeStrengthLoss*)pObject)
+	internal unsafe cStrengthLossIndependent(CaltaZa.StrengthLossIndependent* pObject)
+		: base((CaltaZa.StrengthLoss*)pObject)
 	{
 	}
 
@@ -13,7 +13,7 @@ public class cStrengthLossIndependent : cStrengthLoss
 	{
 	}
 
-	protected unsafe NativeStrengthLossIndependent* getCastObject()
+	protected unsafe CaltaZa.StrengthLossIndependent* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -25,7 +25,7 @@ public class cStrengthLossIndependent : cStrengthLoss
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeStrengthLossIndependent*)pWrappedObject;
+		wrappedObject = (CaltaZa.StrengthLossIndependent*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

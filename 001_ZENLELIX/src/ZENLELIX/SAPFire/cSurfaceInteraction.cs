@@ -2,9 +2,9 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cSurfaceInteraction : cObject {
-        private unsafe global::NativeSurfaceInteraction* nativeObject;
-        internal unsafe cSurfaceInteraction(global::NativeSurfaceInteraction* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.SurfaceInteraction* nativeObject;
+        internal unsafe cSurfaceInteraction(global::CaltaZa.SurfaceInteraction* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
@@ -18,7 +18,7 @@ namespace ZENLELIX.SAPFire {
             AtPointsAndLines = 3,
         }
         
-        protected unsafe global::NativeSurfaceInteraction* getCastObject() {
+        protected unsafe global::CaltaZa.SurfaceInteraction* getCastObject() {
             return this.nativeObject;
         }
         
@@ -27,7 +27,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeSurfaceInteraction*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.SurfaceInteraction*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cTemperatureMaterial : cObject {
-        private unsafe global::NativeTemperatureMaterial* nativeObject;
-        internal unsafe cTemperatureMaterial(global::NativeTemperatureMaterial* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.TemperatureMaterial* nativeObject;
+        internal unsafe cTemperatureMaterial(global::CaltaZa.TemperatureMaterial* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeTemperatureMaterial* getCastObject() {
+        protected unsafe global::CaltaZa.TemperatureMaterial* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeTemperatureMaterial*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.TemperatureMaterial*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -5,15 +5,15 @@ namespace ZENLELIX.SAPFire {
         private cVehicleWidthProfile firstWidthProfile;
         private cVehicleWidthProfile secondWidthProfile;
         private cVehicleLoadUnit loadUnit;
-        private unsafe global::NativeVehicleLoadAxle* nativeObject;
-        internal unsafe cVehicleLoadAxle(global::NativeVehicleLoadAxle* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.VehicleLoadAxle* nativeObject;
+        internal unsafe cVehicleLoadAxle(global::CaltaZa.VehicleLoadAxle* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeVehicleLoadAxle* getCastObject() {
+        protected unsafe global::CaltaZa.VehicleLoadAxle* getCastObject() {
             return this.nativeObject;
         }
         
@@ -22,7 +22,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeVehicleLoadAxle*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.VehicleLoadAxle*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

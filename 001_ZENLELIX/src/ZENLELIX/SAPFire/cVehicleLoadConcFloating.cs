@@ -3,9 +3,9 @@ namespace ZENLELIX.SAPFire {
     
     public class cVehicleLoadConcFloating : cObject {
         private cVehicleWidthProfile widthProfile;
-        private unsafe global::NativeVehicleLoadConcFloating* nativeObject;
-        internal unsafe cVehicleLoadConcFloating(global::NativeVehicleLoadConcFloating* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.VehicleLoadConcFloating* nativeObject;
+        internal unsafe cVehicleLoadConcFloating(global::CaltaZa.VehicleLoadConcFloating* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
             AllButSuperMoment = 3,
         }
         
-        protected unsafe global::NativeVehicleLoadConcFloating* getCastObject() {
+        protected unsafe global::CaltaZa.VehicleLoadConcFloating* getCastObject() {
             return this.nativeObject;
         }
         
@@ -28,7 +28,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeVehicleLoadConcFloating*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.VehicleLoadConcFloating*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cVehicleLoadUnit : cObject {
-        private unsafe global::NativeVehicleLoadUnit* nativeObject;
-        internal unsafe cVehicleLoadUnit(global::NativeVehicleLoadUnit* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.VehicleLoadUnit* nativeObject;
+        internal unsafe cVehicleLoadUnit(global::CaltaZa.VehicleLoadUnit* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeVehicleLoadUnit* getCastObject() {
+        protected unsafe global::CaltaZa.VehicleLoadUnit* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeVehicleLoadUnit*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.VehicleLoadUnit*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

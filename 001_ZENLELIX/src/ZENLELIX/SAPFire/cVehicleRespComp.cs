@@ -9,10 +9,10 @@ public abstract class cVehicleRespComp : cObject
 		SuperMom
 	}
 
-	private unsafe NativeVehicleRespComp* wrappedObject;
+	private unsafe CaltaZa.VehicleRespComp* wrappedObject;
 
-	internal unsafe cVehicleRespComp(NativeVehicleRespComp* pObject)
-		: base((NativeObject*)pObject)
+	internal unsafe cVehicleRespComp(CaltaZa.VehicleRespComp* pObject)
+		: base((CaltaZa.Object*)pObject)
 	{
 	}
 
@@ -20,7 +20,7 @@ public abstract class cVehicleRespComp : cObject
 	{
 	}
 
-	protected unsafe NativeVehicleRespComp* getCastObject()
+	protected unsafe CaltaZa.VehicleRespComp* getCastObject()
 	{
 		return wrappedObject;
 	}
@@ -32,7 +32,7 @@ public abstract class cVehicleRespComp : cObject
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
 	{
-		wrappedObject = (NativeVehicleRespComp*)pWrappedObject;
+		wrappedObject = (CaltaZa.VehicleRespComp*)pWrappedObject;
 	}
 
 	protected override void Dispose(bool disposing)

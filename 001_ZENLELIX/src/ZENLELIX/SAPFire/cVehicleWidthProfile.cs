@@ -2,15 +2,15 @@ namespace ZENLELIX.SAPFire {
     
     
     public class cVehicleWidthProfile : cObject {
-        private unsafe global::NativeVehicleWidthProfile* nativeObject;
-        internal unsafe cVehicleWidthProfile(global::NativeVehicleWidthProfile* pNative) : 
-                base(((global::NativeObject*)(pNative))) {
+        private unsafe global::CaltaZa.VehicleWidthProfile* nativeObject;
+        internal unsafe cVehicleWidthProfile(global::CaltaZa.VehicleWidthProfile* pNative) : 
+                base(((global::CaltaZa.Object*)(pNative))) {
         }
         
         private void releaseManaged() {
         }
         
-        protected unsafe global::NativeVehicleWidthProfile* getCastObject() {
+        protected unsafe global::CaltaZa.VehicleWidthProfile* getCastObject() {
             return this.nativeObject;
         }
         
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {
-            this.nativeObject = ((global::NativeVehicleWidthProfile*)(pWrappedObject));
+            this.nativeObject = ((global::CaltaZa.VehicleWidthProfile*)(pWrappedObject));
         }
         
         protected override void Dispose([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing) {

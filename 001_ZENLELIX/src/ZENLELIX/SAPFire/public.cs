@@ -25,6 +25,32 @@ namespace ZENLELIX.SAPFire
         void HandleError(int iTagRun, string sMsg, int kMsg);
     }
 
+    public interface ICallback
+    {
+        void AdviseBegin(int iTagRun);
+
+        void AdviseFinalize(int iTagRun, int kComplete);
+
+        void AdviseUpdateMax(int iTagRun, int iProgressMax);
+
+        [return: MarshalAs(UnmanagedType.U1)]
+        bool AdviseUpdateAndCheckCancel(int iTagRun, int iProgressCurrent, string sMsg, int kMsg, int kCancel);
+
+        void AdvisePostMessage(int iTagRun, string sMsg, int kMsg);
+
+        void AdviseEnd(int iTagRun, int kComplete, string sMsg, int kMsg);
+
+        [return: MarshalAs(UnmanagedType.U1)]
+        bool AdviseCheckCancel(int iTagRun, int kCancel);
+
+        void HandleError(int iTagRun, string sMsg, int kMsg);
+    }
+
+    public interface ICallbackResponse
+    {
+        void FrameResponseExternalResults(int iHandle, System.Collections.Generic.IList<double> rResult, System.Collections.Generic.IList<int> kResultCode, int iSize, System.Collections.Generic.IList<double> rRestart, int iRestart, int kIterationMax, int kIterationTotal, int iElapsedSeconds, double rTotalProgress, ref int iAbort, int nSegmentX, int nIntegrationPoint, int nSegmentZ, ref int nSegmentSize);
+    }
+
     [StructLayout(LayoutKind.Sequential, Size = 8)]
     [NativeCppClass]
     [CLSCompliant(false)]

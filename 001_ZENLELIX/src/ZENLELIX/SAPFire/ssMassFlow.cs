@@ -8,7 +8,7 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public abstract class cMassFlow : cObject
     {
-        internal unsafe cMassFlow(NativeMassFlow* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        internal unsafe cMassFlow(CaltaZa.MassFlow* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -17,9 +17,9 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cMassFlow.
         /// </summary>
         /// <returns>The wrapped GoSAP_cMassFlow object.</returns>
-        protected unsafe NativeMassFlow* getCastObject()
+        protected unsafe CaltaZa.MassFlow* getCastObject()
         {
-            return (NativeMassFlow*)getWrappedObject();
+            return (CaltaZa.MassFlow*)getWrappedObject();
         }
 
         #region IDisposable Implementation
@@ -54,8 +54,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cMassFlowJoint : cMassFlow
     {
-        private unsafe NativeMassFlowJoint* m_pWrappedObject;
-        internal unsafe cMassFlowJoint(NativeMassFlowJoint* pWrappedObject) : base((NativeMassFlow*)pWrappedObject) { }
+        private unsafe CaltaZa.MassFlowJoint* m_pWrappedObject;
+        internal unsafe cMassFlowJoint(CaltaZa.MassFlowJoint* pWrappedObject) : base((CaltaZa.MassFlow*)pWrappedObject) { }
         #region Private Methods
 
         private void NotOverloaded() { }
@@ -65,7 +65,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cMassFlowJoint.
         /// </summary>
         /// <returns>The wrapped GoSAP_cMassFlowJoint object.</returns>
-        protected unsafe new NativeMassFlowJoint* getCastObject()
+        protected unsafe new CaltaZa.MassFlowJoint* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -83,7 +83,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeMassFlowJoint*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.MassFlowJoint*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

@@ -8,7 +8,7 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public abstract class cNotionalSize : cObject
     {
-        internal unsafe cNotionalSize(NativeNotionalSize* pWrappedObject) : base((NativeObject*)pWrappedObject) { }
+        internal unsafe cNotionalSize(CaltaZa.NotionalSize* pWrappedObject) : base((CaltaZa.Object*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -16,9 +16,9 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cNotionalSize.
         /// </summary>
         /// <returns>The wrapped GoSAP_cNotionalSize object.</returns>
-        protected unsafe NativeNotionalSize* getCastObject()
+        protected unsafe CaltaZa.NotionalSize* getCastObject()
         {
-            return (NativeNotionalSize*)getWrappedObject();
+            return (CaltaZa.NotionalSize*)getWrappedObject();
         }
 
         #region IDisposable Implementation
@@ -53,8 +53,8 @@ namespace ZENLELIX.SAPFire
     /// </summary>
     public class cNotionalSizeAuto : cNotionalSize
     {
-        private unsafe NativeNotionalSizeAuto* m_pWrappedObject;
-        internal unsafe cNotionalSizeAuto(NativeNotionalSizeAuto* pWrappedObject) : base((NativeNotionalSize*)pWrappedObject) { }
+        private unsafe CaltaZa.NotionalSizeAuto* m_pWrappedObject;
+        internal unsafe cNotionalSizeAuto(CaltaZa.NotionalSizeAuto* pWrappedObject) : base((CaltaZa.NotionalSize*)pWrappedObject) { }
         #region Private Methods
         private void NotOverloaded() { }
         #endregion
@@ -63,7 +63,7 @@ namespace ZENLELIX.SAPFire
         /// Get the wrapped object cast as an GoSAP_cNotionalSizeAuto.
         /// </summary>
         /// <returns>The wrapped GoSAP_cNotionalSizeAuto object.</returns>
-        protected unsafe new NativeNotionalSizeAuto* getCastObject()
+        protected unsafe new CaltaZa.NotionalSizeAuto* getCastObject()
         {
             return m_pWrappedObject;
         }
@@ -81,7 +81,7 @@ namespace ZENLELIX.SAPFire
         /// <param name="pWrappedObject">The object to be wrapped.</param>
         protected override unsafe void setWrappedObject(void* pWrappedObject)
         {
-            m_pWrappedObject = (NativeNotionalSizeAuto*)pWrappedObject;
+            m_pWrappedObject = (CaltaZa.NotionalSizeAuto*)pWrappedObject;
         }
         #region IDisposable Implementation
         /// <summary>

@@ -39,7 +39,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrengthMeanConcreteAS36009(ref rAgeCurr, ref rStrengthMean28, ref rCoeffStrengthADayConc,
+           rTempRetn = ZenlelixGo.Go_rStrengthMeanConcreteAS36009(ref rAgeCurr, ref rStrengthMean28, ref rCoeffStrengthADayConc,
              ref rCoeffStrengthBetaConc,
              ref rFactorScale);
         }
@@ -81,7 +81,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rModulusConcreteAS36009(ref rAgeCurr, ref rModulus28, 
+           rTempRetn = ZenlelixGo.Go_rModulusConcreteAS36009(ref rAgeCurr, ref rModulus28, 
              ref rCoeffStrengthADayConc, ref rCoeffStrengthBetaConc,
              ref rFactorScale);
         }
@@ -117,7 +117,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrainShrinkageConcreteAS36009(ref rAgeCurr, ref rStrengthMean28,
+           rTempRetn = ZenlelixGo.Go_rStrainShrinkageConcreteAS36009(ref rAgeCurr, ref rStrengthMean28,
              ref rNotionalSize, ref kTypeEnv,
              ref rBasicDyringShrinkageStrain,
              ref rFactorScale);
@@ -159,7 +159,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rCoeffCreepConcreteAS36009(ref rAgeCurr, ref rAgeLoad, ref rStrengthMean28,
+           rTempRetn = ZenlelixGo.Go_rCoeffCreepConcreteAS36009(ref rAgeCurr, ref rAgeLoad, ref rStrengthMean28,
              ref rNotionalSize, ref kTypeEnv,
              ref rBasicCreepCoeff, ref nTerms, 
              ref rFactorScale);

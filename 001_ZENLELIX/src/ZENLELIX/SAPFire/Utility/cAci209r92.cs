@@ -29,7 +29,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrengthMeanConcreteAci209r92(ref rAgeCurr, ref rStrengthMean28, 
+           rTempRetn = ZenlelixGo.Go_rStrengthMeanConcreteAci209r92(ref rAgeCurr, ref rStrengthMean28, 
              ref rCoeffStrengthADayConc, ref rCoeffStrengthBetaConc, ref rFactorScale);
         }
         catch (System.Exception exception)
@@ -60,7 +60,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rModulusConcreteAci209r92(ref rAgeCurr, ref rModulus28,
+           rTempRetn = ZenlelixGo.Go_rModulusConcreteAci209r92(ref rAgeCurr, ref rModulus28,
              ref rCoeffStrengthADayConc, ref rCoeffStrengthBetaConc, ref rFactorScale);
         }
         catch (System.Exception exception)
@@ -93,7 +93,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrainShrinkageConcreteAci209r92(ref rAgeCurr, ref rAgeStart, 
+           rTempRetn = ZenlelixGo.Go_rStrainShrinkageConcreteAci209r92(ref rAgeCurr, ref rAgeStart, 
              ref rNotionalSize, ref rRelHumidity, ref rAgeMoistCuringConc, ref rSlumpNormConc, 
              ref rFinesConc, ref rCementContentLbYd3Conc, ref rAirContentConc, 
              ref kTypeCuringConc, ref rFactorScale);
@@ -127,7 +127,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rCoeffCreepConcreteAci209r92(ref rAgeCurr, ref rAgeLoad, 
+           rTempRetn = ZenlelixGo.Go_rCoeffCreepConcreteAci209r92(ref rAgeCurr, ref rAgeLoad, 
              ref rNotionalSize, ref rRelHumidity, ref rSlumpNormConc, ref rFinesConc, 
              ref rAirContentConc, ref kTypeCuringConc, ref nTerms, ref rFactorScale);
         }

@@ -1,5 +1,3 @@
-using ZENLELIX.CommonMath;
-using ZENLELIX.SAPFire.Common;
 using System;
 
 namespace ZENLELIX.SAPFire.Utility

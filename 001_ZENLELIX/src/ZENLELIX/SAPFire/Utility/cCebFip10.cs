@@ -42,7 +42,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrengthMeanConcreteCebFip10(ref rAgeCurr, ref rStrengthMean28,
+           rTempRetn = ZenlelixGo.Go_rStrengthMeanConcreteCebFip10(ref rAgeCurr, ref rStrengthMean28,
              ref kTypeCement, ref kGradeLightConc, 
              ref rFactorScale);
         }
@@ -87,7 +87,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rModulusConcreteCebFip10(ref rAgeCurr, ref rModulus28, ref rStrengthMean28,
+           rTempRetn = ZenlelixGo.Go_rModulusConcreteCebFip10(ref rAgeCurr, ref rModulus28, ref rStrengthMean28,
              ref kTypeCement, ref kGradeLightConc,
              ref rFactorScale);
         }
@@ -136,7 +136,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rStrainShrinkageConcreteCebFip10(ref rAgeCurr, ref rAgeStart,
+           rTempRetn = ZenlelixGo.Go_rStrainShrinkageConcreteCebFip10(ref rAgeCurr, ref rAgeStart,
              ref rStrengthMean28, ref rNotionalSize, ref rRelHumidity,
              ref kTypeCement, ref kGradeLightConc, 
              ref rFactorScale);
@@ -191,7 +191,7 @@ namespace ZENLELIX.SAPFire.Utility
         double rTempRetn = 0.0;
         try
         {
-           rTempRetn = ZENLELIX.ZenlelixGo.Go_rCoeffCreepConcreteCebFip10(ref rAgeCurr, ref rAgeLoad,
+           rTempRetn = ZenlelixGo.Go_rCoeffCreepConcreteCebFip10(ref rAgeCurr, ref rAgeLoad,
              ref rStrengthMean28, ref rNotionalSize, ref rRelHumidity, ref rDensityOvendryNormConc,
              ref kTypeCement, ref kGradeLightConc, ref nTerms,
              ref rFactorScale);

@@ -1,6 +1,4 @@
 using System;
-using ZENLELIX.CommonMath;
-using ZENLELIX.SAPFire.Common;
 
 namespace ZENLELIX.SAPFire.Utility
 {
