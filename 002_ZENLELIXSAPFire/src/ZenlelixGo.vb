@@ -1132,12 +1132,11 @@ Public Class ZenlelixGo
     End Sub
 
     ''' <summary>
-    ''' VBByRefStr passes each String as an ANSI buffer and copies the buffer back into the caller's
-    ''' String variable after the call. The variable may therefore be replaced even when it is only
-    ''' meant as input. A literal argument goes through a temporary, so that copy-back is lost.
+    ''' Each String goes to the engine as an ANSI buffer, its length following as a separate argument.
+    ''' Nothing is copied back into the caller's String variable.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStaticLin(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nLoadDim As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseStaticLin(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nLoadDim As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1146,14 +1145,14 @@ Public Class ZenlelixGo
     ''' entry point lookup.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStaticHyper(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer)
+    Public Shared Sub Go_JobCaseStaticHyper(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer)
     End Sub
 
     ''' <summary>
     ''' nJoint comes before jcase. A swap between these two Integers compiles.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseCenterOfRigidity(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nJoint As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseCenterOfRigidity(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nJoint As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1168,7 +1167,7 @@ Public Class ZenlelixGo
     ''' nLoadDim.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStaticLinMulti(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nLoadDim As Integer, ByRef nStepOut As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseStaticLinMulti(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nLoadDim As Integer, ByRef nStepOut As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1177,7 +1176,7 @@ Public Class ZenlelixGo
     ''' error.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStaticNonlin02(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef jJointRA1 As Integer, ByRef jDofRA1 As Integer, ByRef rDispRA1 As Double, ByRef nLoadDim As Integer, ByRef nDispDim As Integer, ByRef kLoadControl As Integer, ByRef kUnloadControl As Integer, ByRef kNonlinGeom As Integer, ByRef bSaveInitial As Boolean, ByRef bSaveInitialPerStage As Boolean, ByRef bSaveFirstEvent As Boolean, ByRef bSaveEveryEvent As Boolean, ByRef bSaveMaxMin As Boolean, ByRef bSaveSlopeChange As Boolean, ByRef bSavePositiveOnly As Boolean, ByRef nSaveMin As Integer, ByRef nSaveMinDays As Integer, ByRef nSaveMax As Integer, ByRef nStepTotalMax As Integer, ByRef nStepNullMax As Integer, ByRef nIterationMax As Integer, ByRef nstage As Integer, ByRef rDispTarget As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseStaticNonlin02(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef jJointRA1 As Integer, ByRef jDofRA1 As Integer, ByRef rDispRA1 As Double, ByRef nLoadDim As Integer, ByRef nDispDim As Integer, ByRef kLoadControl As Integer, ByRef kUnloadControl As Integer, ByRef kNonlinGeom As Integer, ByRef bSaveInitial As Boolean, ByRef bSaveInitialPerStage As Boolean, ByRef bSaveFirstEvent As Boolean, ByRef bSaveEveryEvent As Boolean, ByRef bSaveMaxMin As Boolean, ByRef bSaveSlopeChange As Boolean, ByRef bSavePositiveOnly As Boolean, ByRef nSaveMin As Integer, ByRef nSaveMinDays As Integer, ByRef nSaveMax As Integer, ByRef nStepTotalMax As Integer, ByRef nStepNullMax As Integer, ByRef nIterationMax As Integer, ByRef nstage As Integer, ByRef rDispTarget As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1186,7 +1185,7 @@ Public Class ZenlelixGo
     ''' every value after kNonlinGeom.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStaticNonlin01(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef jJointRA1 As Integer, ByRef jDofRA1 As Integer, ByRef rDispRA1 As Double, ByRef nLoadDim As Integer, ByRef nDispDim As Integer, ByRef kLoadControl As Integer, ByRef kUnloadControl As Integer, ByRef kNonlinGeom As Integer, ByRef bNonlinFramePlimit As Boolean, ByRef bNonlinFrameHinge As Boolean, ByRef bNonlinPipePlimit As Boolean, ByRef bNonlinPipeHinge As Boolean, ByRef bNonlinCablePlimit As Boolean, ByRef bNonlinNllinkElastic As Boolean, ByRef bNonlinNllinkOther As Boolean, ByRef bSaveInitial As Boolean, ByRef bSaveInitialPerStage As Boolean, ByRef bSaveFirstEvent As Boolean, ByRef bSaveEveryEvent As Boolean, ByRef bSaveMaxMin As Boolean, ByRef bSaveSlopeChange As Boolean, ByRef bSavePositiveOnly As Boolean, ByRef nSaveMin As Integer, ByRef nSaveMinDays As Integer, ByRef nSaveMax As Integer, ByRef nStepTotalMax As Integer, ByRef nStepNullMax As Integer, ByRef nIterationMax As Integer, ByRef nstage As Integer, ByRef rDispTarget As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseStaticNonlin01(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef jJointRA1 As Integer, ByRef jDofRA1 As Integer, ByRef rDispRA1 As Double, ByRef nLoadDim As Integer, ByRef nDispDim As Integer, ByRef kLoadControl As Integer, ByRef kUnloadControl As Integer, ByRef kNonlinGeom As Integer, ByRef bNonlinFramePlimit As Boolean, ByRef bNonlinFrameHinge As Boolean, ByRef bNonlinPipePlimit As Boolean, ByRef bNonlinPipeHinge As Boolean, ByRef bNonlinCablePlimit As Boolean, ByRef bNonlinNllinkElastic As Boolean, ByRef bNonlinNllinkOther As Boolean, ByRef bSaveInitial As Boolean, ByRef bSaveInitialPerStage As Boolean, ByRef bSaveFirstEvent As Boolean, ByRef bSaveEveryEvent As Boolean, ByRef bSaveMaxMin As Boolean, ByRef bSaveSlopeChange As Boolean, ByRef bSavePositiveOnly As Boolean, ByRef nSaveMin As Integer, ByRef nSaveMinDays As Integer, ByRef nSaveMax As Integer, ByRef nStepTotalMax As Integer, ByRef nStepNullMax As Integer, ByRef nIterationMax As Integer, ByRef nstage As Integer, ByRef rDispTarget As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1268,7 +1267,7 @@ Public Class ZenlelixGo
     ''' nModeMax comes before nModeMin. Swapped values compile without complaint.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseModal(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nLoadDim As Integer, ByRef kTypeMode As Integer, ByRef nModeMax As Integer, ByRef nModeMin As Integer, ByRef bResidualMass As Boolean, ByRef rFreqCycShift As Double, ByRef rFreqCycCutoff As Double, ByRef rTolRelEigen As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseModal(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nLoadDim As Integer, ByRef kTypeMode As Integer, ByRef nModeMax As Integer, ByRef nModeMin As Integer, ByRef bResidualMass As Boolean, ByRef rFreqCycShift As Double, ByRef rFreqCycCutoff As Double, ByRef rTolRelEigen As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1315,7 +1314,7 @@ Public Class ZenlelixGo
     ''' aCaseStaticLen, aCaseModeLen.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseSpectrum(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStatic As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kCombMode As Integer, ByRef kCombDir As Integer, ByRef rCombDir As Double, ByRef rFreqCyc1 As Double, ByRef rFreqCyc2 As Double, ByRef rDuration As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStaticLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseSpectrum(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStatic As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kCombMode As Integer, ByRef kCombDir As Integer, ByRef rCombDir As Double, ByRef rFreqCyc1 As Double, ByRef rFreqCyc2 As Double, ByRef rDuration As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStaticLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
@@ -1326,14 +1325,14 @@ Public Class ZenlelixGo
     ''' kType comes before nStepOut. Two Strings are followed by two lengths.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistModalLin(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistModalLin(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
     ''' nIterationMaxUpper comes before nIterationMaxLower. rSubstepMax comes before rSubstepMin.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistModalNonlin(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef nIterationMaxUpper As Integer, ByRef nIterationMaxLower As Integer, ByRef rStepOut As Double, ByRef rPeriodStatic As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeEnergy As Double, ByRef rFactorConverge As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistModalNonlin(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef nIterationMaxUpper As Integer, ByRef nIterationMaxLower As Integer, ByRef rStepOut As Double, ByRef rPeriodStatic As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeEnergy As Double, ByRef rFactorConverge As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
@@ -1346,14 +1345,14 @@ Public Class ZenlelixGo
     ''' the compiler.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectLin(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectLin(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
     ''' nSubstep and kPaddingTransient are Integers around rStepOut and rPaddingTransient.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectLinFreq(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef nSubstep As Integer, ByRef kPaddingTransient As Integer, ByRef rPaddingTransient As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectLinFreq(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef nSubstep As Integer, ByRef kPaddingTransient As Integer, ByRef rPaddingTransient As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1361,7 +1360,7 @@ Public Class ZenlelixGo
     ''' nRatioTerms is the only count beside rWaveCompRatioRA2.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectLinFreqSSI(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef nSubstep As Integer, ByRef kPaddingTransient As Integer, ByRef rPaddingTransient As Double, ByRef iTagSoilProfile As Integer, ByRef iControlPointLayer As Integer, ByRef nLayerHalfspace As Integer, ByRef rSoilElevation As Double, ByRef rControlPointX As Double, ByRef rControlPointY As Double, ByRef rRadius As Double, ByRef kTypeWave As Integer, ByRef bWaveR As Boolean, ByRef bWaveSV As Boolean, ByRef bWaveP As Boolean, ByRef bWaveSH As Boolean, ByRef bWaveL As Boolean, ByRef rAngleSV As Double, ByRef rAngleP As Double, ByRef rAngleSH As Double, ByRef rAngleWithX As Double, ByRef nRatioTerms As Integer, ByRef rWaveCompRatioRA2 As Double, ByRef bUseFreqInterp As Boolean, ByRef nFreqIncr As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMaxConsidered As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectLinFreqSSI(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kType As Integer, ByRef nStepOut As Integer, ByRef rStepOut As Double, ByRef nSubstep As Integer, ByRef kPaddingTransient As Integer, ByRef rPaddingTransient As Double, ByRef iTagSoilProfile As Integer, ByRef iControlPointLayer As Integer, ByRef nLayerHalfspace As Integer, ByRef rSoilElevation As Double, ByRef rControlPointX As Double, ByRef rControlPointY As Double, ByRef rRadius As Double, ByRef kTypeWave As Integer, ByRef bWaveR As Boolean, ByRef bWaveSV As Boolean, ByRef bWaveP As Boolean, ByRef bWaveSH As Boolean, ByRef bWaveL As Boolean, ByRef rAngleSV As Double, ByRef rAngleP As Double, ByRef rAngleSH As Double, ByRef rAngleWithX As Double, ByRef nRatioTerms As Integer, ByRef rWaveCompRatioRA2 As Double, ByRef bUseFreqInterp As Boolean, ByRef nFreqIncr As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMaxConsidered As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1371,7 +1370,7 @@ Public Class ZenlelixGo
     ''' points.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectNonlin01(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectNonlin01(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1379,7 +1378,7 @@ Public Class ZenlelixGo
     ''' place where this list differs from Go_JobCaseHistDirectNonlin01.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectNonlin02(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef bDynMovingMass As Boolean, ByRef nDynStat As Integer, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectNonlin02(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef bDynMovingMass As Boolean, ByRef nDynStat As Integer, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1388,21 +1387,21 @@ Public Class ZenlelixGo
     ''' flags.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseHistDirectNonlin(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCasePrev As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef bNonlinFramePlimit As Boolean, ByRef bNonlinFrameHinge As Boolean, ByRef bNonlinPipePlimit As Boolean, ByRef bNonlinPipeHinge As Boolean, ByRef bNonlinCablePlimit As Boolean, ByRef bNonlinNllinkElastic As Boolean, ByRef bNonlinNllinkOther As Boolean, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseHistDirectNonlin(ByRef iModel As Integer, ByVal acase As String, ByVal aCasePrev As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef kTypeIntegrate As Integer, ByRef nStepOut As Integer, ByRef kNonlinGeom As Integer, ByRef bNonlinFramePlimit As Boolean, ByRef bNonlinFrameHinge As Boolean, ByRef bNonlinPipePlimit As Boolean, ByRef bNonlinPipeHinge As Boolean, ByRef bNonlinCablePlimit As Boolean, ByRef bNonlinNllinkElastic As Boolean, ByRef bNonlinNllinkOther As Boolean, ByRef nIterationMax As Integer, ByRef rStepOut As Double, ByRef rTheta1 As Double, ByRef rTheta2 As Double, ByRef rTheta3 As Double, ByRef rGamma0 As Double, ByRef rGamma1 As Double, ByRef rGamma2 As Double, ByRef rBeta0 As Double, ByRef rBeta1 As Double, ByRef rBeta2 As Double, ByRef rSubstepMax As Double, ByRef rSubstepMin As Double, ByRef rTolRelConvergeForce As Double, ByRef rTolRelConvergeDefor As Double, ByRef rTolRelEventForce As Double, ByRef rTolRelEventDefor As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCasePrevLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
     ''' nMode comes before rTolRelEigen, with two Strings and two lengths.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseBuckling(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nLoadDim As Integer, ByRef nMode As Integer, ByRef rTolRelEigen As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseBuckling(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nLoadDim As Integer, ByRef nMode As Integer, ByRef rTolRelEigen As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
     ''' There is a single frequency Double, rFreqCyc, before jcase.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseUDSS(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nLoadDim As Integer, ByRef rFreqCyc As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseUDSS(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nLoadDim As Integer, ByRef rFreqCyc As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1410,11 +1409,11 @@ Public Class ZenlelixGo
     ''' compiler cannot tell the two apart at a call site.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseCyclicDirect(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef nFreqIncr As Integer, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCaseCyclicDirect(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef nFreqIncr As Integer, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCasePsdDirect(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseMode As String, ByRef nLoadDim As Integer, ByRef nFreqIncr As Integer, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
+    Public Shared Sub Go_JobCasePsdDirect(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByVal aCaseMode As String, ByRef nLoadDim As Integer, ByRef nFreqIncr As Integer, ByRef nFreqExtra As Integer, ByRef nFreqFract As Integer, ByRef rFreqMin As Double, ByRef rFreqMax As Double, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer, ByVal aCaseModeLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1453,14 +1452,14 @@ Public Class ZenlelixGo
     End Sub
 
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseBridgeInfline(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseBridgeInfline(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
     ''' nlane comes before nAssign. Both are Integers between the Strings and jcase.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseMovingLoad(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aCaseStiff As String, ByRef nlane As Integer, ByRef nAssign As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
+    Public Shared Sub Go_JobCaseMovingLoad(ByRef iModel As Integer, ByVal acase As String, ByVal aCaseStiff As String, ByRef nlane As Integer, ByRef nAssign As Integer, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer, ByVal aCaseStiffLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1489,7 +1488,7 @@ Public Class ZenlelixGo
     ''' This call has only one String, so only one length follows kFatal.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseExternalResults(ByRef iModel As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef acase As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer)
+    Public Shared Sub Go_JobCaseExternalResults(ByRef iModel As Integer, ByVal acase As String, ByRef jcase As Integer, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aCaseLen As Integer)
     End Sub
 
     ''' <summary>
@@ -1597,7 +1596,7 @@ Public Class ZenlelixGo
     ''' argument, passed by value.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_JobCaseStageLabelOutput(ByRef iModel As Integer, ByRef jcase As Integer, ByRef iStage As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aLabelOutput As String, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aLabelOutputLen As Integer)
+    Public Shared Sub Go_JobCaseStageLabelOutput(ByRef iModel As Integer, ByRef jcase As Integer, ByRef iStage As Integer, ByVal aLabelOutput As String, ByRef kError As Integer, ByRef kFatal As Integer, ByVal aLabelOutputLen As Integer)
     End Sub
 
     ''' <summary>
@@ -2072,6 +2071,6 @@ Public Class ZenlelixGo
     ''' is near the end, and its length comes last, after kError.
     ''' </summary>
     <DllImport("ZenlelixGo.dll", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)> _
-    Public Shared Sub Go_TimeDomainMatch(ByRef maxIter As Integer, ByRef tol As Double, ByRef gamma As Double, ByRef iModelIn As Integer, ByRef a1In As Double, ByRef a2In As Double, ByRef f1In As Double, ByRef f2In As Double, ByRef scaleFlag As Integer, ByRef scalePeriod As Double, ByRef dtFlag As Integer, ByRef evMin As Double, ByRef groupSize As Integer, ByRef maxFreqIn As Double, ByRef freqBandMin As Double, ByRef freqBandMax As Double, ByRef nPole1 As Integer, ByRef iModPGA As Integer, ByRef iSeed As Integer, ByRef ranFactor As Double, ByRef freqMatchMin As Double, ByRef freqMatchMax As Double, ByRef flag2 As Integer, ByRef scale1 As Double, ByRef nFreqIn As Integer, ByRef dampIn As Double, ByRef freqIn As Double, ByRef minTimeIn As Double, ByRef maxTimeIn As Double, ByRef targetIn As Double, ByRef nPtsIn As Integer, ByRef nAdded As Integer, ByRef dtIn As Double, ByRef accIn As Double, ByRef nPtsOutDim As Integer, ByRef nPtsOut As Integer, ByRef nb_save As Integer, ByRef accOut As Double, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef aModelFilename As String, ByRef kError As Integer, ByVal aModelFilenameLen As Integer)
+    Public Shared Sub Go_TimeDomainMatch(ByRef maxIter As Integer, ByRef tol As Double, ByRef gamma As Double, ByRef iModelIn As Integer, ByRef a1In As Double, ByRef a2In As Double, ByRef f1In As Double, ByRef f2In As Double, ByRef scaleFlag As Integer, ByRef scalePeriod As Double, ByRef dtFlag As Integer, ByRef evMin As Double, ByRef groupSize As Integer, ByRef maxFreqIn As Double, ByRef freqBandMin As Double, ByRef freqBandMax As Double, ByRef nPole1 As Integer, ByRef iModPGA As Integer, ByRef iSeed As Integer, ByRef ranFactor As Double, ByRef freqMatchMin As Double, ByRef freqMatchMax As Double, ByRef flag2 As Integer, ByRef scale1 As Double, ByRef nFreqIn As Integer, ByRef dampIn As Double, ByRef freqIn As Double, ByRef minTimeIn As Double, ByRef maxTimeIn As Double, ByRef targetIn As Double, ByRef nPtsIn As Integer, ByRef nAdded As Integer, ByRef dtIn As Double, ByRef accIn As Double, ByRef nPtsOutDim As Integer, ByRef nPtsOut As Integer, ByRef nb_save As Integer, ByRef accOut As Double, ByVal aModelFilename As String, ByRef kError As Integer, ByVal aModelFilenameLen As Integer)
     End Sub
 End Class

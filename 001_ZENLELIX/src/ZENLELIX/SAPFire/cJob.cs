@@ -1331,7 +1331,7 @@ ZenlelixGo.Go_JobCaseGetDepends(ref modelTag,ref jcase,ref jcaseStiff,ref jcaseP
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
-if(caseCode!=cConstant.ErrorCaseNone)throw cRequestException.CreateFromRequestCode(caseCode);
+if(caseCode!=cConstant.ErrorCaseNone)throw cCaseException.CreateFromCaseCode(caseCode);
 GC.KeepAlive(this);}
 
 public void CaseGetType(ref int jcase,ref int kTypeCase)
@@ -1343,7 +1343,7 @@ ZenlelixGo.Go_JobCaseGetType(ref modelTag,ref jcase,ref kTypeCase,ref caseCode,r
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
-if(caseCode!=cConstant.ErrorCaseNone)throw cRequestException.CreateFromRequestCode(caseCode);
+if(caseCode!=cConstant.ErrorCaseNone)throw cCaseException.CreateFromCaseCode(caseCode);
 GC.KeepAlive(this);}
 
 public void CaseGetStageSteps(ref int jcase,ref int iStage,ref int j1Step,ref int j2Step)
