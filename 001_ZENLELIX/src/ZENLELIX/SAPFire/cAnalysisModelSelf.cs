@@ -208,9 +208,13 @@ namespace ZENLELIX.SAPFire
             throw new cException(cException.eExceptionType.GENERIC, "Analysis of run " + cScheduler.tagRunNameCompose(pCore.iTagRun) + " ended with exit code " + p.ExitCode + ".");
           }
         }
+        int nDone;
         lock (stackCore)
+        {
           stackCore.Push(pCore);
-        pCallback.UpdateProgress(stackCore.Count, "Run " + cScheduler.tagRunNameCompose(pCore.iTagRun) + " complete.", 0, 0);
+          nDone = stackCore.Count;
+        }
+        pCallback.UpdateProgress(nDone, "Run " + cScheduler.tagRunNameCompose(pCore.iTagRun) + " complete.", 0, 0);
       }
       finally
       {

@@ -891,6 +891,7 @@ namespace ZENLELIX.SAPFire
    finally
    {
     pCallback.EndAdvise(pAnalysisModel.ExitCode, pAnalysisModel.ExitCode == 0 ? "Analysis complete." : "Analysis not complete.", 0);
+    pCallback.FinalizeAdviseWith(pAnalysisModel.ExitCode);
     StopCallbackService();
    }
    GC.KeepAlive(this);

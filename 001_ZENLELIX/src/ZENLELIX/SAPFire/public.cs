@@ -25,25 +25,11 @@ namespace ZENLELIX.SAPFire
         void HandleError(int iTagRun, string sMsg, int kMsg);
     }
 
-    public interface ICallback
+    /// <summary>
+    /// The caller's progress and cancel callback; the callback service hands every call on to it.
+    /// </summary>
+    public interface ICallback : ICallbackService
     {
-        void AdviseBegin(int iTagRun);
-
-        void AdviseFinalize(int iTagRun, int kComplete);
-
-        void AdviseUpdateMax(int iTagRun, int iProgressMax);
-
-        [return: MarshalAs(UnmanagedType.U1)]
-        bool AdviseUpdateAndCheckCancel(int iTagRun, int iProgressCurrent, string sMsg, int kMsg, int kCancel);
-
-        void AdvisePostMessage(int iTagRun, string sMsg, int kMsg);
-
-        void AdviseEnd(int iTagRun, int kComplete, string sMsg, int kMsg);
-
-        [return: MarshalAs(UnmanagedType.U1)]
-        bool AdviseCheckCancel(int iTagRun, int kCancel);
-
-        void HandleError(int iTagRun, string sMsg, int kMsg);
     }
 
     public interface ICallbackResponse
