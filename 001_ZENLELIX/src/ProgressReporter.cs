@@ -377,7 +377,7 @@ internal class ProgressReporter : IDisposable
         {
             if (timer != null)
             {
-                AutoResetEvent autoResetEvent = new AutoResetEvent(false);
+                using AutoResetEvent autoResetEvent = new AutoResetEvent(false);
                 timer.Change(-1, -1);
                 timer.Dispose(autoResetEvent);
                 autoResetEvent.WaitOne();

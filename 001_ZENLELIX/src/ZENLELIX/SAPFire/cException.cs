@@ -492,6 +492,10 @@ namespace ZENLELIX.SAPFire
       {
         lo = new cElementException(eType.Dimension);
       }
+      else if (inError == 1)
+      {
+        lo = new cElementException(eType.Type);
+      }
       else if (inError == 2)
       {
         lo = new cElementException(eType.Number);
