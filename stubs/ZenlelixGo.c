@@ -11,6 +11,7 @@
      Time-domain match: the output record is the input record.
    - Settings: machine cores, 2048 MB, memory-mapped IO on; SAPFIRE_NUM_THREADS,
      SAPFIRE_FILESIZE_MB and SAPFIRE_MEMORYMAPPEDFILE override the used value. */
+#include <pthread.h>
 #include <stdlib.h>
 #include <string.h>
 #include <unistd.h>
@@ -119,16 +120,26 @@ R1(RespPipeHingeiCurveInterp, 20) R1(RespPipeHingerFactorInterp, 21)
 /* ---- the case table, per model tag */
 typedef struct { char name[256]; int type, dep[3], run, status; } Case; /* dep: stiffness, previous, mode */
 typedef struct { int tag, n; Case *c; } Model;
-static Model *models;
+static Model **models;
 static int nmodels;
+static pthread_mutex_t lock = PTHREAD_MUTEX_INITIALIZER;
 
+/* the model of this tag, added when new; the jobs of a parallel run reach the table at once, so it is
+   locked, and each model stays where it is when the table grows */
 static Model *model(I tag)
 {
-  for (int i = 0; i < nmodels; i++)
-    if (models[i].tag == *tag) return &models[i];
-  models = realloc(models, (nmodels + 1) * sizeof *models);
-  models[nmodels] = (Model){*tag, 0, NULL};
-  return &models[nmodels++];
+  Model *m = NULL;
+  pthread_mutex_lock(&lock);
+  for (int i = 0; i < nmodels && !m; i++)
+    if (models[i]->tag == *tag) m = models[i];
+  if (!m) {
+    m = calloc(1, sizeof *m);
+    m->tag = *tag;
+    models = realloc(models, (nmodels + 1) * sizeof *models);
+    models[nmodels++] = m;
+  }
+  pthread_mutex_unlock(&lock);
+  return m;
 }
 static Case *get(I tag, I j) { Model *m = model(tag); return *j >= 1 && *j <= m->n ? &m->c[*j - 1] : NULL; }
 static int done(I tag, I j) { Case *c = get(tag, j); return c && c->status == kStatusCaseComplete; }
