@@ -855,7 +855,7 @@ void Go_JobShellLayerResponse(I iModel, D rResultShellLayerRA4, I kRespRA1, I jE
   D rLocLayerRA1, D rAngleLayerRA1, D rLoc2DRA2, I i2ResultRequestRA1, I kTypeRequestRA1, I jCaseRequestRA1,
   I j1StepRequestRA1, I j2StepRequestRA1, D rPhaseRequestRA1, I kErrorRequestRA1, I kTypeCombRA1,
   I i2CombassCombRA1, I kCaseCombassRA1, I jCaseCombassRA1, I j1StepCombassRA1, I j2StepCombassRA1,
-  D rMultCombasRA1s, I nResp, I nLocLayer, I nLoc, I nResult, I nRequest, I nComb, I nCombass, I jMode,
+  D rMultCombassRA1, I nResp, I nLocLayer, I nLoc, I nResult, I nRequest, I nComb, I nCombass, I jMode,
   I kErrorElem, I kFatal)
 {
   req(iModel, jCaseRequestRA1, 1, kErrorRequestRA1, nRequest);
@@ -875,7 +875,7 @@ void Go_JobPlaneResponse(I iModel, D rResultPlaneRA4, I kRespRA1, I jElemRA1, D 
 void Go_JobSolidResponse(I iModel, D rResultSolidRA4, I kRespRA1, I jElemRA1, D rLoc3DRA2, D rAngle3DRA2,
   I i2ResultRequestRA1, I kTypeRequestRA1, I jCaseRequestRA1, I j1StepRequestRA1, I j2StepRequestRA1,
   D rPhaseRequestRA1, I kErrorRequestRA1, I kTypeCombRA1, I i2CombassCombRA1, I kCaseCombassRA1,
-  I jCaseCombassRA1, I j1StepCombasRA1s, I j2StepCombassRA1, D rMultCombassRA1, I nResp, I nLoc, I nResult,
+  I jCaseCombassRA1, I j1StepCombassRA1, I j2StepCombassRA1, D rMultCombassRA1, I nResp, I nLoc, I nResult,
   I nElem, I nRequest, I nComb, I nCombass, I jMode, I kErrorElem, I kFatal)
 {
   req(iModel, jCaseRequestRA1, 1, kErrorRequestRA1, nRequest);
