@@ -11,7 +11,7 @@ internal struct NativeBlock
     {
         if (block != null)
         {
-            Module1.a(block, target, 1);
+            Module1.CopyBlocks(block, target, 1);
         }
     }
 }

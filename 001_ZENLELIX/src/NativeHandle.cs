@@ -9,6 +9,6 @@ internal struct NativeHandle
     [SpecialName]
     public unsafe static void Free(NativeHandle* handle)
     {
-        Module1.afk(handle);
+        Module1.ClearHandle(handle);
     }
 }

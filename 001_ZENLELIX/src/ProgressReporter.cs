@@ -38,8 +38,8 @@ internal class ProgressReporter : IDisposable
         cHandle* ptr = nativeHandle;
         if (ptr != null)
         {
-            Module1.afk((NativeHandle*)ptr);
-            Module1.a(ptr, 8uL);
+            Module1.ClearHandle((NativeHandle*)ptr);
+            Module1.FreeHandle(ptr, 8uL);
         }
         nativeHandle = null;
     }
@@ -258,7 +258,7 @@ internal class ProgressReporter : IDisposable
         return result;
     }
 
-    internal void HandleError2(string pMsg, int kMsg)
+    internal void HandleError(string pMsg, int kMsg)
     {
         if (callbackService != null)
         {

@@ -193,7 +193,7 @@ namespace ZENLELIX.SAPFire
 
     public unsafe bool CanCloneSelfForResponseRecovery()
     {
-      int hResult = Module1.cc(pCastObject);
+      int hResult = Module1.CanCloneSelf(pCastObject);
 
       bool bResult;
       if (hResult < 0)
@@ -207,7 +207,7 @@ namespace ZENLELIX.SAPFire
 
     public void Run()
     {
-      Module1.h();
+      Module1.PrepareRun();
       pScheduler.Run(this);
     }
 
@@ -237,7 +237,7 @@ namespace ZENLELIX.SAPFire
 
     public void HandleError(string sMsg, int kMsg)
     {
-      pCallback.HandleError2(sMsg, kMsg);
+      pCallback.HandleError(sMsg, kMsg);
       GC.KeepAlive(this);
     }
 
@@ -250,7 +250,7 @@ namespace ZENLELIX.SAPFire
 
     internal unsafe void CommitNativeState()
     {
-      Module1.cb(pCastObject);
+      Module1.CommitNativeState(pCastObject);
       GC.KeepAlive(this);
     }
 
@@ -279,7 +279,7 @@ namespace ZENLELIX.SAPFire
       cAnalysisModel pModel = cServer.CreateAnalysisModel();
       pModel.FileName = FileName;
 
-      Module1.a(pModel.pCastObject, (CaltaZa.BufferFileIn*) bufferMem, factory);
+      Module1.ReadModel(pModel.pCastObject, (CaltaZa.BufferFileIn*) bufferMem, factory);
 
       GC.KeepAlive(this);
       return pModel;

@@ -724,7 +724,7 @@ namespace ZENLELIX.SAPFire
       cLogItem pItem;
       pItem = pObject as cLogItem;
       pItem2 = pAnalysisModelTarget.AddLogItem();
-      pItem2.a( pItem);
+      pItem2.CopyFrom( pItem);
       {
        int iSerialRun;
        iSerialRun = pItem2.SerialRun;
@@ -904,7 +904,7 @@ namespace ZENLELIX.SAPFire
    pLogItem.Message = sMessage;
    pLogItem.Operation = "RUNNING ANALYSIS";
    pLogItem.TagDateTime = (int)DateTimeOffset.Now.ToUnixTimeSeconds();
-   pAnalysisModel.Callback.HandleError2(sMessage, 0);
+   pAnalysisModel.Callback.HandleError(sMessage, 0);
   }
   protected virtual void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
   {

@@ -15,7 +15,7 @@ namespace ZENLELIX.SAPFire
   public int SerialRun { get; set; }
   public int TagRun { get; set; }
 
-  internal void a( cLogItem pItem)
+  internal void CopyFrom( cLogItem pItem)
   {
    Type = pItem.Type;
    LoadCase = pItem.LoadCase;

@@ -47,7 +47,7 @@ namespace ZENLELIX.SAPFire
             bool initialized = false;
             try
             {
-                numJob = global::Module1.u();
+                numJob = global::Module1.DefaultNumJob();
                 GC.KeepAlive(this);
                 initialized = true;
             }
