@@ -4,7 +4,7 @@ using System.Runtime.ConstrainedExecution;
 using System.Security;
 using System.Threading;
 
-namespace h
+namespace CrtImplementationDetails
 {
     class ModuleUninitializer : System.Collections.Stack
     {

@@ -2,7 +2,7 @@ using System;
 using System.Runtime.CompilerServices;
 using System.Runtime.Serialization;
 
-namespace ox;
+namespace CrtImplementationDetails;
 
 [Serializable]
 internal class ModuleLoadException : Exception
