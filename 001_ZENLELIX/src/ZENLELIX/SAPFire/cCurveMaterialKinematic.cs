@@ -1,0 +1,68 @@
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+  public class cCurveMaterialKinematic : cCurveMaterial
+  {
+    private unsafe global::CaltaZa.CurveMaterialKinematic* m_CurveMaterialKinematic_;
+
+    #region Internal Constructors
+
+#nullable disable
+
+    internal unsafe cCurveMaterialKinematic(global::CaltaZa.CurveMaterialKinematic* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
+    {
+      
+    }
+
+#nullable restore
+    
+    #endregion
+
+    private void InitializeComponent()
+    {
+    }
+
+    #region
+
+    protected unsafe global::CaltaZa.CurveMaterialKinematic* getCastObject()
+
+    {
+      unsafe
+      {
+        return (this.m_CurveMaterialKinematic_);
+      }
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_CurveMaterialKinematic_;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_CurveMaterialKinematic_ = (global::CaltaZa.CurveMaterialKinematic*) pWrappedObject;
+    }
+
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+          this.InitializeComponent();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+    #endregion
+  }
+}

@@ -1,0 +1,69 @@
+using System.Runtime.InteropServices;
+
+namespace ZENLELIX.SAPFire
+{
+  public class cCurveMaterialTakeda : cCurveMaterial
+  {
+    private unsafe global::CaltaZa.CurveMaterialTakeda* m_CurveMaterialTakeda_;
+
+    #region Internal Constructors
+
+#nullable disable
+
+    internal unsafe cCurveMaterialTakeda(global::CaltaZa.CurveMaterialTakeda* l)
+    : base((global::CaltaZa.CurveMaterial*) l)
+    {
+      
+    }
+
+#nullable restore
+    #endregion
+
+    private void InitializeComponent()
+    {
+
+    }
+
+    #region
+
+    protected unsafe global::CaltaZa.CurveMaterialTakeda* getCastObject()
+
+    {
+      unsafe
+      {
+        return (this.m_CurveMaterialTakeda_);
+      }
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_CurveMaterialTakeda_;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_CurveMaterialTakeda_ = (global::CaltaZa.CurveMaterialTakeda*)pWrappedObject;
+    }
+
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+          this.InitializeComponent();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+
+    #endregion
+  }
+}

@@ -1,0 +1,71 @@
+namespace ZENLELIX.SAPFire
+{
+  public class cDependParamHardening : cObject
+  {
+    public enum eType
+    {
+      PRel = 1,
+      MMAngRel = 2
+    }
+
+    private unsafe global::CaltaZa.DependParamHardening* m_DependParamHardening_;
+
+    #region Internal Constructors
+
+#nullable disable
+
+    internal unsafe cDependParamHardening(global::CaltaZa.DependParamHardening* l)
+    : base((global::CaltaZa.Object*) l)
+    {
+      
+    }
+
+#nullable restore
+    #endregion
+
+    private void InitializeComponent()
+    {
+    }
+
+    #region Protected Properties
+
+    protected unsafe global::CaltaZa.DependParamHardening* getCastObject()
+    {
+      unsafe
+      {
+        return (this.m_DependParamHardening_);
+      }
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_DependParamHardening_;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_DependParamHardening_ = (global::CaltaZa.DependParamHardening*)pWrappedObject;
+    }
+
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+          this.InitializeComponent();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+
+    #endregion
+  }
+}

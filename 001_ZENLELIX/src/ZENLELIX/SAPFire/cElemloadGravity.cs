@@ -1,0 +1,75 @@
+namespace ZENLELIX.SAPFire
+{
+  public class cElemloadGravity : cElemload
+
+  {
+    public enum eComponent
+    {
+      FixedFX = 21,
+      FixedFY = 22,
+      FixedFZ = 23
+    }
+
+    private unsafe global::CaltaZa.ElemloadGravity* m_ElemloadGravity_;
+
+    #region Internal Constructors
+
+#nullable disable
+
+    internal unsafe cElemloadGravity(global::CaltaZa.ElemloadGravity* l)
+    : base((global::NativeLongBlock32*) l)
+    {
+
+    }
+
+#nullable restore
+    #endregion
+
+    private void InitializeComponent()
+    {
+    }
+
+    #region Protected Methods
+
+#nullable disable
+    protected unsafe global::CaltaZa.ElemloadGravity* getCastObject()
+    {
+      unsafe
+      {
+        return  (this.m_ElemloadGravity_);
+      }
+    }
+
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_ElemloadGravity_;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_ElemloadGravity_ = (global::CaltaZa.ElemloadGravity*)pWrappedObject;
+    }
+
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+          this.InitializeComponent();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+
+    #endregion
+#nullable restore
+  }
+}

@@ -1,0 +1,69 @@
+namespace ZENLELIX.SAPFire
+{
+  public class cElemloadPorePress : cElemload
+  {
+    public enum eComponent
+    {
+      Scalar = 0
+    }
+
+    private unsafe global::CaltaZa.ElemloadPorePress* m_ElemloadPorePress_;
+
+    #region Internal Constructors
+#nullable disable
+
+    internal unsafe cElemloadPorePress(global::CaltaZa.ElemloadPorePress* l)
+    : base((global::NativeLongBlock32*) l)
+    {
+
+    }
+#nullable restore
+
+    #endregion
+
+    private void InitializeComponent()
+    {
+    }
+
+    #region Protected Methods
+
+    protected unsafe global::CaltaZa.ElemloadPorePress* getCastObject()
+    {
+      unsafe
+      {
+        return (this.m_ElemloadPorePress_);
+      }
+    }
+    
+    protected override unsafe void* getWrappedObject()
+    {
+      return (void*)m_ElemloadPorePress_;
+    }
+
+    protected override unsafe void setWrappedObject(void* pWrappedObject)
+    {
+      m_ElemloadPorePress_ = (global::CaltaZa.ElemloadPorePress*)pWrappedObject;
+    }
+
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    {
+      if (A_0)
+      {
+        try
+        {
+          this.InitializeComponent();
+        }
+        finally
+        {
+          base.Dispose(true);
+        }
+      }
+      else
+      {
+        base.Dispose(false);
+      }
+    }
+
+    #endregion
+  }
+}
