@@ -14,8 +14,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadRotate(global::CaltaZa.ElemloadRotate* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadRotate(global::CaltaZa.ElemloadRotate* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -48,9 +48,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -90,8 +90,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadSpanConc(global::CaltaZa.ElemloadSpanConc* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadSpanConc(global::CaltaZa.ElemloadSpanConc* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -124,9 +124,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -172,8 +172,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadSpanDist(global::CaltaZa.ElemloadSpanDist* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadSpanDist(global::CaltaZa.ElemloadSpanDist* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -206,9 +206,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -256,8 +256,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadStrain(global::NativeBlock56* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadStrain(global::NativeBlock56* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -290,9 +290,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -332,8 +332,8 @@ public enum eTypeFace : int
 
 
 
-internal unsafe cElemloadSurfacePress(global::CaltaZa.ElemloadSurfacePress* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadSurfacePress(global::CaltaZa.ElemloadSurfacePress* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -366,9 +366,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -402,8 +402,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadTargetForce(global::CaltaZa.ElemloadTargetForce* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadTargetForce(global::CaltaZa.ElemloadTargetForce* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -436,9 +436,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -468,8 +468,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadPressure(global::CaltaZa.ElemloadPressure* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadPressure(global::CaltaZa.ElemloadPressure* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -502,9 +502,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -537,8 +537,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadTemp(global::CaltaZa.ElemloadTemp* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadTemp(global::CaltaZa.ElemloadTemp* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -571,9 +571,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -610,8 +610,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cElemloadUniform(global::CaltaZa.ElemloadUniform* l)
- : base((global::NativeLongBlock32*)l)
+internal unsafe cElemloadUniform(global::CaltaZa.ElemloadUniform* pNative)
+ : base((global::NativeLongBlock32*)pNative)
 {
 }
 
@@ -644,9 +644,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -668,8 +668,8 @@ public class cEmbeddedBeam : cObject
 {
 
 
-internal unsafe cEmbeddedBeam(global::CaltaZa.EmbeddedBeam* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cEmbeddedBeam(global::CaltaZa.EmbeddedBeam* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -702,9 +702,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -738,8 +738,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cFactorForce(global::CaltaZa.FactorForce* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cFactorForce(global::CaltaZa.FactorForce* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -772,9 +772,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -796,8 +796,8 @@ public class cFiber : cObject
 {
 
 
-internal unsafe cFiber(global::CaltaZa.Fiber* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cFiber(global::CaltaZa.Fiber* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -830,9 +830,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -866,8 +866,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cFiberStress(global::CaltaZa.FiberStress* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cFiberStress(global::CaltaZa.FiberStress* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -900,9 +900,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -936,8 +936,8 @@ public enum eComponentForce : int
 
 
 
-internal unsafe cHingeComponent(global::CaltaZa.HingeComponent* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cHingeComponent(global::CaltaZa.HingeComponent* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -970,9 +970,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -994,8 +994,8 @@ public abstract class cIntegPoint : cObject
 {
 
 
-internal unsafe cIntegPoint(global::CaltaZa.IntegPoint* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cIntegPoint(global::CaltaZa.IntegPoint* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1014,9 +1014,9 @@ return ((global::CaltaZa.IntegPoint*)(getWrappedObject()));
   }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1037,8 +1037,8 @@ public class cIntegPoint1D : cIntegPoint
 {
 
 
-internal unsafe cIntegPoint1D(global::CaltaZa.IntegPoint1D* l)
- : base((global::CaltaZa.IntegPoint*)l)
+internal unsafe cIntegPoint1D(global::CaltaZa.IntegPoint1D* pNative)
+ : base((global::CaltaZa.IntegPoint*)pNative)
 {
 }
 
@@ -1071,9 +1071,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1095,8 +1095,8 @@ public class cLaneLoad : cObject
 {
 
 
-internal unsafe cLaneLoad(global::CaltaZa.LaneLoad* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cLaneLoad(global::CaltaZa.LaneLoad* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1129,9 +1129,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1153,8 +1153,8 @@ public class cLaneStation : cObject
 {
 
 
-internal unsafe cLaneStation(global::CaltaZa.LaneStation* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cLaneStation(global::CaltaZa.LaneStation* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1187,9 +1187,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1211,8 +1211,8 @@ public class cLaneWidth : cObject
 {
 
 
-internal unsafe cLaneWidth(global::CaltaZa.LaneWidth* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cLaneWidth(global::CaltaZa.LaneWidth* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1245,9 +1245,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1269,8 +1269,8 @@ public abstract class cLoadApplication : cObject
 {
 
 
-internal unsafe cLoadApplication(global::CaltaZa.LoadApplication* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cLoadApplication(global::CaltaZa.LoadApplication* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1289,9 +1289,9 @@ return ((global::CaltaZa.LoadApplication*)(getWrappedObject()));
   }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1328,8 +1328,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cLoadApplicationAccel(global::CaltaZa.LoadApplicationAccel* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationAccel(global::CaltaZa.LoadApplicationAccel* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1362,9 +1362,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1386,8 +1386,8 @@ public class cLoadApplicationHeat : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationHeat(global::CaltaZa.LoadApplicationHeat* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationHeat(global::CaltaZa.LoadApplicationHeat* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1420,9 +1420,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1444,8 +1444,8 @@ public class cLoadApplicationInfluence : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationInfluence(global::CaltaZa.LoadApplicationInfluence* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationInfluence(global::CaltaZa.LoadApplicationInfluence* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1478,9 +1478,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1514,8 +1514,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cLoadApplicationLink(global::CaltaZa.LoadApplicationLink* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationLink(global::CaltaZa.LoadApplicationLink* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1548,9 +1548,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1572,8 +1572,8 @@ public class cLoadApplicationModal : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationModal(global::CaltaZa.LoadApplicationModal* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationModal(global::CaltaZa.LoadApplicationModal* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1606,9 +1606,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1630,8 +1630,8 @@ public class cLoadApplicationStruct : cLoadApplication
 {
 
 
-internal unsafe cLoadApplicationStruct(global::CaltaZa.LoadApplicationStruct* l)
- : base((global::CaltaZa.LoadApplication*)l)
+internal unsafe cLoadApplicationStruct(global::CaltaZa.LoadApplicationStruct* pNative)
+ : base((global::CaltaZa.LoadApplication*)pNative)
 {
 }
 
@@ -1664,9 +1664,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1725,8 +1725,8 @@ public enum eDirPlaneLocal : int
 
 
 
-internal unsafe cLocalAxes(global::CaltaZa.LocalAxes* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cLocalAxes(global::CaltaZa.LocalAxes* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1745,9 +1745,9 @@ return ((global::CaltaZa.LocalAxes*)(getWrappedObject()));
   }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1784,8 +1784,8 @@ public enum eType : int
 
 
 
-internal unsafe cLocalAxes2D(global::CaltaZa.LocalAxes2D* l)
- : base((global::CaltaZa.LocalAxes*)l)
+internal unsafe cLocalAxes2D(global::CaltaZa.LocalAxes2D* pNative)
+ : base((global::CaltaZa.LocalAxes*)pNative)
 {
 }
 
@@ -1818,9 +1818,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1857,8 +1857,8 @@ public enum eType : int
 
 
 
-internal unsafe cLocalAxes3D(global::CaltaZa.LocalAxes3D* l)
- : base((global::CaltaZa.LocalAxes*)l)
+internal unsafe cLocalAxes3D(global::CaltaZa.LocalAxes3D* pNative)
+ : base((global::CaltaZa.LocalAxes*)pNative)
 {
 }
 
@@ -1891,9 +1891,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1926,8 +1926,8 @@ public enum eComponent : int
 
 
 
-internal unsafe cPDeltaForce(global::CaltaZa.PDeltaForce* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cPDeltaForce(global::CaltaZa.PDeltaForce* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -1960,9 +1960,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -1996,8 +1996,8 @@ public enum eTypeDof : int
 
 
 
-internal unsafe cRecConstraintGeneral(global::CaltaZa.RecConstraintGeneral* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cRecConstraintGeneral(global::CaltaZa.RecConstraintGeneral* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -2030,9 +2030,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -2061,8 +2061,8 @@ return this.wrappedObject;
   }
 }
 
-internal unsafe cRecHardening(global::CaltaZa.RecHardening* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cRecHardening(global::CaltaZa.RecHardening* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -2088,9 +2088,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();
@@ -2141,8 +2141,8 @@ public enum eTypeLength : int
 
 
 
-internal unsafe cRecPropFrameVar(global::CaltaZa.RecPropFrameVar* l)
- : base((global::CaltaZa.Object*)l)
+internal unsafe cRecPropFrameVar(global::CaltaZa.RecPropFrameVar* pNative)
+ : base((global::CaltaZa.Object*)pNative)
 {
 }
 
@@ -2175,9 +2175,9 @@ protected unsafe override void setWrappedObject(void* pWrappedObject)
     }
 }
 
-protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
 {
-  if (A_0) {
+  if (disposing) {
       try {
             unchecked {
                 this.ReleaseResources();

@@ -285,9 +285,9 @@ namespace ZENLELIX.SAPFire
       return pModel;
     }
 
-    protected override void Dispose(bool A_0)
+    protected override void Dispose(bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {

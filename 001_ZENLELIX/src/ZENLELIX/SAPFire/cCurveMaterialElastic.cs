@@ -8,8 +8,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cCurveMaterialElastic(global::CaltaZa.CurveMaterialElastic* l)
-    : base((global::CaltaZa.CurveMaterial*) l)
+    internal unsafe cCurveMaterialElastic(global::CaltaZa.CurveMaterialElastic* pNative)
+    : base((global::CaltaZa.CurveMaterial*) pNative)
     {
 
     }
@@ -17,7 +17,7 @@ namespace ZENLELIX.SAPFire
 #nullable restore
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -41,13 +41,13 @@ namespace ZENLELIX.SAPFire
       m_CurveMaterialElastic_ = (global::CaltaZa.CurveMaterialElastic*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

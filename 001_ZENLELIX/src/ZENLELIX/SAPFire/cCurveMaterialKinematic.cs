@@ -10,8 +10,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cCurveMaterialKinematic(global::CaltaZa.CurveMaterialKinematic* l)
-    : base((global::CaltaZa.CurveMaterial*) l)
+    internal unsafe cCurveMaterialKinematic(global::CaltaZa.CurveMaterialKinematic* pNative)
+    : base((global::CaltaZa.CurveMaterial*) pNative)
     {
       
     }
@@ -20,7 +20,7 @@ namespace ZENLELIX.SAPFire
     
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -45,13 +45,13 @@ namespace ZENLELIX.SAPFire
       m_CurveMaterialKinematic_ = (global::CaltaZa.CurveMaterialKinematic*) pWrappedObject;
     }
 
-    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

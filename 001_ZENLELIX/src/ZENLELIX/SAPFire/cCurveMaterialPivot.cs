@@ -10,8 +10,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cCurveMaterialPivot(global::CaltaZa.CurveMaterialPivot* l)
-    : base((global::CaltaZa.CurveMaterial*) l)
+    internal unsafe cCurveMaterialPivot(global::CaltaZa.CurveMaterialPivot* pNative)
+    : base((global::CaltaZa.CurveMaterial*) pNative)
     {
     }
 
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire
     
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -44,13 +44,13 @@ namespace ZENLELIX.SAPFire
       m_CurveMaterialPivot_ = (global::CaltaZa.CurveMaterialPivot*)pWrappedObject;
     }
 
-    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

@@ -10,8 +10,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cCurveMaterialTakeda(global::CaltaZa.CurveMaterialTakeda* l)
-    : base((global::CaltaZa.CurveMaterial*) l)
+    internal unsafe cCurveMaterialTakeda(global::CaltaZa.CurveMaterialTakeda* pNative)
+    : base((global::CaltaZa.CurveMaterial*) pNative)
     {
       
     }
@@ -19,7 +19,7 @@ namespace ZENLELIX.SAPFire
 #nullable restore
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
 
     }
@@ -45,13 +45,13 @@ namespace ZENLELIX.SAPFire
       m_CurveMaterialTakeda_ = (global::CaltaZa.CurveMaterialTakeda*)pWrappedObject;
     }
 
-    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

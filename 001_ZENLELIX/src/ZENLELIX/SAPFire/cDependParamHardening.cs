@@ -14,8 +14,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cDependParamHardening(global::CaltaZa.DependParamHardening* l)
-    : base((global::CaltaZa.Object*) l)
+    internal unsafe cDependParamHardening(global::CaltaZa.DependParamHardening* pNative)
+    : base((global::CaltaZa.Object*) pNative)
     {
       
     }
@@ -23,7 +23,7 @@ namespace ZENLELIX.SAPFire
 #nullable restore
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -47,13 +47,13 @@ namespace ZENLELIX.SAPFire
       m_DependParamHardening_ = (global::CaltaZa.DependParamHardening*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

@@ -18,14 +18,14 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cElemloadDeform(global::CaltaZa.ElemloadDeform* l)
-    : base((global::NativeLongBlock32*) l)
+    internal unsafe cElemloadDeform(global::CaltaZa.ElemloadDeform* pNative)
+    : base((global::NativeLongBlock32*) pNative)
     {
 
     }
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -49,13 +49,13 @@ namespace ZENLELIX.SAPFire
       m_ElemloadDeform_ = (global::CaltaZa.ElemloadDeform*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

@@ -30,15 +30,15 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cElemloadDisp(global::CaltaZa.ElemloadDisp* l)
-    : base((global::NativeLongBlock32*) l)
+    internal unsafe cElemloadDisp(global::CaltaZa.ElemloadDisp* pNative)
+    : base((global::NativeLongBlock32*) pNative)
     {
 
     }
 
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -62,13 +62,13 @@ namespace ZENLELIX.SAPFire
       m_ElemloadDisp_ = (global::CaltaZa.ElemloadDisp*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

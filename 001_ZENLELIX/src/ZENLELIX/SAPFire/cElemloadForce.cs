@@ -25,15 +25,15 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cElemloadForce(global::CaltaZa.ElemloadForce* l)
-    : base((global::NativeLongBlock32*) l)
+    internal unsafe cElemloadForce(global::CaltaZa.ElemloadForce* pNative)
+    : base((global::NativeLongBlock32*) pNative)
     {
     }
 #nullable restore
 
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -57,13 +57,13 @@ namespace ZENLELIX.SAPFire
       m_ElemloadForce_ = (global::CaltaZa.ElemloadForce*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

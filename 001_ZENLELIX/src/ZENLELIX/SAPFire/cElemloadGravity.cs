@@ -16,8 +16,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cElemloadGravity(global::CaltaZa.ElemloadGravity* l)
-    : base((global::NativeLongBlock32*) l)
+    internal unsafe cElemloadGravity(global::CaltaZa.ElemloadGravity* pNative)
+    : base((global::NativeLongBlock32*) pNative)
     {
 
     }
@@ -25,7 +25,7 @@ namespace ZENLELIX.SAPFire
 #nullable restore
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -50,13 +50,13 @@ namespace ZENLELIX.SAPFire
       m_ElemloadGravity_ = (global::CaltaZa.ElemloadGravity*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

@@ -12,8 +12,8 @@ namespace ZENLELIX.SAPFire
     #region Internal Constructors
 #nullable disable
 
-    internal unsafe cElemloadPorePress(global::CaltaZa.ElemloadPorePress* l)
-    : base((global::NativeLongBlock32*) l)
+    internal unsafe cElemloadPorePress(global::CaltaZa.ElemloadPorePress* pNative)
+    : base((global::NativeLongBlock32*) pNative)
     {
 
     }
@@ -21,7 +21,7 @@ namespace ZENLELIX.SAPFire
 
     #endregion
 
-    private void InitializeComponent()
+    private void ReleaseResources()
     {
     }
 
@@ -45,13 +45,13 @@ namespace ZENLELIX.SAPFire
       m_ElemloadPorePress_ = (global::CaltaZa.ElemloadPorePress*)pWrappedObject;
     }
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
-          this.InitializeComponent();
+          this.ReleaseResources();
         }
         finally
         {

@@ -17,9 +17,9 @@ namespace ZENLELIX.SAPFire
 
     #region Protected Methods
 
-    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool A_0)
+    protected override void Dispose([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U1)] bool disposing)
     {
-      if (A_0)
+      if (disposing)
       {
         try
         {
@@ -41,8 +41,8 @@ namespace ZENLELIX.SAPFire
 
 #nullable disable
 
-    internal unsafe cSoilProfile(global::CaltaZa.SoilProfile* l)
-    : base((global::ValueRecord88*) l)
+    internal unsafe cSoilProfile(global::CaltaZa.SoilProfile* pNative)
+    : base((global::ValueRecord88*) pNative)
     {
     }
 
