@@ -669,10 +669,10 @@ void Go_JobCaseDeleteResults(I iModel, I jcase, I kError, I kFatal)
 { *kFatal = 0; if (handle(iModel, jcase, kError)) get(iModel, jcase)->status = kStatusCaseNotRun; }
 void Go_JobCaseDeleteAllResults(I iModel, I kFatal) { setrun(iModel, -1, 1); *kFatal = 0; }
 void Go_JobCaseParallelRunInit(I iModel, I kFatal) { *kFatal = 0; }
-void Go_JobCaseParallelRunSetup(I iModel, I value, I kFatal) { *kFatal = 0; }
-void Go_JobCaseParallelRunMerge(I iModel, I jcase, I sourceTag, I kFatal) { merge(iModel); *kFatal = 0; }
+void Go_JobCaseParallelRunSetup(I iModel, I iTagRun, I kFatal) { *kFatal = 0; }
+void Go_JobCaseParallelRunMerge(I iModel, I iTagRun, I sourceTag, I kFatal) { merge(iModel); *kFatal = 0; }
 void Go_JobCaseParallelRunFinalize(I iModel, I kFatal) { *kFatal = 0; }
-void Go_JobCaseExternalRunMerge(I iModel, I jcase, I sourceTag, I kFatal) { merge(iModel); *kFatal = 0; }
+void Go_JobCaseExternalRunMerge(I iModel, I iTagRun, I sourceTag, I kFatal) { merge(iModel); *kFatal = 0; }
 void Go_JobCaseIsSetToRun(I iModel, I jcase, B result, I kError, I kFatal)
 { Case *c = get(iModel, jcase); *result = c && c->run; handle(iModel, jcase, kError); *kFatal = 0; }
 void Go_JobCaseSetToRun(I iModel, I jcase, I kError, I kFatal)

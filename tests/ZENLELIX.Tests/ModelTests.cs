@@ -157,10 +157,10 @@ public class ModelTests
     public void ResultsAreRequested()
     {
         cAnalysisModel model = NewModel(NewFolder(), "DEAD");
-        int iDateTime = -1, kFatalLastRun = -1, nWarningLastRun = -1, jcase = 1;
+        int iDateTime = -1, kFatalLastRun = -1, nWarningLastRun = -1, iTagRun = 1;
         model.Job.Response(ref iDateTime, ref kFatalLastRun, ref nWarningLastRun);
         Assert.Equal(0, kFatalLastRun);
-        model.Job.ParallelRunMerge(ref jcase, model);
+        model.Job.ParallelRunMerge(ref iTagRun, model);
         JointResponse(model, 1, 1);
     }
 

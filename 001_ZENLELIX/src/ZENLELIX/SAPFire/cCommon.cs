@@ -636,7 +636,7 @@ namespace ZENLELIX.SAPFire
   eTypeMode mTypeMode;
   ServiceWire.NamedPipes.NpHost mCallbackHost;
   string mCallbackId;
-  protected static int mCore_ = 1295;
+  protected static int mTagRunMax = 1295;
 
   internal abstract void Run( cAnalysisModel pAnalysisModel);
   protected abstract string Type { get; }
@@ -720,16 +720,12 @@ namespace ZENLELIX.SAPFire
     {
      do
      {
-      cLogItem pItem2;
-      cLogItem pItem;
-      pItem = pObject as cLogItem;
-      pItem2 = pAnalysisModelTarget.AddLogItem();
-      pItem2.CopyFrom( pItem);
-      {
-       int iSerialRun;
-       iSerialRun = pItem2.SerialRun;
-       pItem2.SerialRun = (iSerialRun + 1);
-      }
+      cLogItem pItemTarget;
+      cLogItem pItemSource;
+      pItemSource = pObject as cLogItem;
+      pItemTarget = pAnalysisModelTarget.AddLogItem();
+      pItemTarget.CopyFrom( pItemSource);
+      pItemTarget.SerialRun = pItemTarget.SerialRun + 1;
       pObject = pList.GetNext();
      }
      while (pObject != null);
@@ -817,8 +813,8 @@ namespace ZENLELIX.SAPFire
   internal static string tagRunNameCompose( int iTagRun)
   {
    const string sDigits = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ";
-   if (iTagRun < 1 || iTagRun > mCore_)
-    throw new cException(cException.eExceptionType.GENERIC, "Run tag " + iTagRun + " is outside 1 to " + mCore_ + ".");
+   if (iTagRun < 1 || iTagRun > mTagRunMax)
+    throw new cException(cException.eExceptionType.GENERIC, "Run tag " + iTagRun + " is outside 1 to " + mTagRunMax + ".");
    return sDigits[iTagRun / 36].ToString() + sDigits[iTagRun % 36];
   }
   internal static List<int> caseListToRun( cAnalysisModel pAnalysisModel)

@@ -2222,23 +2222,23 @@ catch(Exception ex)
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
-internal void ParallelRunSetup(ref int value)
+internal void ParallelRunSetup(ref int iTagRun)
 {int fatalCode=0;
 try
 {int modelTag=model.Tag;
-ZenlelixGo.Go_JobCaseParallelRunSetup(ref modelTag,ref value,ref fatalCode);}
+ZenlelixGo.Go_JobCaseParallelRunSetup(ref modelTag,ref iTagRun,ref fatalCode);}
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
-internal void ParallelRunMerge(ref int jcase,cAnalysisModel sourceModel)
+internal void ParallelRunMerge(ref int iTagRun,cAnalysisModel sourceModel)
 {int fatalCode=0;
 try
 {int modelTag;
 int sourceTag=sourceModel.Tag;
 modelTag=model.Tag;
-ZenlelixGo.Go_JobCaseParallelRunMerge(ref modelTag,ref jcase,ref sourceTag,ref fatalCode);}
+ZenlelixGo.Go_JobCaseParallelRunMerge(ref modelTag,ref iTagRun,ref sourceTag,ref fatalCode);}
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
@@ -2254,13 +2254,13 @@ catch(Exception ex)
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
-internal void ExternalRunMerge(ref int jcase,cAnalysisModel sourceModel)
+internal void ExternalRunMerge(ref int iTagRun,cAnalysisModel sourceModel)
 {int fatalCode=0;
 try
 {int modelTag;
 int sourceTag=sourceModel.Tag;
 modelTag=model.Tag;
-ZenlelixGo.Go_JobCaseExternalRunMerge(ref modelTag,ref jcase,ref sourceTag,ref fatalCode);}
+ZenlelixGo.Go_JobCaseExternalRunMerge(ref modelTag,ref iTagRun,ref sourceTag,ref fatalCode);}
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);

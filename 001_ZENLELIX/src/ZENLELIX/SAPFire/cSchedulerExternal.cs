@@ -124,8 +124,8 @@ namespace ZENLELIX.SAPFire
            int numTagRunSourceOriginal = numTagRunSource;
            int numTagRunTargetStart = numTagRun;
 
-           if (numTagRunSource + numTagRun > 1295)
-              throw new cException(cException.eExceptionType.GENERIC, "Maximum number of run tags " + 1295 + " exceeded.");
+           if (numTagRunSource + numTagRun > mTagRunMax)
+              throw new cException(cException.eExceptionType.GENERIC, "Maximum number of run tags " + mTagRunMax + " exceeded.");
 
            //  Test compatibility between source and target.
 

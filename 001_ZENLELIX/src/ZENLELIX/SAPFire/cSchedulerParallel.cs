@@ -63,9 +63,9 @@ namespace ZENLELIX.SAPFire
         internal override void InitializeFrom(cScheduler copier)
         {
             base.InitializeFrom(copier);
-            if (copier is cSchedulerParallel cSchedulerParallel2)
+            if (copier is cSchedulerParallel source)
             {
-                numJob = cSchedulerParallel2.numJob;
+                numJob = source.numJob;
             }
         }
 
@@ -101,16 +101,16 @@ namespace ZENLELIX.SAPFire
             GC.KeepAlive(this);
         }
 
-        internal static void SetJobIndex(cAnalysisModel pAnalysisModel1, int iJobID)
+        internal static void SetJobIndex(cAnalysisModel pAnalysisModel, int iTagRun)
         {
-            pAnalysisModel1.Job.ParallelRunSetup(ref iJobID);
-            pAnalysisModel1.RemoveLogItemAll();
+            pAnalysisModel.Job.ParallelRunSetup(ref iTagRun);
+            pAnalysisModel.RemoveLogItemAll();
         }
 
-        internal static void MergeJobLogs(cAnalysisModel pAnalysisModel1, cAnalysisModel pAnalysisModel2, int iJobID)
+        internal static void MergeJobLogs(cAnalysisModel pAnalysisModelSource, cAnalysisModel pAnalysisModelTarget, int iTagRun)
         {
-            pAnalysisModel2.Job.ParallelRunMerge(ref iJobID, pAnalysisModel1);
-            cScheduler.MergeMessageLog(pAnalysisModel1, pAnalysisModel2);
+            pAnalysisModelTarget.Job.ParallelRunMerge(ref iTagRun, pAnalysisModelSource);
+            cScheduler.MergeMessageLog(pAnalysisModelSource, pAnalysisModelTarget);
         }
 
         protected override void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
