@@ -9,11 +9,11 @@ internal class MonitorLock : IDisposable
     private object lockObject;
     private bool held;
 
-    public MonitorLock(cAnalysisModel pAnalysisModel1)
+    public MonitorLock(cAnalysisModel pAnalysisModel)
     {
-        lockObject = pAnalysisModel1;
+        lockObject = pAnalysisModel;
         held = false;
-        EnterWithTimeoutMs(-1);
+        EnterWithTimeoutMs(Timeout.Infinite);
     }
 
     [return: MarshalAs(UnmanagedType.U1)]
@@ -54,7 +54,7 @@ internal class MonitorLock : IDisposable
     {
         if (!held)
         {
-            Monitor.TryEnter(lockObject, -1, ref held);
+            Monitor.TryEnter(lockObject, Timeout.Infinite, ref held);
             if (!held)
             {
                 throw Marshal.GetExceptionForHR(-2147024638);
@@ -113,7 +113,7 @@ internal class MonitorLock : IDisposable
         }
     }
 
-    protected virtual void Dispose2([MarshalAs(UnmanagedType.U1)] bool disposing)
+    protected virtual void Dispose([MarshalAs(UnmanagedType.U1)] bool disposing)
     {
         if (disposing)
         {
@@ -123,7 +123,7 @@ internal class MonitorLock : IDisposable
 
     public void Dispose()
     {
-        Dispose2(true);
+        Dispose(true);
         GC.SuppressFinalize(this);
         GC.KeepAlive(this);
     }

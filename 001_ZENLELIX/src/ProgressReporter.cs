@@ -77,9 +77,9 @@ internal class ProgressReporter : IDisposable
             throw new cException(cException.eExceptionType.NULL_ARGUMENT, "pCallback");
         }
         ReleaseCallbacks();
-        cCallbackService cCallbackService = new cCallbackService(handle, pCallback);
-        ownedService = cCallbackService;
-        callbackService = cCallbackService;
+        cCallbackService pService = new cCallbackService(handle, pCallback);
+        ownedService = pService;
+        callbackService = pService;
     }
 
     internal void ReleaseCallbacks()
@@ -240,14 +240,14 @@ internal class ProgressReporter : IDisposable
     }
 
     [return: MarshalAs(UnmanagedType.U1)]
-    internal bool CheckCancel(int iProgressCurrent)
+    internal bool CheckCancel(int kCancel)
     {
         bool result = false;
         if (callbackService != null)
         {
             try
             {
-                result = callbackService.AdviseCheckCancel(handle, iProgressCurrent);
+                result = callbackService.AdviseCheckCancel(handle, kCancel);
             }
             catch (Exception ex)
             {
@@ -320,15 +320,15 @@ internal class ProgressReporter : IDisposable
     }
 
     [return: MarshalAs(UnmanagedType.U1)]
-    internal bool SetPendingCancel(int iMsg)
+    internal bool SetPendingCancel(int kCancel)
     {
         if (!IsTimerRunning())
         {
             StartTimer();
         }
-        if (iMsg >= 0)
+        if (kCancel >= 0)
         {
-            pendingCancel = iMsg;
+            pendingCancel = kCancel;
         }
         return cancelRequested;
     }
@@ -345,19 +345,18 @@ internal class ProgressReporter : IDisposable
         {
             result = 0;
         }
-        return (byte)result != 0;
+        return result != 0;
     }
 
     [return: MarshalAs(UnmanagedType.U1)]
     private bool StartTimer()
     {
-        TimerCallback callback = OnTimer;
         try
         {
             messages = new ConcurrentQueue<cMessage>();
             pendingCancel = -1;
             cancelRequested = false;
-            timer = new Timer(callback, this, 100, 250);
+            timer = new Timer(OnTimer, this, 100, 250);
             return true;
         }
         catch (Exception)
@@ -378,7 +377,7 @@ internal class ProgressReporter : IDisposable
             if (timer != null)
             {
                 using AutoResetEvent autoResetEvent = new AutoResetEvent(false);
-                timer.Change(-1, -1);
+                timer.Change(Timeout.Infinite, Timeout.Infinite);
                 timer.Dispose(autoResetEvent);
                 autoResetEvent.WaitOne();
             }
@@ -397,7 +396,7 @@ internal class ProgressReporter : IDisposable
 
     private void OnTimer(object sender)
     {
-        cMessage result = null;
+        cMessage message = null;
         if (!IsTimerRunning() || !timerIdle)
         {
             return;
@@ -405,78 +404,73 @@ internal class ProgressReporter : IDisposable
         timerIdle = false;
         try
         {
-            result = null;
-            int num = pendingCancel;
-            bool flag = false;
-            string text = null;
-            int num2 = -1;
-            string text2 = null;
-            bool flag3 = false;
-            bool flag4 = false;
-            while (messages.TryDequeue(out result))
+            message = null;
+            int kCancel = pendingCancel;
+            bool bCancel = false;
+            string sMsgKind1 = null;
+            int iProgressCurrent = -1;
+            string sMsgKind0 = null;
+            bool bUpdated = false;
+            bool bDequeued = false;
+            while (messages.TryDequeue(out message))
             {
-                flag4 = true;
-                num = Math.Max(num, result.kCancel);
-                num2 = Math.Max(num2, result.iProgressCurrent);
-                int kMsg = result.kMsg;
+                bDequeued = true;
+                kCancel = Math.Max(kCancel, message.kCancel);
+                iProgressCurrent = Math.Max(iProgressCurrent, message.iProgressCurrent);
+                int kMsg = message.kMsg;
                 switch (kMsg)
                 {
                     case 0:
-                        text2 = result.sMsg;
-                        result.sMsg = null;
+                        sMsgKind0 = message.sMsg;
+                        message.sMsg = null;
                         break;
                     case 1:
-                        text = result.sMsg;
-                        result.sMsg = null;
+                        sMsgKind1 = message.sMsg;
+                        message.sMsg = null;
                         break;
                     default:
                         if (kMsg > 1)
                         {
-                            if (text != null)
+                            if (sMsgKind1 != null)
                             {
-                                int kMsg2 = 1;
-                                string pMsg = text;
-                                flag = UpdateAndCheckCancel(handle, num2, pMsg, kMsg2, num);
-                                text = null;
+                                bCancel = UpdateAndCheckCancel(handle, iProgressCurrent, sMsgKind1, 1, kCancel);
+                                sMsgKind1 = null;
                             }
-                            kMsg = result.kMsg;
-                            string pMsg2 = result.sMsg;
-                            flag = UpdateAndCheckCancel(handle, num2, pMsg2, kMsg, num);
-                            flag3 = true;
+                            bCancel = UpdateAndCheckCancel(handle, iProgressCurrent, message.sMsg, kMsg, kCancel);
+                            bUpdated = true;
                         }
                         break;
                 }
-                cMessage cMessage2 = result;
-                (cMessage2 as IDisposable)?.Dispose();
+                (message as IDisposable)?.Dispose();
             }
-            if (flag4 || num >= 0)
+            if (bDequeued || kCancel >= 0)
             {
-                if (text == null && text2 == null && num2 >= 0)
+                if (sMsgKind1 == null && sMsgKind0 == null && iProgressCurrent >= 0)
                 {
-                    flag = UpdateAndCheckCancel(handle, num2, null, 0, num);
-                    flag3 = true;
+                    bCancel = UpdateAndCheckCancel(handle, iProgressCurrent, null, 0, kCancel);
+                    bUpdated = true;
                 }
-                if (text2 != null)
+                if (sMsgKind0 != null)
                 {
-                    flag = UpdateAndCheckCancel(handle, num2, text2, 0, num);
-                    text2 = null;
-                    flag3 = true;
+                    bCancel = UpdateAndCheckCancel(handle, iProgressCurrent, sMsgKind0, 0, kCancel);
+                    sMsgKind0 = null;
+                    bUpdated = true;
                 }
-                if (text != null)
+                if (sMsgKind1 != null)
                 {
-                    flag = UpdateAndCheckCancel(handle, num2, text, 1, num);
-                    text = null;
-                    flag3 = true;
+                    bCancel = UpdateAndCheckCancel(handle, iProgressCurrent, sMsgKind1, 1, kCancel);
+                    sMsgKind1 = null;
+                    bUpdated = true;
                 }
-                else if (!flag3 && num >= 0)
+                else if (!bUpdated && kCancel >= 0)
                 {
-                    flag = CheckCancel(num);
+                    bCancel = CheckCancel(kCancel);
                     pendingCancel = -1;
                 }
             }
-            if (flag)
+            if (bCancel)
             {
-                cancelRequested = flag;
+                cancelRequested = bCancel;
             }
         }
         finally
