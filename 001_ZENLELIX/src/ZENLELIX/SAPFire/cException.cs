@@ -30,9 +30,9 @@ namespace ZENLELIX.SAPFire
       mExceptionType = type;
     }
 
-    protected cException(int kType, string caption, string details) : base(caption + ": " + details)
+    protected cException(eExceptionType type, string caption, string details) : base(caption + ": " + details)
     {
-      mExceptionType = (eExceptionType) kType;
+      mExceptionType = type;
     }
   }
 
@@ -42,13 +42,12 @@ namespace ZENLELIX.SAPFire
 
     internal static cFatalException CreateFromCode(int inError)
     {
-      cFatalException lo = new cFatalException(inError);
-      return lo;
+      return new cFatalException(inError);
     }
 
     #endregion
 
-    protected cFatalException(int inError) : base(3, "ZenlelixGo Error", "Fatal error " + inError)
+    protected cFatalException(int inError) : base(eExceptionType.ENGINE, "ZenlelixGo Error", "Fatal error " + inError)
     {
     }
   }
@@ -120,95 +119,95 @@ namespace ZENLELIX.SAPFire
 
     internal static cCaseException CreateFromCaseCode(int inError)
     {
-      cCaseException lo;
+      cCaseException pException;
 
       if (inError == cConstant.ErrorCaseAlreadyDefined)
       {
-        lo = new cCaseException(eType.AlreadyDefined);
+        pException = new cCaseException(eType.AlreadyDefined);
       }
       else if (inError == cConstant.ErrorCaseExistCase)
       {
-        lo = new cCaseException(eType.ExistCase);
+        pException = new cCaseException(eType.ExistCase);
       }
       else if (inError == cConstant.ErrorCasePrereqCase)
       {
-        lo = new cCaseException(eType.PrereqCase);
+        pException = new cCaseException(eType.PrereqCase);
       }
       else if (inError == cConstant.ErrorCaseLoadAssNumber)
       {
-        lo = new cCaseException(eType.LoadAssNumber);
+        pException = new cCaseException(eType.LoadAssNumber);
       }
       else if (inError == cConstant.ErrorCaseLoadAssType)
       {
-        lo = new cCaseException(eType.LoadAssType);
+        pException = new cCaseException(eType.LoadAssType);
       }
       else if (inError == cConstant.ErrorCaseLoadAssOther)
       {
-        lo = new cCaseException(eType.LoadAssOther);
+        pException = new cCaseException(eType.LoadAssOther);
       }
       else if (inError == cConstant.ErrorCaseDamping)
       {
-        lo = new cCaseException(eType.Damping);
+        pException = new cCaseException(eType.Damping);
       }
       else if (inError == cConstant.ErrorCaseDisplacement)
       {
-        lo = new cCaseException(eType.Displacement);
+        pException = new cCaseException(eType.Displacement);
       }
       else if (inError == cConstant.ErrorCaseParameter)
       {
-        lo = new cCaseException(eType.Parameter);
+        pException = new cCaseException(eType.Parameter);
       }
       else if (inError == cConstant.ErrorCaseStageNumber)
       {
-        lo = new cCaseException(eType.StageNumber);
+        pException = new cCaseException(eType.StageNumber);
       }
       else if (inError == cConstant.ErrorCaseElemType)
       {
-        lo = new cCaseException(eType.ElemType);
+        pException = new cCaseException(eType.ElemType);
       }
       else if (inError == cConstant.ErrorCaseElemNumber)
       {
-        lo = new cCaseException(eType.ElemNumber);
+        pException = new cCaseException(eType.ElemNumber);
       }
       else if (inError == cConstant.ErrorCaseHandle)
       {
-        lo = new cCaseException(eType.Handle);
+        pException = new cCaseException(eType.Handle);
       }
       else if (inError == cConstant.ErrorNoResults)
       {
-        lo = new cCaseException(eType.NoResults);
+        pException = new cCaseException(eType.NoResults);
       }
       else if (inError == cConstant.ErrorFirstStep)
       {
-        lo = new cCaseException(eType.FirstStep);
+        pException = new cCaseException(eType.FirstStep);
       }
       else if (inError == cConstant.ErrorSecondStep)
       {
-        lo = new cCaseException(eType.SecondStep);
+        pException = new cCaseException(eType.SecondStep);
       }
       else if (inError == cConstant.ErrorVirtual)
       {
-        lo = new cCaseException(eType.Virtual);
+        pException = new cCaseException(eType.Virtual);
       }
       else if (inError == cConstant.ErrorTypeRequest)
       {
-        lo = new cCaseException(eType.TypeRequest);
+        pException = new cCaseException(eType.TypeRequest);
       }
       else if (inError == cConstant.ErrorCaseOther)
       {
-        lo = new cCaseException(eType.Other);
+        pException = new cCaseException(eType.Other);
       }
       else
       {
-        lo = new cCaseException(eType.Other);
+        pException = new cCaseException(eType.Other);
       }
 
-      return lo;
+      return pException;
     }
 
     #endregion
 
-    protected cCaseException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    protected cCaseException(eType type) : base(eExceptionType.ENGINE, "ZenlelixGo Error", Details[(int) type])
     {
       mType = type;
     }
@@ -353,82 +352,82 @@ namespace ZENLELIX.SAPFire
 
     internal static cRequestException CreateFromRequestCode(int inError)
     {
-      cRequestException lo;
+      cRequestException pException;
 
       if (inError == 1)
       {
-        lo = new cRequestException(eType.ResultIndex);
+        pException = new cRequestException(eType.ResultIndex);
       }
       else if (inError == 2)
       {
-        lo = new cRequestException(eType.CaseType);
+        pException = new cRequestException(eType.CaseType);
       }
       else if (inError == 3)
       {
-        lo = new cRequestException(eType.CaseNumber);
+        pException = new cRequestException(eType.CaseNumber);
       }
       else if (inError == 4)
       {
-        lo = new cRequestException(eType.FirstStep);
+        pException = new cRequestException(eType.FirstStep);
       }
       else if (inError == 5)
       {
-        lo = new cRequestException(eType.SecondStep);
+        pException = new cRequestException(eType.SecondStep);
       }
       else if (inError == 6)
       {
-        lo = new cRequestException(eType.Instance);
+        pException = new cRequestException(eType.Instance);
       }
       else if (inError == 7)
       {
-        lo = new cRequestException(eType.Recursive);
+        pException = new cRequestException(eType.Recursive);
       }
       else if (inError == 8)
       {
-        lo = new cRequestException(eType.Accel);
+        pException = new cRequestException(eType.Accel);
       }
       else if (inError == 9)
       {
-        lo = new cRequestException(eType.Nllink);
+        pException = new cRequestException(eType.Nllink);
       }
       else if (inError == 10)
       {
-        lo = new cRequestException(eType.Virtual);
+        pException = new cRequestException(eType.Virtual);
       }
       else if (inError == 11)
       {
-        lo = new cRequestException(eType.LoadType);
+        pException = new cRequestException(eType.LoadType);
       }
       else if (inError == 12)
       {
-        lo = new cRequestException(eType.LoadNumber);
+        pException = new cRequestException(eType.LoadNumber);
       }
       else if (inError == 13)
       {
-        lo = new cRequestException(eType.NoParticipation);
+        pException = new cRequestException(eType.NoParticipation);
       }
       else if (inError == 99)
       {
-        lo = new cRequestException(eType.Other);
+        pException = new cRequestException(eType.Other);
       }
       else
       {
-        lo = new cRequestException(eType.Other);
+        pException = new cRequestException(eType.Other);
       }
 
-      return lo;
+      return pException;
     }
 
     #endregion
 
     #region Protected Constructors
 
-    protected cRequestException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    protected cRequestException(eType type) : base(eExceptionType.ENGINE, "ZenlelixGo Error", Details[(int) type])
     {
       mType = type;
     }
 
-    protected cRequestException(string details) : base(3, "ZenlelixGo Error", details)
+    protected cRequestException(string details) : base(eExceptionType.ENGINE, "ZenlelixGo Error", details)
     {
     }
 
@@ -486,63 +485,63 @@ namespace ZENLELIX.SAPFire
 
     internal static cElementException CreateFromElementCode(int inError)
     {
-      cElementException lo;
+      cElementException pException;
 
       if (inError == -1)
       {
-        lo = new cElementException(eType.Dimension);
+        pException = new cElementException(eType.Dimension);
       }
       else if (inError == 1)
       {
-        lo = new cElementException(eType.Type);
+        pException = new cElementException(eType.Type);
       }
       else if (inError == 2)
       {
-        lo = new cElementException(eType.Number);
+        pException = new cElementException(eType.Number);
       }
       else if (inError == 3)
       {
-        lo = new cElementException(eType.Resp);
+        pException = new cElementException(eType.Resp);
       }
       else if (inError == 4)
       {
-        lo = new cElementException(eType.LocIndex);
+        pException = new cElementException(eType.LocIndex);
       }
       else if (inError == 5)
       {
-        lo = new cElementException(eType.LocValue);
+        pException = new cElementException(eType.LocValue);
       }
       else if (inError == 6)
       {
-        lo = new cElementException(eType.HingeIndex);
+        pException = new cElementException(eType.HingeIndex);
       }
       else if (inError == 7)
       {
-        lo = new cElementException(eType.HingeValue);
+        pException = new cElementException(eType.HingeValue);
       }
       else if (inError == 8)
       {
-        lo = new cElementException(eType.JointIndex);
+        pException = new cElementException(eType.JointIndex);
       }
       else if (inError == 9)
       {
-        lo = new cElementException(eType.Joint);
+        pException = new cElementException(eType.Joint);
       }
       else if (inError == 99)
       {
-        lo = new cElementException(eType.Other);
+        pException = new cElementException(eType.Other);
       }
       else
       {
-        lo = new cElementException(eType.Other);
+        pException = new cElementException(eType.Other);
       }
 
-      return lo;
+      return pException;
     }
 
     #endregion
 
-    protected cElementException(eType type) : base(3, "ZenlelixGo Error", Details[(int) type])
+    protected cElementException(eType type) : base(eExceptionType.ENGINE, "ZenlelixGo Error", Details[(int) type])
     {
       mType = type;
     }

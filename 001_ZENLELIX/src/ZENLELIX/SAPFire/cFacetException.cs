@@ -64,7 +64,7 @@ namespace ZENLELIX.SAPFire
 		}
 		#endregion
 
-		protected cFacetException (eType type) : base (3, "ZenlelixGo Error", messages[(int) type])
+		protected cFacetException (eType type) : base (eExceptionType.ENGINE, "ZenlelixGo Error", messages[(int) type])
 		{
 			this.type = type;
 		}

@@ -82,7 +82,7 @@ namespace ZENLELIX.SAPFire
 		}
 		#endregion
 
-		protected cLocalException (eType type) : base (3, "ZenlelixGo Error", messages[(int) type])
+		protected cLocalException (eType type) : base (eExceptionType.ENGINE, "ZenlelixGo Error", messages[(int) type])
 		{
 			this.type = type;
 		}
