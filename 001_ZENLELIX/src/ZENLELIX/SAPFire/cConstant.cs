@@ -1832,7 +1832,6 @@ namespace ZENLELIX.SAPFire
 
         static cConstant()
         {
-            Exception exc1 = null;
             try
             {
                 ElemJoint = ZenlelixGo.Go_kElemJointFCN();
@@ -2043,10 +2042,9 @@ namespace ZENLELIX.SAPFire
                     TagNSDefault = ZenlelixGo.Go_kTagNSDefaultFCN();
                     TagNSNoChange = ZenlelixGo.Go_kTagNSNoChangeFCN();
             }
-            catch (Exception obj1)
+            catch (Exception ex)
             {
-                exc1 = obj1;
-                throw new cException(exc1);
+                throw new cException(ex);
             }
         }
 

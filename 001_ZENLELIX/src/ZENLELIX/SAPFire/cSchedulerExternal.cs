@@ -84,9 +84,6 @@ namespace ZENLELIX.SAPFire
         string sSource = null;
         string sMessage = null;
         cLogItem pLogItem = null;
-        ProgressReporter pListener1 = null;
-        System.Exception exception = null;
-        pListener1 = pAnalysisModel.Callback;
         try
         {
            //  Get source folder.
@@ -97,14 +94,10 @@ namespace ZENLELIX.SAPFire
 
            //  Generate target and source pathnames.
 
-           string fileName = pAnalysisModel.FileName;
-
            string folderTarget = Path.GetDirectoryName(pAnalysisModel.FileName);
-           string fileNameNoExtension = Path.GetFileName(pAnalysisModel.FileName);
+           string fileName = Path.GetFileName(pAnalysisModel.FileName);
 
-           string folder = this.m_FolderSource;
-
-           sSource = folder + Path.DirectorySeparatorChar + fileNameNoExtension;
+           sSource = folderSource + Path.DirectorySeparatorChar + fileName;
 
            //  Ensure source model file exists.
 
@@ -121,7 +114,6 @@ namespace ZENLELIX.SAPFire
 
            int numTagRun = pAnalysisModel.NumTagRun;
            int numTagRunSource = pAnalysisModelSource.NumTagRun;
-           int numTagRunSourceOriginal = numTagRunSource;
            int numTagRunTargetStart = numTagRun;
 
            if (numTagRunSource + numTagRun > mTagRunMax)
@@ -129,16 +121,16 @@ namespace ZENLELIX.SAPFire
 
            //  Test compatibility between source and target.
 
-           bool bCheckEquipmentBlockVersions = false;
+           bool bIsOverridden = false;
            string sEnvName = "";
            bool bIgnoreModelDifferencesMerge = pAnalysisModel.IgnoreModelDifferencesMerge;
-           bool bBlockIgnoreEnvironmentalVariable = ResolveModelDifferencesFlag(ref bIgnoreModelDifferencesMerge, ref bCheckEquipmentBlockVersions, ref sEnvName);
+           bool bIgnoreModelDifferences = ResolveModelDifferencesFlag(ref bIgnoreModelDifferencesMerge, ref bIsOverridden, ref sEnvName);
            if (pAnalysisModel.CompareTo(pAnalysisModelSource) != 0)
            {
               sMessage = "Target and Source models are incompatible.";
 
               {
-                 if (bBlockIgnoreEnvironmentalVariable)
+                 if (bIgnoreModelDifferences)
                  {
                     MergeMessageLog(pAnalysisModelSource, pAnalysisModel);
                     pLogItem = pAnalysisModel.AddLogItem();
@@ -146,8 +138,8 @@ namespace ZENLELIX.SAPFire
                     pLogItem.LoadCase = "N/A";
                     pLogItem.Message = sMessage;
                     pLogItem.Operation = "MERGING RESULTS";
-                    DateTimeOffset d2 = DateTime.Now.ToLocalTime();
-                    pLogItem.TagDateTime = (int)d2.ToUnixTimeSeconds();
+                    DateTimeOffset dtNow = DateTime.Now.ToLocalTime();
+                    pLogItem.TagDateTime = (int)dtNow.ToUnixTimeSeconds();
                     int nSerialRun = 0;
                     pAnalysisModel.Job.CaseSerialRunGet(ref nSerialRun);
                     pLogItem.SerialRun = nSerialRun;
@@ -164,18 +156,18 @@ namespace ZENLELIX.SAPFire
 
            //  Merge analysis results from source into target.
            
-           if (numTagRunSourceOriginal == 0)
+           if (numTagRunSource == 0)
            {
               numTagRunTargetStart++;
-              copyResultsToTarget(numTagRunTargetStart, folderTarget, 0, folder);
+              copyResultsToTarget(numTagRunTargetStart, folderTarget, 0, folderSource);
               pAnalysisModel.Job.ExternalRunMerge(ref numTagRunTargetStart, pAnalysisModelSource);
            }
            else
            {
-              for (int nTagRunSource = 1; nTagRunSource <= numTagRunSourceOriginal; nTagRunSource++)
+              for (int nTagRunSource = 1; nTagRunSource <= numTagRunSource; nTagRunSource++)
               {
                   numTagRunTargetStart++;
-                  copyResultsToTarget(numTagRunTargetStart, folderTarget, nTagRunSource, folder);
+                  copyResultsToTarget(numTagRunTargetStart, folderTarget, nTagRunSource, folderSource);
               }
               pAnalysisModel.Job.ExternalRunMerge(ref numTagRun, pAnalysisModelSource);
            }
@@ -188,10 +180,8 @@ namespace ZENLELIX.SAPFire
            pAnalysisModel.Job.ParallelRunFinalize();
            pAnalysisModel.WriteSelf();
         }
-        catch (System.Exception exception1)
+        catch (System.Exception exception)
         {
-           var ex = exception1;
-           exception = ex;
            throw exception;
         }
         finally
@@ -216,21 +206,21 @@ namespace ZENLELIX.SAPFire
      // * ELIGIBILITY CHECKS
      // ***********************************************************************
 
-     static internal bool ResolveModelDifferencesFlag(ref bool bIgnoreModelDifferencesMerge, ref bool bCheckEquipmentBlockVersions, ref string sEnvName)
+     static internal bool ResolveModelDifferencesFlag(ref bool bIgnoreModelDifferencesMerge, ref bool bIsOverridden, ref string sEnvName)
      {
         sEnvName = "SAPFIRE_MERGERESULTS_MODEL_DIFFERENCES_OK";
-        bCheckEquipmentBlockVersions = false;
+        bIsOverridden = false;
 
-        bool bDefaultValue = bIgnoreModelDifferencesMerge;
+        bool bValue = bIgnoreModelDifferencesMerge;
 
         int intValue = 0;
         if (int.TryParse(Environment.GetEnvironmentVariable(sEnvName), out intValue))
         {
-           bCheckEquipmentBlockVersions = true;
-           bDefaultValue = intValue == 0 ? false : true;
+           bIsOverridden = true;
+           bValue = intValue == 0 ? false : true;
         }
 
-        return bDefaultValue;
+        return bValue;
      }
 
      // ***************************************************************************

@@ -10,7 +10,6 @@ namespace ZENLELIX.SAPFire.Utility
         #region Public Methods
         public static void Point(double[] rCosRA2, ref int kLocal, double[] rVectAxisRA1, double[] rVectPlaneRA1, double[] rAngleRA1, ref double rTolAbsLength, ref int kError)
         {
-            Exception Ex = null;
             kError = cConstant.ErrorLocalNone;
             try
             {
@@ -18,13 +17,11 @@ namespace ZENLELIX.SAPFire.Utility
             }
              catch (Exception ex)
             {
-                Ex = ex;
-                throw new cException(Ex);
+                throw new cException(ex);
             }
         }
         public static void Line(double[] rCosRA2, ref double rLength, ref int kLocal, double[] rCoordRA2, double[] rVectPlaneRA1, ref double rAngle, ref double rTolAbsLength, ref int kError)
         {
-            Exception Ex = null;
             kError = cConstant.ErrorLocalNone;
             try
             {
@@ -32,13 +29,11 @@ namespace ZENLELIX.SAPFire.Utility
             }
             catch (Exception ex)
             {
-                Ex = ex;
-                throw new cException(Ex);
+                throw new cException(ex);
             }
         }
         public static void Area(double[] rCosRA2, double[] rAreaRA1, ref double rAspectRatio, ref double rDistortAngle, ref double rDistortWarping, ref int kLocal, ref int npoint, double[] rCoordRA2, double[] rVectPlaneRA1, ref double rAngle, ref double rTolAbsLength, ref int kError)
         {
-            Exception Ex = null;
             kError = cConstant.ErrorLocalNone;
             try
             {
@@ -46,13 +41,11 @@ namespace ZENLELIX.SAPFire.Utility
             }
             catch (Exception ex)
             {
-                Ex = ex;
-                throw new cException(Ex);
+                throw new cException(ex);
             }
         }
         public static void Solid(double[] rCosRA2, double[] rVolumeRA1, ref double rAspectRatio, ref double rDistortAngle, ref int kLocal, ref int npoint, double[] rCoordRA2, double[] rVectAxisRA1, double[] rVectPlaneRA1, double[] rAngleRA1, ref double rTolAbsLength, ref int kError)
         {
-            Exception Ex = null;
             kError = cConstant.ErrorLocalNone;
             try
             {
@@ -60,8 +53,7 @@ namespace ZENLELIX.SAPFire.Utility
             }
              catch (Exception ex)
             {
-                Ex = ex;
-                throw new cException(Ex);
+                throw new cException(ex);
             }
         }
         public static void PrincipalAxesOfPoints(ref int npoint, double[] xPointRA1, double[] yPointRA1, double[] zPointRA1, ref double xCent, ref double yCent, ref double zCent,

@@ -5,15 +5,13 @@ public class cPMMSurface
 {
 	public static void CheckFacet(ref int nInteract, ref int nPointSurf, ref int nCurveSurf, ref int kTypeFacets, double[] rSurfRA3, ref double rError, ref int kError)
 	{
-		Exception ex = null;
 		kError = cConstant.ErrorFacetPmmSurfNone;
 		try
 		{
 			ZenlelixGo.Go_CheckFacetPmmSurf(ref nInteract, ref nPointSurf, ref nCurveSurf, ref kTypeFacets, ref rSurfRA3[1], ref kError, ref rError);
 		}
-		catch (Exception caught)
+		catch (Exception ex)
 		{
-			ex = caught;
 			throw new cException(ex);
 		}
 	}

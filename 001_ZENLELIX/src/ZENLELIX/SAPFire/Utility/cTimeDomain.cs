@@ -33,7 +33,6 @@ namespace ZENLELIX.SAPFire.Utility
       double[] freqIn, double[] minTimeIn, double[] maxTimeIn, double[] targetIn, ref int nPtsIn, ref int nAdded, ref double dtIn,
       double[] accIn, ref int nPtsOutDim, ref int nPtsOut, ref int nb_save, double[] accOut, string aModelFilename, ref int kError)
     {
-      Exception lEXCEPTION;
       kError = cConstant.ErrorLocalNone;
       try
       {
@@ -50,8 +49,7 @@ namespace ZENLELIX.SAPFire.Utility
       }
       catch (Exception ex)
       {
-        lEXCEPTION = ex;
-        throw new cException(lEXCEPTION);
+        throw new cException(ex);
       }
     }
 
