@@ -88,9 +88,9 @@ namespace ZENLELIX.SAPFire
         listLine.Add("TypeSolver=" + (int) kTypeSolver);
         listLine.Add("IgnoreModelDifferencesMerge=" + bIgnoreModelDifferencesMerge);
         listLine.Add("NumTagRun=" + nTagRun);
-        foreach (cLogItem p in listLogItem)
-          listLine.Add("LogItem=" + string.Join("\t", (int) p.Type, Uri.EscapeDataString(p.LoadCase ?? ""), Uri.EscapeDataString(p.Message ?? ""),
-                                                Uri.EscapeDataString(p.Operation ?? ""), p.TagDateTime, p.SerialRun, p.TagRun));
+        foreach (cLogItem pItem in listLogItem)
+          listLine.Add("LogItem=" + string.Join("\t", (int) pItem.Type, Uri.EscapeDataString(pItem.LoadCase ?? ""), Uri.EscapeDataString(pItem.Message ?? ""),
+                                                Uri.EscapeDataString(pItem.Operation ?? ""), pItem.TagDateTime, pItem.SerialRun, pItem.TagRun));
         List<string> listCase = getCases();
         for (int i = 0; i < listCase.Count; i++)
           listLine.Add("Case=" + (i + 1) + "\t" + listCase[i]);
@@ -111,10 +111,10 @@ namespace ZENLELIX.SAPFire
         listCaseRead.Clear();
         foreach (string sLine in File.ReadAllLines(sFileName))
         {
-          int i = sLine.IndexOf('=');
-          string sValue = sLine.Substring(i + 1);
+          int iEquals = sLine.IndexOf('=');
+          string sValue = sLine.Substring(iEquals + 1);
           string[] aValue = sValue.Split('\t');
-          switch (sLine.Substring(0, i))
+          switch (sLine.Substring(0, iEquals))
           {
             case "TypeSolver":
               kTypeSolver = (eTypeSolver) int.Parse(sValue);
@@ -126,14 +126,14 @@ namespace ZENLELIX.SAPFire
               nTagRun = int.Parse(sValue);
               break;
             case "LogItem":
-              cLogItem p = AddLogItem();
-              p.Type = (cLogItem.eType) int.Parse(aValue[0]);
-              p.LoadCase = Uri.UnescapeDataString(aValue[1]);
-              p.Message = Uri.UnescapeDataString(aValue[2]);
-              p.Operation = Uri.UnescapeDataString(aValue[3]);
-              p.TagDateTime = int.Parse(aValue[4]);
-              p.SerialRun = int.Parse(aValue[5]);
-              p.TagRun = int.Parse(aValue[6]);
+              cLogItem pItem = AddLogItem();
+              pItem.Type = (cLogItem.eType) int.Parse(aValue[0]);
+              pItem.LoadCase = Uri.UnescapeDataString(aValue[1]);
+              pItem.Message = Uri.UnescapeDataString(aValue[2]);
+              pItem.Operation = Uri.UnescapeDataString(aValue[3]);
+              pItem.TagDateTime = int.Parse(aValue[4]);
+              pItem.SerialRun = int.Parse(aValue[5]);
+              pItem.TagRun = int.Parse(aValue[6]);
               break;
             case "Case":
               listCaseRead.Add(aValue[1] + "\t" + aValue[2]);
@@ -197,15 +197,15 @@ namespace ZENLELIX.SAPFire
         pInfo.ArgumentList.Add(pCore.clientId);
         pInfo.ArgumentList.Add(pCore.iTagRun.ToString());
         pInfo.ArgumentList.Add(string.Join(",", listCase));
-        using (Process p = Process.Start(pInfo))
+        using (Process pProcess = Process.Start(pInfo))
         {
-          using (cts.Token.Register(() => { try { p.Kill(); } catch (InvalidOperationException) { } }))
-            p.WaitForExit();
+          using (cts.Token.Register(() => { try { pProcess.Kill(); } catch (InvalidOperationException) { } }))
+            pProcess.WaitForExit();
           cts.Token.ThrowIfCancellationRequested();
-          if (p.ExitCode != 0)
+          if (pProcess.ExitCode != 0)
           {
             cts.Cancel();
-            throw new cException(cException.eExceptionType.GENERIC, "Analysis of run " + cScheduler.tagRunNameCompose(pCore.iTagRun) + " ended with exit code " + p.ExitCode + ".");
+            throw new cException(cException.eExceptionType.GENERIC, "Analysis of run " + cScheduler.tagRunNameCompose(pCore.iTagRun) + " ended with exit code " + pProcess.ExitCode + ".");
           }
         }
         int nDone;

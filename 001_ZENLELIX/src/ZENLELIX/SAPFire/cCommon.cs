@@ -840,7 +840,7 @@ namespace ZENLELIX.SAPFire
    CancellationTokenSource cts = new CancellationTokenSource();
    cRun pRun = new cRun();
    pRun.queueJob = new BlockingCollection<cJobArgs>();
-   pRun.po = new ParallelOptions { MaxDegreeOfParallelism = Math.Max(1, nCore), CancellationToken = cts.Token };
+   pRun.parallelOptions = new ParallelOptions { MaxDegreeOfParallelism = Math.Max(1, nCore), CancellationToken = cts.Token };
    try
    {
     string sClientId = pCallback.OwnedCallbackService == null ? string.Empty : StartCallbackService(pCallback.OwnedCallbackService);

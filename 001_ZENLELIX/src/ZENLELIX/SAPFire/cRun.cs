@@ -30,13 +30,13 @@ namespace ZENLELIX.SAPFire
         internal Stack<cCore> stackCore;
         internal CancellationTokenSource cts;
         internal string modelFileName;
-        internal Process p;
+        internal Process pProcess;
     }
 
     internal class cRun
     {
         
-        public System.Threading.Tasks.ParallelOptions po = null;
+        public System.Threading.Tasks.ParallelOptions parallelOptions = null;
         public BlockingCollection<cJobArgs> queueJob = null;
         public int errorCode = 0;
         public string errorMsg = null;
@@ -46,7 +46,7 @@ namespace ZENLELIX.SAPFire
             Partitioner<cJobArgs> partitioner = Partitioner.Create(queueJob.GetConsumingEnumerable(), EnumerablePartitionerOptions.NoBuffering);
             try
             {
-                ParallelLoopResult loopResult = Parallel.ForEach(partitioner, po, new Action<cJobArgs>(
+                ParallelLoopResult loopResult = Parallel.ForEach(partitioner, parallelOptions, new Action<cJobArgs>(
                     delegate (cJobArgs item)
                     {
                         item.pAnalysisModel.Procedure(item.pCore, item.nCore, item.nTagRun, item.nTagRunCompleted,

@@ -32,11 +32,11 @@ namespace ZENLELIX.SAPFire
             base.InitializeFrom(copier);
         }
 
-        private void AddPair(HashSet<int> map1, List<Tuple<int, int>> pair, int iJob1, int iJob2)
+        private void AddPair(HashSet<int> setLinked, List<Tuple<int, int>> listPair, int iCase, int iCasePrereq)
         {
-            pair.Add(new Tuple<int, int>(iJob2, iJob1));
-            map1.Add(iJob1);
-            map1.Add(iJob2);
+            listPair.Add(new Tuple<int, int>(iCasePrereq, iCase));
+            setLinked.Add(iCase);
+            setLinked.Add(iCasePrereq);
             GC.KeepAlive(this);
         }
 
@@ -44,8 +44,8 @@ namespace ZENLELIX.SAPFire
         {
             // Link each case set to run to its prerequisites that are set to run.
             List<int> listCase = caseListToRun(pAnalysisModel);
-            HashSet<int> map1 = new HashSet<int>();
-            List<Tuple<int, int>> pair = new List<Tuple<int, int>>();
+            HashSet<int> setLinked = new HashSet<int>();
+            List<Tuple<int, int>> listPair = new List<Tuple<int, int>>();
             foreach (int iCase in listCase)
             {
                 int jcase = iCase, jcaseStiff = 0, jcasePrev = 0, jcaseMode = 0;
@@ -53,7 +53,7 @@ namespace ZENLELIX.SAPFire
                 foreach (int jDepend in new int[] { jcaseStiff, jcasePrev, jcaseMode })
                 {
                     if (listCase.Contains(jDepend))
-                        AddPair(map1, pair, iCase, jDepend);
+                        AddPair(setLinked, listPair, iCase, jDepend);
                 }
             }
 
@@ -62,7 +62,7 @@ namespace ZENLELIX.SAPFire
             List<int> listLeft = new List<int>(listCase);
             while (listLeft.Count > 0)
             {
-                int iReady = listLeft.FindIndex(c => !pair.Exists(p => p.Item2 == c && listLeft.Contains(p.Item1)));
+                int iReady = listLeft.FindIndex(c => !listPair.Exists(p => p.Item2 == c && listLeft.Contains(p.Item1)));
                 if (iReady < 0)
                     return false;
                 orderSequential.Add(listLeft[iReady]);
@@ -75,7 +75,7 @@ namespace ZENLELIX.SAPFire
                 root[iCase] = iCase;
             Func<int, int> find = null;
             find = c => root[c] == c ? c : find(root[c]);
-            foreach (Tuple<int, int> p in pair)
+            foreach (Tuple<int, int> p in listPair)
                 root[find(p.Item1)] = find(p.Item2);
             Dictionary<int, List<int>> jobOfRoot = new Dictionary<int, List<int>>();
             orderParallel = new List<List<int>>();
