@@ -1505,8 +1505,7 @@ if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
 public void ModalParticipation(double[]rParticFactorRA2,double[]rDirectFactorRA2,double[]rDynamicRatioRA2,double[]rStaticRatioRA2,int[]kLoadRequestRA1,int[]jLoadRequestRA1,ref int jCaseModal,ref int nMode,ref int nRequest)
-{int requestSize=nRequest;
-if(modalParticipationStatus.Length<requestSize)Array.Resize(ref modalParticipationStatus,requestSize);
+{if(modalParticipationStatus.Length<nRequest)Array.Resize(ref modalParticipationStatus,nRequest);
 for(int index=0;index<nRequest;index++)modalParticipationStatus[index]=0;
 int fatalCode=0;
 try
@@ -1515,8 +1514,7 @@ ZenlelixGo.Go_JobModalParticipation(ref modelTag,ref rParticFactorRA2[1],ref rDi
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(modalParticipationStatus[index]!=0)throw cRequestException.CreateFromRequestCode(modalParticipationStatus);}
 GC.KeepAlive(this);}
 
@@ -1631,8 +1629,7 @@ if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
 public void LoadFunction(double[]rResultLoadRA4,int[]kRespRA1,int[]kLoadFunctionRA1,int[]jLoadFunctionRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nLoadFunction,ref int nRequest,ref int nComb,ref int nCombass)
-{int requestSize=nRequest;
-if(loadFunctionStatus.Length<requestSize)Array.Resize(ref loadFunctionStatus,requestSize);
+{if(loadFunctionStatus.Length<nRequest)Array.Resize(ref loadFunctionStatus,nRequest);
 for(int index=0;index<nRequest;index++)loadFunctionStatus[index]=0;
 int requestCode=0;
 int fatalCode=0;
@@ -1643,14 +1640,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(requestCode!=0)throw cRequestException.CreateFromRequestCode(requestCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(loadFunctionStatus[index]!=0)throw cRequestException.CreateFromRequestCode(loadFunctionStatus);}
 GC.KeepAlive(this);}
 
 public void EnergyResponse(double[]rResultEnergyRA4,int[]kRespRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nRequest,ref int nComb,ref int nCombass)
-{int requestSize=nRequest;
-if(energyStatus.Length<requestSize)Array.Resize(ref energyStatus,requestSize);
+{if(energyStatus.Length<nRequest)Array.Resize(ref energyStatus,nRequest);
 for(int index=0;index<nRequest;index++)energyStatus[index]=0;
 int fatalCode=0;
 try
@@ -1659,14 +1654,12 @@ ZenlelixGo.Go_JobEnergyResponse(ref modelTag,ref rResultEnergyRA4[1],ref kRespRA
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(energyStatus[index]!=0)throw cRequestException.CreateFromRequestCode(energyStatus);}
 GC.KeepAlive(this);}
 
 public void BaseResponse(double[]rResultBaseRA4,int[]kRespRA1,double[]rOriginRA1,double[]rCosRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(baseStatus.Length<requestSize)Array.Resize(ref baseStatus,requestSize);
+{if(baseStatus.Length<nRequest)Array.Resize(ref baseStatus,nRequest);
 for(int index=0;index<nRequest;index++)baseStatus[index]=0;
 int fatalCode=0;
 try
@@ -1675,8 +1668,7 @@ ZenlelixGo.Go_JobBaseResponse(ref modelTag,ref rResultBaseRA4[1],ref kRespRA1[1]
 catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(baseStatus[index]!=0)throw cRequestException.CreateFromRequestCode(baseStatus);}
 GC.KeepAlive(this);}
 
@@ -1795,8 +1787,7 @@ if(caseCode!=cConstant.ErrorCaseNone)throw cCaseException.CreateFromCaseCode(cas
 GC.KeepAlive(this);}
 
 public void JointResponse(double[]rResultJointRA4,int[]kRespRA1,int[]jElemRA1,double[]rAngle3DRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(jointStatus.Length<requestSize)Array.Resize(ref jointStatus,requestSize);
+{if(jointStatus.Length<nRequest)Array.Resize(ref jointStatus,nRequest);
 for(int index=0;index<nRequest;index++)jointStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1807,14 +1798,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(jointStatus[index]!=0)throw cRequestException.CreateFromRequestCode(jointStatus);}
 GC.KeepAlive(this);}
 
 public void FrameResponse(double[]rResultFrameRA4,int[]kRespRA1,int[]jElemRA1,int[]i2LocElemRA1,double[]rLoc1DRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref double rLocTol,ref int nResp,ref int nLoc,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(frameStatus.Length<requestSize)Array.Resize(ref frameStatus,requestSize);
+{if(frameStatus.Length<nRequest)Array.Resize(ref frameStatus,nRequest);
 for(int index=0;index<nRequest;index++)frameStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1825,8 +1814,7 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(frameStatus[index]!=0)throw cRequestException.CreateFromRequestCode(frameStatus);}
 GC.KeepAlive(this);}
 
@@ -1855,8 +1843,7 @@ if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
 public void PipeResponse(double[]rResultPipeRA4,int[]kRespRA1,int[]jElemRA1,int[]i2LocElemRA1,double[]rLoc1DRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref double rLocTol,ref int nResp,ref int nLoc,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(pipeStatus.Length<requestSize)Array.Resize(ref pipeStatus,requestSize);
+{if(pipeStatus.Length<nRequest)Array.Resize(ref pipeStatus,nRequest);
 for(int index=0;index<nRequest;index++)pipeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1867,8 +1854,7 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(pipeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(pipeStatus);}
 GC.KeepAlive(this);}
 
@@ -1883,8 +1869,7 @@ if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 GC.KeepAlive(this);}
 
 public void ShellResponse(double[]rResultShellRA4,int[]kRespRA1,int[]jElemRA1,double[]rLoc2DRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nLoc,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(shellStatus.Length<requestSize)Array.Resize(ref shellStatus,requestSize);
+{if(shellStatus.Length<nRequest)Array.Resize(ref shellStatus,nRequest);
 for(int index=0;index<nRequest;index++)shellStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1895,14 +1880,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(shellStatus[index]!=0)throw cRequestException.CreateFromRequestCode(shellStatus);}
 GC.KeepAlive(this);}
 
 public void ShellLayerResponse(double[]rResultShellLayerRA4,int[]kRespRA1,int[]jElemRA1,int[]iLayerRA1,double[]rLocLayerRA1,double[]rAngleLayerRA1,double[]rLoc2DRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombasRA1,ref int nResp,ref int nLocLayer,ref int nLoc,ref int nResult,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(shellLayerStatus.Length<requestSize)Array.Resize(ref shellLayerStatus,requestSize);
+{if(shellLayerStatus.Length<nRequest)Array.Resize(ref shellLayerStatus,nRequest);
 for(int index=0;index<nRequest;index++)shellLayerStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1913,14 +1896,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(shellLayerStatus[index]!=0)throw cRequestException.CreateFromRequestCode(shellLayerStatus);}
 GC.KeepAlive(this);}
 
 public void PlaneResponse(double[]rResultPlaneRA4,int[]kRespRA1,int[]jElemRA1,double[]rLoc2DRA2,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nLoc,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(planeStatus.Length<requestSize)Array.Resize(ref planeStatus,requestSize);
+{if(planeStatus.Length<nRequest)Array.Resize(ref planeStatus,nRequest);
 for(int index=0;index<nRequest;index++)planeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1931,14 +1912,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(planeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(planeStatus);}
 GC.KeepAlive(this);}
 
 public void SolidResponse(double[]rResultSolidRA4,int[]kRespRA1,int[]jElemRA1,double[]rLoc3DRA2,double[]rAngle3DRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombasRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nLoc,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(solidStatus.Length<requestSize)Array.Resize(ref solidStatus,requestSize);
+{if(solidStatus.Length<nRequest)Array.Resize(ref solidStatus,nRequest);
 for(int index=0;index<nRequest;index++)solidStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1949,14 +1928,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(solidStatus[index]!=0)throw cRequestException.CreateFromRequestCode(solidStatus);}
 GC.KeepAlive(this);}
 
 public void NllinkResponse(double[]rResultNllinkRA4,int[]kRespRA1,int[]jElemRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(nllinkStatus.Length<requestSize)Array.Resize(ref nllinkStatus,requestSize);
+{if(nllinkStatus.Length<nRequest)Array.Resize(ref nllinkStatus,nRequest);
 for(int index=0;index<nRequest;index++)nllinkStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1967,14 +1944,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(nllinkStatus[index]!=0)throw cRequestException.CreateFromRequestCode(nllinkStatus);}
 GC.KeepAlive(this);}
 
 public void FrameHingeResponse(double[]rResultFrameHingeRA4,int[]kRespRA1,int[]jElemRA1,int[]jHingeRA1,int[]i2HingeElemRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nhinge,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(frameHingeStatus.Length<requestSize)Array.Resize(ref frameHingeStatus,requestSize);
+{if(frameHingeStatus.Length<nRequest)Array.Resize(ref frameHingeStatus,nRequest);
 for(int index=0;index<nRequest;index++)frameHingeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -1985,14 +1960,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(frameHingeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(frameHingeStatus);}
 GC.KeepAlive(this);}
 
 public void PipeHingeResponse(double[]rResultPipeHingeRA4,int[]kRespRA1,int[]jElemRA1,int[]jHingeRA1,int[]i2HingeElemRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nhinge,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(pipeHingeStatus.Length<requestSize)Array.Resize(ref pipeHingeStatus,requestSize);
+{if(pipeHingeStatus.Length<nRequest)Array.Resize(ref pipeHingeStatus,nRequest);
 for(int index=0;index<nRequest;index++)pipeHingeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2003,14 +1976,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(pipeHingeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(pipeHingeStatus);}
 GC.KeepAlive(this);}
 
 public void NllinkHingeResponse(double[]rResultNllinkHingeRA4,int[]kRespRA1,int[]jElemRA1,int[]jHingeRA1,int[]i2HingeElemRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nhinge,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(nllinkHingeStatus.Length<requestSize)Array.Resize(ref nllinkHingeStatus,requestSize);
+{if(nllinkHingeStatus.Length<nRequest)Array.Resize(ref nllinkHingeStatus,nRequest);
 for(int index=0;index<nRequest;index++)nllinkHingeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2021,14 +1992,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(nllinkHingeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(nllinkHingeStatus);}
 GC.KeepAlive(this);}
 
 public void ShellHingeResponse(double[]rResultShellHingeRA4,int[]kRespRA1,int[]jElemRA1,int[]jHingeRA1,int[]i2HingeElemRA1,double[]rAngle1DRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nhinge,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(shellHingeStatus.Length<requestSize)Array.Resize(ref shellHingeStatus,requestSize);
+{if(shellHingeStatus.Length<nRequest)Array.Resize(ref shellHingeStatus,nRequest);
 for(int index=0;index<nRequest;index++)shellHingeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2039,14 +2008,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(shellHingeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(shellHingeStatus);}
 GC.KeepAlive(this);}
 
 public void JointSumResponse(double[]rResultRA4,int[]jElemRA1,int[]jdofRA1,double[]rAngle3DRA2,double[]rFactorRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResult,ref int nTerm,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(jointSumStatus.Length<requestSize)Array.Resize(ref jointSumStatus,requestSize);
+{if(jointSumStatus.Length<nRequest)Array.Resize(ref jointSumStatus,nRequest);
 for(int index=0;index<nRequest;index++)jointSumStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2057,14 +2024,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(jointSumStatus[index]!=0)throw cRequestException.CreateFromRequestCode(jointSumStatus);}
 GC.KeepAlive(this);}
 
 public void JointSumResponse02(double[]rResultRA4,int[]jElemRA1,int[]jdofRA1,double[]rAngle3DRA2,double[]rFactorRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int kRespSum,ref int nResult,ref int nTerm,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(jointSumStatus.Length<requestSize)Array.Resize(ref jointSumStatus,requestSize);
+{if(jointSumStatus.Length<nRequest)Array.Resize(ref jointSumStatus,nRequest);
 for(int index=0;index<nRequest;index++)jointSumStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2075,14 +2040,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(jointSumStatus[index]!=0)throw cRequestException.CreateFromRequestCode(jointSumStatus);}
 GC.KeepAlive(this);}
 
 public void ElementJointForce(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]i2JointElemRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResult,ref int nElem,ref int nJointElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(elementJointForceStatus.Length<requestSize)Array.Resize(ref elementJointForceStatus,requestSize);
+{if(elementJointForceStatus.Length<nRequest)Array.Resize(ref elementJointForceStatus,nRequest);
 for(int index=0;index<nRequest;index++)elementJointForceStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2093,16 +2056,13 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(elementJointForceStatus[index]!=0)throw cRequestException.CreateFromRequestCode(elementJointForceStatus);}
 GC.KeepAlive(this);}
 
 public void ElementVirtualForce(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]jCaseVirtualRA1,int[]jStepVirtualRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResult,ref int nElem,ref int nVirtual,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(virtualForceRequestStatus.Length<requestSize)Array.Resize(ref virtualForceRequestStatus,requestSize);
-int virtualSize=nVirtual;
-if(virtualForceStatus.Length<virtualSize)Array.Resize(ref virtualForceStatus,virtualSize);
+{if(virtualForceRequestStatus.Length<nRequest)Array.Resize(ref virtualForceRequestStatus,nRequest);
+if(virtualForceStatus.Length<nVirtual)Array.Resize(ref virtualForceStatus,nVirtual);
 for(int index=0;index<nRequest;index++)virtualForceRequestStatus[index]=0;
 for(int index=0;index<nVirtual;index++)virtualForceStatus[index]=0;
 int elementCode=0;
@@ -2114,17 +2074,14 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(virtualForceRequestStatus[index]!=0)throw cRequestException.CreateFromRequestCode(virtualForceRequestStatus);}
-int virtualCount=nVirtual;
-for(int index=0;index<virtualCount;index++)
+for(int index=0;index<nVirtual;index++)
 {if(virtualForceStatus[index]!=0)throw cRequestException.CreateFromRequestCode(virtualForceStatus);}
 GC.KeepAlive(this);}
 
 public void GroupForceSum01(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]jJointRA1,double[]rOriginRA1,double[]rCosRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nJoint,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(groupForceSum01Status.Length<requestSize)Array.Resize(ref groupForceSum01Status,requestSize);
+{if(groupForceSum01Status.Length<nRequest)Array.Resize(ref groupForceSum01Status,nRequest);
 for(int index=0;index<nRequest;index++)groupForceSum01Status[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2135,14 +2092,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(groupForceSum01Status[index]!=0)throw cRequestException.CreateFromRequestCode(groupForceSum01Status);}
 GC.KeepAlive(this);}
 
 public void GroupForceSumBridge(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]jJointRA1,int[]kVRCRA1,double[]rOriginRA1,double[]rCosRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nJoint,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(groupForceSumBridgeStatus.Length<requestSize)Array.Resize(ref groupForceSumBridgeStatus,requestSize);
+{if(groupForceSumBridgeStatus.Length<nRequest)Array.Resize(ref groupForceSumBridgeStatus,nRequest);
 for(int index=0;index<nRequest;index++)groupForceSumBridgeStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2153,14 +2108,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(groupForceSumBridgeStatus[index]!=0)throw cRequestException.CreateFromRequestCode(groupForceSumBridgeStatus);}
 GC.KeepAlive(this);}
 
 public void GroupForceSum(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]jJointRA1,double[]rOriginRA1,double[]rCosRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResult,ref int nElem,ref int nJoint,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(groupForceSumStatus.Length<requestSize)Array.Resize(ref groupForceSumStatus,requestSize);
+{if(groupForceSumStatus.Length<nRequest)Array.Resize(ref groupForceSumStatus,nRequest);
 for(int index=0;index<nRequest;index++)groupForceSumStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2171,14 +2124,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(groupForceSumStatus[index]!=0)throw cRequestException.CreateFromRequestCode(groupForceSumStatus);}
 GC.KeepAlive(this);}
 
 public void GroupForceSumAtJoints(double[]rResultRA4,int[]kelemRA1,int[]jElemRA1,int[]jJointRA1,double[]rCosRA2,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nJoint,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(groupForceSumAtJointsStatus.Length<requestSize)Array.Resize(ref groupForceSumAtJointsStatus,requestSize);
+{if(groupForceSumAtJointsStatus.Length<nRequest)Array.Resize(ref groupForceSumAtJointsStatus,nRequest);
 for(int index=0;index<nRequest;index++)groupForceSumAtJointsStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2189,14 +2140,12 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(groupForceSumAtJointsStatus[index]!=0)throw cRequestException.CreateFromRequestCode(groupForceSumAtJointsStatus);}
 GC.KeepAlive(this);}
 
 public void GroupEnergyElem(double[]rResultRA4,int[]kRespRA1,int[]kelemRA1,int[]jElemRA1,int[]i2ResultRequestRA1,int[]kTypeRequestRA1,int[]jCaseRequestRA1,int[]j1StepRequestRA1,int[]j2StepRequestRA1,double[]rPhaseRequestRA1,int[]kTypeCombRA1,int[]i2CombassCombRA1,int[]kCaseCombassRA1,int[]jCaseCombassRA1,int[]j1StepCombassRA1,int[]j2StepCombassRA1,double[]rMultCombassRA1,ref int nResp,ref int nResult,ref int nElem,ref int nRequest,ref int nComb,ref int nCombass,ref int jMode)
-{int requestSize=nRequest;
-if(groupEnergyStatus.Length<requestSize)Array.Resize(ref groupEnergyStatus,requestSize);
+{if(groupEnergyStatus.Length<nRequest)Array.Resize(ref groupEnergyStatus,nRequest);
 for(int index=0;index<nRequest;index++)groupEnergyStatus[index]=0;
 int elementCode=0;
 int fatalCode=0;
@@ -2207,8 +2156,7 @@ catch(Exception ex)
 {throw new cException(ex);}
 if(fatalCode!=0)throw cFatalException.CreateFromCode(fatalCode);
 if(elementCode!=0)throw cElementException.CreateFromElementCode(elementCode);
-int requestCount=nRequest;
-for(int index=0;index<requestCount;index++)
+for(int index=0;index<nRequest;index++)
 {if(groupEnergyStatus[index]!=0)throw cRequestException.CreateFromRequestCode(groupEnergyStatus);}
 GC.KeepAlive(this);}
 
