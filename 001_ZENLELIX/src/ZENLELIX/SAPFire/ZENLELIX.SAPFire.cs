@@ -37,7 +37,7 @@ protected unsafe new global::CaltaZa.ElemloadRotate* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -113,7 +113,7 @@ protected unsafe new global::CaltaZa.ElemloadSpanConc* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -195,7 +195,7 @@ protected unsafe new global::CaltaZa.ElemloadSpanDist* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -279,7 +279,7 @@ protected unsafe new global::NativeBlock56* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -355,7 +355,7 @@ protected unsafe new global::CaltaZa.ElemloadSurfacePress* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -425,7 +425,7 @@ protected unsafe new global::CaltaZa.ElemloadTargetForce* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -491,7 +491,7 @@ protected unsafe new global::CaltaZa.ElemloadPressure* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -560,7 +560,7 @@ protected unsafe new global::CaltaZa.ElemloadTemp* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -633,7 +633,7 @@ protected unsafe new global::CaltaZa.ElemloadUniform* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -691,7 +691,7 @@ protected unsafe new global::CaltaZa.EmbeddedBeam* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -761,7 +761,7 @@ protected unsafe new global::CaltaZa.FactorForce* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -819,7 +819,7 @@ protected unsafe new global::CaltaZa.Fiber* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -889,7 +889,7 @@ protected unsafe new global::CaltaZa.FiberStress* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -959,7 +959,7 @@ protected unsafe new global::CaltaZa.HingeComponent* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1060,7 +1060,7 @@ protected unsafe new global::CaltaZa.IntegPoint1D* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1118,7 +1118,7 @@ protected unsafe new global::CaltaZa.LaneLoad* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1176,7 +1176,7 @@ protected unsafe new global::CaltaZa.LaneStation* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1234,7 +1234,7 @@ protected unsafe new global::CaltaZa.LaneWidth* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1351,7 +1351,7 @@ protected unsafe new global::CaltaZa.LoadApplicationAccel* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1409,7 +1409,7 @@ protected unsafe new global::CaltaZa.LoadApplicationHeat* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1467,7 +1467,7 @@ protected unsafe new global::CaltaZa.LoadApplicationInfluence* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1537,7 +1537,7 @@ protected unsafe new global::CaltaZa.LoadApplicationLink* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1595,7 +1595,7 @@ protected unsafe new global::CaltaZa.LoadApplicationModal* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1653,7 +1653,7 @@ protected unsafe new global::CaltaZa.LoadApplicationStruct* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1807,7 +1807,7 @@ protected unsafe new global::CaltaZa.LocalAxes2D* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1880,7 +1880,7 @@ return this.wrappedObject;
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -1949,7 +1949,7 @@ protected unsafe new global::CaltaZa.PDeltaForce* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -2019,7 +2019,7 @@ protected unsafe new global::CaltaZa.RecConstraintGeneral* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -2077,7 +2077,7 @@ private void ReleaseResources()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 
@@ -2164,7 +2164,7 @@ protected unsafe new global::CaltaZa.RecPropFrameVar* getCastObject()
 protected unsafe override void* getWrappedObject()
 {
     unchecked {
-        return ((void*)(this.wrappedObject));
+        return this.wrappedObject;
     }
 }
 

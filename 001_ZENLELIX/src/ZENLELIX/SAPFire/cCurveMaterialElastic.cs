@@ -33,7 +33,7 @@ namespace ZENLELIX.SAPFire
    
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_CurveMaterialElastic_;
+      return m_CurveMaterialElastic_;
     }
     
     protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -37,7 +37,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_CurveMaterialKinematic_;
+      return m_CurveMaterialKinematic_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -36,7 +36,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_CurveMaterialPivot_;
+      return m_CurveMaterialPivot_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -37,7 +37,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_CurveMaterialTakeda_;
+      return m_CurveMaterialTakeda_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -39,7 +39,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_DependParamHardening_;
+      return m_DependParamHardening_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

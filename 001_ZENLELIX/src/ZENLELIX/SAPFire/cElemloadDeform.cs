@@ -41,7 +41,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_ElemloadDeform_;
+      return m_ElemloadDeform_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

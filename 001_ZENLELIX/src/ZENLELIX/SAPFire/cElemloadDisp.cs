@@ -54,7 +54,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_ElemloadDisp_;
+      return m_ElemloadDisp_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

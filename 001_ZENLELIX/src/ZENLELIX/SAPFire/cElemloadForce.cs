@@ -49,7 +49,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_ElemloadForce_;
+      return m_ElemloadForce_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

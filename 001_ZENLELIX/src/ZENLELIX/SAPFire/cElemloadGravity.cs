@@ -42,7 +42,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_ElemloadGravity_;
+      return m_ElemloadGravity_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

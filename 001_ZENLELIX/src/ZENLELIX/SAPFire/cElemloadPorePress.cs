@@ -37,7 +37,7 @@ namespace ZENLELIX.SAPFire
     
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_ElemloadPorePress_;
+      return m_ElemloadPorePress_;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -56,7 +56,7 @@ namespace ZENLELIX.SAPFire
         /// <returns>The wrapped object.</returns>
         protected override unsafe void* getWrappedObject()
         {
-            return (void*)m_pWrappedObject;
+            return m_pWrappedObject;
         }
         /// <summary>
         /// Override to set the wrapped object.

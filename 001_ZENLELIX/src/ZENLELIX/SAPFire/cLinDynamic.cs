@@ -15,7 +15,7 @@ namespace ZENLELIX.SAPFire {
         }
         
         protected override unsafe void* getWrappedObject() {
-            return ((void*)(this.nativeObject));
+            return this.nativeObject;
         }
         
         protected override unsafe void setWrappedObject(void* pWrappedObject) {

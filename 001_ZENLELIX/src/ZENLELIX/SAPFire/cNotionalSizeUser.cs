@@ -16,7 +16,7 @@ public class cNotionalSizeUser : cNotionalSize
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -127,7 +127,7 @@ namespace ZENLELIX.SAPFire
 
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_pObject;
+      return m_pObject;
     }
 
     protected override unsafe void setWrappedObject(void* pWrappedObject)

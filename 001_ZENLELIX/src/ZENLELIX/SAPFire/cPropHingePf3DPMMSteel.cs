@@ -16,7 +16,7 @@ public class cPropHingePf3DPMMSteel : cPropHingePf3DPMM
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -22,7 +22,7 @@ public class cPropLinkIsolatorRubberHiDamp : cPropLink
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

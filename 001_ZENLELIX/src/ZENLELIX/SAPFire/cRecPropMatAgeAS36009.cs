@@ -24,7 +24,7 @@ public class cRecPropMatAgeAS36009 : cRecPropMatAge
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -22,7 +22,7 @@ public class cRecPropMatAgeAci209r92 : cRecPropMatAge
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

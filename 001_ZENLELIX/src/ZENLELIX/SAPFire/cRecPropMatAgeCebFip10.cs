@@ -33,7 +33,7 @@ public class cRecPropMatAgeCebFip10 : cRecPropMatAge
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -16,7 +16,7 @@ public class cRecPropMatAgeGL2000 : cRecPropMatAge
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -16,7 +16,7 @@ public class cRecPropMatAgeJTGD6204 : cRecPropMatAge
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

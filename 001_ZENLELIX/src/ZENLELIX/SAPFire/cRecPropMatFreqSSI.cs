@@ -23,7 +23,7 @@ public class cRecPropMatFreqSSI : cRecPropMaterial
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -66,7 +66,7 @@ namespace ZENLELIX.SAPFire
     
     protected override unsafe void* getWrappedObject()
     {
-      return (void*)m_SP_;
+      return m_SP_;
     }
 
         protected override unsafe void setWrappedObject(void* pWrappedObject)

@@ -20,7 +20,7 @@ public class cStrengthLossDependentP : cStrengthLoss
 
 	protected override unsafe void* getWrappedObject()
 	{
-		return (void*)wrappedObject;
+		return wrappedObject;
 	}
 
 	protected override unsafe void setWrappedObject(void* pWrappedObject)
