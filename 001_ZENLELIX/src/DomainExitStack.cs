@@ -14,18 +14,18 @@ internal class DomainExitStack : Stack
 	[SecuritySafeCritical]
 	internal void RegisterHandler(EventHandler handler)
 	{
-		bool flag = false;
+		bool lockTaken = false;
 		RuntimeHelpers.PrepareConstrainedRegions();
 		try
 		{
 			RuntimeHelpers.PrepareConstrainedRegions();
-			Monitor.Enter(syncRoot, ref flag);
+			Monitor.Enter(syncRoot, ref lockTaken);
 			RuntimeHelpers.PrepareDelegate(handler);
 			Push(handler);
 		}
 		finally
 		{
-			if (flag)
+			if (lockTaken)
 			{
 				Monitor.Exit(syncRoot);
 			}
@@ -51,12 +51,12 @@ internal class DomainExitStack : Stack
 	[SecurityCritical]
 	private void OnDomainExit(object sender, EventArgs e)
 	{
-		bool flag = false;
+		bool lockTaken = false;
 		RuntimeHelpers.PrepareConstrainedRegions();
 		try
 		{
 			RuntimeHelpers.PrepareConstrainedRegions();
-			Monitor.Enter(syncRoot, ref flag);
+			Monitor.Enter(syncRoot, ref lockTaken);
 			foreach (EventHandler item in this)
 			{
 				item(sender, e);
@@ -64,7 +64,7 @@ internal class DomainExitStack : Stack
 		}
 		finally
 		{
-			if (flag)
+			if (lockTaken)
 			{
 				Monitor.Exit(syncRoot);
 			}

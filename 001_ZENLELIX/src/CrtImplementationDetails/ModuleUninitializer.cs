@@ -14,18 +14,18 @@ namespace CrtImplementationDetails
         [SecuritySafeCritical]
         internal void AddHandler(EventHandler handler)
         {
-            bool local_lockTaken = false;
+            bool lockTaken = false;
             RuntimeHelpers.PrepareConstrainedRegions();
             try
             {
                 RuntimeHelpers.PrepareConstrainedRegions();
-                Monitor.Enter(@lock, ref local_lockTaken);
+                Monitor.Enter(@lock, ref lockTaken);
                 RuntimeHelpers.PrepareDelegate(handler);
                 this.Push(handler);
             }
             finally
             {
-                if (local_lockTaken)
+                if (lockTaken)
                     Monitor.Exit(@lock);
             }
         }
@@ -51,33 +51,33 @@ namespace CrtImplementationDetails
         void SingletonDomainUnload(object source, EventArgs arguments)
         {
             {
-                bool local_lockTaken = false;
+                bool lockTaken = false;
                 RuntimeHelpers.PrepareConstrainedRegions();
                 try
                 {
                     RuntimeHelpers.PrepareConstrainedRegions();
-                    Monitor.Enter(@lock, ref local_lockTaken);
+                    Monitor.Enter(@lock, ref lockTaken);
                     {
-                        var mm = GetEnumerator();
+                        var enumerator = GetEnumerator();
                         try
                         {
-                            while (mm.MoveNext())
+                            while (enumerator.MoveNext())
                             {
-                                var i = mm.Current;
+                                var i = enumerator.Current;
                                 ((EventHandler)i)(source, arguments);
                             }
                         }
                         finally
                         {
-                            var _i_dtor = mm as System.IDisposable;
-                            if (_i_dtor != null)
-                            _i_dtor.Dispose();
+                            var disposable = enumerator as System.IDisposable;
+                            if (disposable != null)
+                            disposable.Dispose();
                         }
                     }
                 }
                 finally
                 {
-                    if (local_lockTaken)
+                    if (lockTaken)
                         Monitor.Exit(@lock);
                 }
             }

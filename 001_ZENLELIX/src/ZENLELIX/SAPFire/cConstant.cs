@@ -1746,7 +1746,7 @@ namespace ZENLELIX.SAPFire
         public static readonly int TypeCombSumRange;
 
         //
-        // NameSaysGuidance
+        // NamedSet
         //
         /// <summary>
         /// SapObject::TypeNSNotDefined = this define is common to several NSD enumerations

@@ -68,7 +68,7 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***********************************************************************
 
-     private void m_pRunExternal(object p)
+     private void RunExternal(object p)
      {
         cAnalysisModel pAnalysisModel = (cAnalysisModel)p;
         this.Run(pAnalysisModel);

@@ -82,7 +82,7 @@ namespace ZENLELIX.SAPFire
      // * PRIVATE
      // ***********************************************************************
 
-     private void m_pRunSeries(object p)
+     private void RunSeries(object p)
      {
         cAnalysisModel pAnalysisModel = (cAnalysisModel)p;
         this.Run(pAnalysisModel);

@@ -38,9 +38,9 @@ namespace ZENLELIX.SAPFire.Utility
       {
         int iModel = (int) iModelIn;
         int iModPGALocal = (int) iModPGA;
-        int flag = (int) scaleFlag;
+        int iScaleFlag = (int) scaleFlag;
         ZenlelixGo.Go_TimeDomainMatch(ref maxIter, ref tol, ref gamma, ref iModel, ref a1In,
-          ref a2In, ref f1In, ref f2In, ref flag, ref scalePeriod, ref dtFlag, ref evMin,
+          ref a2In, ref f1In, ref f2In, ref iScaleFlag, ref scalePeriod, ref dtFlag, ref evMin,
           ref groupSize, ref maxFreqIn, ref freqBandMin, ref freqBandMax, ref nPole1,
           ref iModPGALocal, ref iSeed, ref ranFactor, ref freqMatchMin, ref freqMatchMax, ref flag2, ref scale1,
           ref nFreqIn, ref dampIn, ref freqIn[1], ref minTimeIn[1], ref maxTimeIn[1], ref targetIn[1],
