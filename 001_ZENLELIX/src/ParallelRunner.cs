@@ -13,7 +13,7 @@ internal class ParallelRunner
 
     public string ErrorText;
 
-    public void Run2(object sender)
+    public void Run(object sender)
     {
         var blockingCollection = Jobs.GetConsumingEnumerable();
         var enumerablePartitionerOptions = EnumerablePartitionerOptions.NoBuffering;
